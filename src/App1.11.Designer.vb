@@ -1,0 +1,51 @@
+Partial Class App1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tooltip As Label
+    Friend WithEvents disableapptelemetry As CheckBox
+    Friend WithEvents disablepasswordreveal As CheckBox
+    Friend WithEvents disablewindowsfeedback As CheckBox
+    Friend WithEvents Disablewebsearch As CheckBox
+    Friend WithEvents disablehanddatasharing As CheckBox
+    Friend WithEvents disableandresetadid As CheckBox
+    Friend WithEvents disablebiometrics As CheckBox
+    Friend WithEvents Disablestepsrecorder As CheckBox
+    Friend WithEvents disableinventorycollector As CheckBox
+    Friend WithEvents disableonedrive As CheckBox
+    Friend WithEvents disablewindowsdefender As CheckBox
+    Friend WithEvents disablewinmobilitycenter As CheckBox
+    Friend WithEvents disablewinerrorreporting As CheckBox
+    Friend WithEvents BackgroundWorker3 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Label1 As Label
+    Friend WithEvents ShowRecentFiles As CheckBox
+    Friend WithEvents ShowFreqFolders As CheckBox
+    Friend WithEvents DisableWinUpdateSharing As CheckBox
+    Friend WithEvents LinkLabel8 As LinkLabel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents disableapplicationtel As CheckBox
+    Friend WithEvents GroupBox16 As GroupBox
+    Friend WithEvents showsuffix As Button
+    Friend WithEvents removesuffix As Button
+    Friend WithEvents Label3 As Label
+    Friend WithEvents EnableWinPhoto As ButtonExtended.CommandLink
+    Friend WithEvents OEMInfo As ButtonExtended.CommandLink
+    Friend WithEvents Import As ButtonExtended.CommandLink
+    Friend WithEvents Export As ButtonExtended.CommandLink
+    Friend WithEvents resmonper As ButtonExtended.CommandLink
+    Friend WithEvents DisableWiFiSense As CheckBox
+    Friend WithEvents DisableSyncSettings As CheckBox
+    Friend WithEvents GroupBox17 As GroupBox
+    Friend WithEvents RestartExpAfter As CheckBox
+    Friend WithEvents SNetworkInternet As CheckBox
+    Friend WithEvents SDevices As CheckBox
+    Friend WithEvents STimeLang As CheckBox
+    Friend WithEvents SAccounts As CheckBox
+    Friend WithEvents SUpdateSecurity As CheckBox
+    Friend WithEvents SPrivacy As CheckBox
+    Friend WithEvents SEaseOfAccess As CheckBox
+    Friend WithEvents SPersonalization As CheckBox
+    Friend WithEvents SSystem As CheckBox
+    Friend WithEvents CommandLink3 As ButtonExtended.CommandLink
+    Friend WithEvents CommandLink1 As ButtonExtended.CommandLink
+    Friend WithEvents LinkLabel7 As LinkLabel
+End Class

@@ -1,0 +1,55 @@
+Partial Class App1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ScreenSnip As CheckBox
+    Friend WithEvents cbScreenSnip As ComboBox
+    Friend WithEvents ResetLiveTileCache As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Label41 As Label
+    Friend WithEvents DisableUWTClosingPopup As CheckBox
+    Friend WithEvents ShowUserFolderInNavPane As CheckBox
+    Friend WithEvents MicrosoftEdge As TabPage
+    Friend WithEvents DoYouWantToCloseAllTabs As CheckBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label36 As Label
+    Friend WithEvents EdgeDownloadLocation As TextBox
+    Friend WithEvents Label34 As Label
+    Friend WithEvents EdgeDefaultDownloadLocation As Button
+    Friend WithEvents TextHideDelay As NumericUpDown
+    Friend WithEvents Label18 As Label
+    Friend WithEvents TextShowDelay As NumericUpDown
+    Friend WithEvents Label33 As Label
+    Friend WithEvents DisableEdgeTabPre As CheckBox
+    Friend WithEvents TabPreShowDelay As TrackBar
+    Friend WithEvents TabPreHideDelay As TrackBar
+    Friend WithEvents taskbarIconSizeList As ComboBox
+    Friend WithEvents Label19 As Label
+    Friend WithEvents RestoreRibbon As CheckBox
+    Friend WithEvents RestoreWindows10StyledCM As CheckBox
+    Friend WithEvents TaskbarContentAlignment As ComboBox
+    Friend WithEvents Label46 As Label
+    Friend WithEvents RemoveOpenInWindowsTerminal As CheckBox
+    Friend WithEvents HideRecommendedListFromStart As CheckBox
+    Friend WithEvents EnableClassicAltTabMenu As CheckBox
+    Friend WithEvents DisableTransparencyEffects As CheckBox
+    Friend WithEvents EnableAccentColorForStartAndTaskbar As CheckBox
+    Friend WithEvents sleepdesktop As CheckBox
+    Friend WithEvents cbsleep As ComboBox
+    Friend WithEvents EnableAccentForTitleBarsAndWindowBorders As CheckBox
+    Friend WithEvents RemoveShowHiddenIconsArrowButton As CheckBox
+    Friend WithEvents RemoveBingButtonAndSidebar As CheckBox
+    Friend WithEvents OtherCustomizationTweaks As TabPage
+    Friend WithEvents HideFolderMergeConflicts As CheckBox
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents AlwaysShowIconsNeverThumbnails As CheckBox
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents DisplayFileIconOnThumbnails As CheckBox
+    Friend WithEvents DisplayFileTypeInformationOnFolderTips As CheckBox
+    Friend WithEvents HideProtectedOSFiles As CheckBox
+    Friend WithEvents ShowDriveLetters As CheckBox
+    Friend WithEvents PictureBox5 As PictureBox
+    Friend WithEvents ShowPopupDescriptionForFolderAndDesktopItems As CheckBox
+    Friend WithEvents PictureBox6 As PictureBox
+    Friend WithEvents ShowEncryptedOrCompressedNTFSFilesInColor As CheckBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class App1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DisablerecentsharesinNetworkPlaces As System.Windows.Forms.CheckBox
+    Friend WithEvents Preventnetworkautodiscovery As System.Windows.Forms.CheckBox
+    Friend WithEvents cursorblinkingtime As NumericUpDown
+    Friend WithEvents blinkingcursorwidth As NumericUpDown
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents UniversalUI As TabPage
+    Friend WithEvents IE As TabPage
+    Friend WithEvents homepage As TextBox
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button5 As Button
+    Friend WithEvents turnoffuser As CheckBox
+    Friend WithEvents turnoffautomatictermination As CheckBox
+    Friend WithEvents hidepreviewpane As CheckBox
+    Friend WithEvents disablesmooth As CheckBox
+    Friend WithEvents disableaeroshake As CheckBox
+    Friend WithEvents lastactivewindow As CheckBox
+    Friend WithEvents launchfoldersina As CheckBox
+    Friend WithEvents disableaerosnap As CheckBox
+    Friend WithEvents disableswitching As CheckBox
+    Friend WithEvents ComboBox3 As ComboBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents enablevirtualization As CheckBox
+    Friend WithEvents enableadminapproval As CheckBox
+    Friend WithEvents enabledetectionof As CheckBox
+    Friend WithEvents sideabout As LinkLabel
+    Friend WithEvents enableverbose As CheckBox
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents enablemenubar As CheckBox
+    Friend WithEvents enablesuggeste As CheckBox
+    Friend WithEvents enablecaret As CheckBox
+    Friend WithEvents warnonclosingmultiple As CheckBox
+    Friend WithEvents speedupie As CheckBox
+    Friend WithEvents showtabsbelowaddress As CheckBox
+    Friend WithEvents usecleartype As CheckBox
+    Friend WithEvents notifywhendownloadcompletes As CheckBox
+    Friend WithEvents autohidetabbar As CheckBox
+    Friend WithEvents loadinfullscreen As CheckBox
+    Friend WithEvents disablescriptingofjava As CheckBox
+    Friend WithEvents disableactivescripting As CheckBox
+    Friend WithEvents clearcacheon As CheckBox
+    Friend WithEvents disablecompati As CheckBox
+    Friend WithEvents GroupBox8 As GroupBox
+    Friend WithEvents enablethirdparty As CheckBox
+    Friend WithEvents enabledonottrac As CheckBox
+    Friend WithEvents GroupBox14 As GroupBox
+    Friend WithEvents disablescriptdebug As CheckBox
+    Friend WithEvents showhttpserror As CheckBox
+    Friend WithEvents usesoftwarerendering As CheckBox
+End Class

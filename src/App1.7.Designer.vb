@@ -1,0 +1,53 @@
+Partial Class App1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents enablesomooth As System.Windows.Forms.CheckBox
+    Friend WithEvents enabledom As System.Windows.Forms.CheckBox
+    Friend WithEvents enableautoim As System.Windows.Forms.CheckBox
+    Friend WithEvents checkexecsign As System.Windows.Forms.CheckBox
+    Friend WithEvents allowrunningexec As System.Windows.Forms.CheckBox
+    Friend WithEvents enablesmartscreen As System.Windows.Forms.CheckBox
+    Friend WithEvents disableyouhavenew As System.Windows.Forms.CheckBox
+    Friend WithEvents enabletilelock As System.Windows.Forms.CheckBox
+    Friend WithEvents enableuserswitching As System.Windows.Forms.CheckBox
+    Friend WithEvents enablefirstsignin As System.Windows.Forms.CheckBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents dontreplacecmd As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents disablechanginglockscreenim As System.Windows.Forms.CheckBox
+    Friend WithEvents slideshowdura As System.Windows.Forms.NumericUpDown
+    Friend WithEvents disablelockscr As System.Windows.Forms.CheckBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents usethosepicswhich As System.Windows.Forms.CheckBox
+    Friend WithEvents sevenonbattery As System.Windows.Forms.CheckBox
+    Friend WithEvents enableslideshow As System.Windows.Forms.CheckBox
+    Friend WithEvents About As System.Windows.Forms.TabPage
+    Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents scrollbarwidth As System.Windows.Forms.TrackBar
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents notificationsdisplay As System.Windows.Forms.TrackBar
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents disabletoastnotify As System.Windows.Forms.CheckBox
+    Friend WithEvents disablelookfor As System.Windows.Forms.CheckBox
+    Friend WithEvents runonstartup As System.Windows.Forms.CheckBox
+    Friend WithEvents showstatusbar As System.Windows.Forms.CheckBox
+    Friend WithEvents turnonsmartscreenfilterstore As System.Windows.Forms.CheckBox
+    Friend WithEvents LinkLabel4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents disableaeropeek As System.Windows.Forms.CheckBox
+    Friend WithEvents useautoplayforall As System.Windows.Forms.CheckBox
+    Friend WithEvents disablecad As System.Windows.Forms.CheckBox
+End Class
