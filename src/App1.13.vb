@@ -12,7 +12,7 @@ Partial Public Class App1
     Private Sub Import_Click(sender As Object, e As EventArgs) Handles Import.Click
         imp.Filter = "INI Files|*.ini"
         ' Cancelling the dialog changes no control and no registry value.
-        If imp.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If imp.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             '选项卡
             ImportTaskbar()
             ImportFileExplorer()

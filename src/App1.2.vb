@@ -19,10 +19,10 @@ Partial Public Class App1
     Dim traynotifywnd As Integer = FindWindowEx(shelltraywnd, 0, "traynotifywnd", Nothing)
     Dim trayclockwclass As Integer = FindWindowEx(traynotifywnd, 0, "trayclockwclass", Nothing)
     ''' <summary>
-    ''' This keeps the root with its separator, e.g. "C:\Windows\System32" gives "C:\", so the later
+    ''' This keeps the root with its separator, e.g. a %SystemDrive% of "C:" gives "C:\", so the later
     ''' paths can be appended directly.
     ''' </summary>
-    Dim systemdrive As String = Environment.GetFolderPath(Environment.SpecialFolder.System).Substring(0, 3)
+    Dim systemdrive As String = Environment.ExpandEnvironmentVariables("%SystemDrive%\")
 
 
     Dim casttodeviceval As String = "{7AD84985-87B4-4a16-BE58-8B72A5B390F7}"

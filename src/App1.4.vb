@@ -71,21 +71,21 @@ Partial Public Class App1
         ' checked, DefaultDropEffect is left as it is. The second argument 1 opens the key
         ' writable.
         If DDdef.Checked Then
-            My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects", 1).SetValue("DefaultDropEffect",
+            My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects", True).SetValue("DefaultDropEffect",
                                                                                        0)
         Else
             If DDcopy.Checked Then
-                My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects", 1).SetValue("DefaultDropEffect",
+                My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects", True).SetValue("DefaultDropEffect",
                                                                                            1)
             Else
 
                 If DDmove.Checked Then
-                    My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects", 1).SetValue("DefaultDropEffect",
+                    My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects", True).SetValue("DefaultDropEffect",
                                                                                                2)
                 Else
 
                     If DDcreateshort.Checked Then
-                        My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects", 1).SetValue("DefaultDropEffect",
+                        My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects", True).SetValue("DefaultDropEffect",
                                                                                                    4)
 
                     End If
@@ -95,119 +95,119 @@ Partial Public Class App1
             End If
         End If
         If CheckByDefaultDoForAllCurrent.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", 1).CreateSubKey("OperationStatusManager").setvalue("ConfirmationCheckBoxDoForAll", 1)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("OperationStatusManager").setvalue("ConfirmationCheckBoxDoForAll", 1)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", 1).CreateSubKey("OperationStatusManager").DeleteValue("ConfirmationCheckBoxDoForAll", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("OperationStatusManager").DeleteValue("ConfirmationCheckBoxDoForAll", False)
         End If
         ' Inverted: checking the box writes Start_TrackDocs 0, and unchecking writes 1.
         If DisableTaskbarAndStartJumplists.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", 1).SetValue("Start_TrackDocs", 0)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("Start_TrackDocs", 0)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", 1).SetValue("Start_TrackDocs", 1)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("Start_TrackDocs", 1)
         End If
         If EnableAutoComplete.Checked Then
             ' AutoSuggest and Append Completion are always set or removed together.
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", 1).CreateSubKey("AutoComplete").SetValue("AutoSuggest", "yes")
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", 1).CreateSubKey("AutoComplete").SetValue("Append Completion", "yes")
+            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("AutoComplete").SetValue("AutoSuggest", "yes")
+            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("AutoComplete").SetValue("Append Completion", "yes")
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", 1).CreateSubKey("AutoComplete").DeleteValue("AutoSuggest", False)
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", 1).CreateSubKey("AutoComplete").DeleteValue("Append Completion", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("AutoComplete").DeleteValue("AutoSuggest", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("AutoComplete").DeleteValue("Append Completion", False)
         End If
         If enableautocolorization.Checked Then
             ' The values are written explicitly as DWord so they are stored as numbers.
-            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", 1).OpenSubKey("Desktop", 1).SetValue("AutoColorization", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).SetValue("AutoColorization", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", 1).OpenSubKey("Desktop", 1).SetValue("AutoColorization", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).SetValue("AutoColorization", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         If showwindowsversion.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", 1).OpenSubKey("Desktop", 1).SetValue("PaintDesktopVersion", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).SetValue("PaintDesktopVersion", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", 1).OpenSubKey("Desktop", 1).SetValue("PaintDesktopVersion", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Desktop", True).SetValue("PaintDesktopVersion", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
         ' The combo text must match one of these three strings exactly, including the third
         ' literal. Any other text leaves ShowDriveLettersFirst unchanged. The three cases write 0,
         ' 4 and 2.
         If ComboBox3.Text = "After Labels" Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Explorer", 1).SetValue("ShowDriveLettersFirst", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).SetValue("ShowDriveLettersFirst", 0, Microsoft.Win32.RegistryValueKind.DWord)
         Else
             If ComboBox3.Text = "Before Labels" Then
-                My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Explorer", 1).SetValue("ShowDriveLettersFirst", 4, Microsoft.Win32.RegistryValueKind.DWord)
+                My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).SetValue("ShowDriveLettersFirst", 4, Microsoft.Win32.RegistryValueKind.DWord)
             Else
                 If ComboBox3.Text = "不显示" Then
-                    My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Explorer", 1).SetValue("ShowDriveLettersFirst", 2, Microsoft.Win32.RegistryValueKind.DWord)
+                    My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).SetValue("ShowDriveLettersFirst", 2, Microsoft.Win32.RegistryValueKind.DWord)
                 End If
             End If
         End If
         If disableaeropeek.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Explorer", 1).OpenSubKey("Advanced", 1).SetValue("DisablePreviewDesktop", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("Advanced", True).SetValue("DisablePreviewDesktop", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Explorer", 1).OpenSubKey("Advanced", 1).SetValue("DisablePreviewDesktop", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("Advanced", True).SetValue("DisablePreviewDesktop", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         If dontshowlowdisk.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Policies", 1).OpenSubKey("Explorer", 1).SetValue("NoLowDiskSpaceChecks", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("Explorer", True).SetValue("NoLowDiskSpaceChecks", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Policies", 1).OpenSubKey("Explorer", 1).SetValue("NoLowDiskSpaceChecks", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("Explorer", True).SetValue("NoLowDiskSpaceChecks", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         ' Inverted: checking the box writes ShowInfoTip 0.
         If disableinfotipfor.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Explorer", 1).OpenSubKey("Advanced", 1).SetValue("ShowInfoTip", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("Advanced", True).SetValue("ShowInfoTip", 0, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Explorer", 1).OpenSubKey("Advanced", 1).SetValue("ShowInfoTip", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Explorer", True).OpenSubKey("Advanced", True).SetValue("ShowInfoTip", 1, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         If disableaerosnap.Checked Then
             ' RegistryValueKind.String stores the number as text, "0" or "1", not as a DWord like
             ' the neighbouring values.
-            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", 1).SetValue("WindowArrangementActive", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", True).SetValue("WindowArrangementActive", 0, Microsoft.Win32.RegistryValueKind.String)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", 1).SetValue("WindowArrangementActive", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", True).SetValue("WindowArrangementActive", 1, Microsoft.Win32.RegistryValueKind.String)
         End If
         If launchfoldersina.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", 1).SetValue("SeparateProcess", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("SeparateProcess", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
             ' Unchecking deletes the value rather than writing 0, so Explorer falls back to its
             ' behaviour for an absent value. False means a missing value is not an error. The same
             ' applies to the other DeleteValue(..., False) branches.
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", 1).DeleteValue("SeparateProcess", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).DeleteValue("SeparateProcess", False)
         End If
         If lastactivewindow.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", 1).SetValue("LastActiveClick", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("LastActiveClick", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", 1).DeleteValue("LastActiveClick", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).DeleteValue("LastActiveClick", False)
         End If
         If disableaeroshake.Checked Then
             ' This Policies key is opened, not created. If it doesn't exist, the write fails and
             ' is skipped.
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows\Explorer", 1).SetValue("NoWindowMinimizingShortcuts", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows\Explorer", True).SetValue("NoWindowMinimizingShortcuts", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows\Explorer", 1).DeleteValue("NoWindowMinimizingShortcuts", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows\Explorer", True).DeleteValue("NoWindowMinimizingShortcuts", False)
         End If
         If showstatusbar.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", 1).SetValue("ShowStatusBar", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("ShowStatusBar", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", 1).SetValue("ShowStatusBar", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True).SetValue("ShowStatusBar", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         If delpagefile.Checked Then
             ' This writes under HKLM and has effect only after the next shutdown, when the system
             ' reads it.
-            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", 1).OpenSubKey("CurrentControlSet", 1).OpenSubKey("Control", 1).OpenSubKey("Session Manager", 1).OpenSubKey("Memory Management", 1).SetValue("ClearPageFileAtShutdown", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Control", True).OpenSubKey("Session Manager", True).OpenSubKey("Memory Management", True).SetValue("ClearPageFileAtShutdown", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", 1).OpenSubKey("CurrentControlSet", 1).OpenSubKey("Control", 1).OpenSubKey("Session Manager", 1).OpenSubKey("Memory Management", 1).DeleteValue("ClearPageFileAtShutdown", False)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM", True).OpenSubKey("CurrentControlSet", True).OpenSubKey("Control", True).OpenSubKey("Session Manager", True).OpenSubKey("Memory Management", True).DeleteValue("ClearPageFileAtShutdown", False)
         End If
         If enablecheckbox.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", 1).CreateSubKey("Advanced").SetValue("AutoCheckSelect", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("Advanced").SetValue("AutoCheckSelect", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", 1).CreateSubKey("Advanced").SetValue("AutoCheckSelect", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("Advanced").SetValue("AutoCheckSelect", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         If restorelastopened.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", 1).CreateSubKey("Advanced").SetValue("PersistBrowsers", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("Advanced").SetValue("PersistBrowsers", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", 1).CreateSubKey("Advanced").DeleteValue("PersistBrowsers", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).CreateSubKey("Advanced").DeleteValue("PersistBrowsers", False)
         End If
         If hidepreviewpane.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", 1).SetValue("NoPreviewPane", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", True).SetValue("NoPreviewPane", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", 1).SetValue("NoPreviewPane", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", True).SetValue("NoPreviewPane", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
     End Sub
 
@@ -225,95 +225,95 @@ Partial Public Class App1
             Locations.System.DeleteValue("DisableAcrylicBackgroundOnLogon", False)
         End If
         If DisableLiveTiles.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows\CurrentVersion", 1).CreateSubKey("PushNotifications").SetValue("NoTileApplicationNotification", 1)
+            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows\CurrentVersion", True).CreateSubKey("PushNotifications").SetValue("NoTileApplicationNotification", 1)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows\CurrentVersion", 1).CreateSubKey("PushNotifications").DeleteValue("NoTileApplicationNotification", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows\CurrentVersion", True).CreateSubKey("PushNotifications").DeleteValue("NoTileApplicationNotification", False)
         End If
         If enableaccesstocamera.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Authentication\LogonUI", 1).CreateSubKey("AccessPage").CreateSubKey("Camera").SetValue("CameraEnabled", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Authentication\LogonUI", True).CreateSubKey("AccessPage").CreateSubKey("Camera").SetValue("CameraEnabled", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Authentication\LogonUI", 1).CreateSubKey("AccessPage").CreateSubKey("Camera").SetValue("CameraEnabled", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Authentication\LogonUI", True).CreateSubKey("AccessPage").CreateSubKey("Camera").SetValue("CameraEnabled", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         If disablechanginglockscreenim.Checked Then
             ' The Personalization key is created if missing, but its parent is only opened and
             ' must already exist.
-            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Windows", 1).CreateSubKey("Personalization").SetValue("NoChangingLockScreen", 1)
+            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Windows", True).CreateSubKey("Personalization").SetValue("NoChangingLockScreen", 1)
         Else
-            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Windows", 1).CreateSubKey("Personalization").DeleteValue("NoChangingLockScreen", False)
+            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Policies\Microsoft\Windows", True).CreateSubKey("Personalization").DeleteValue("NoChangingLockScreen", False)
         End If
         On Error Resume Next
         If disablelockscr.Checked Then
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", 1).OpenSubKey("Policies", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).CreateSubKey("Personalization").SetValue("NoLockScreen", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).CreateSubKey("Personalization").SetValue("NoLockScreen", 1, Microsoft.Win32.RegistryValueKind.DWord)
             ' The policy value is written before the folder is renamed, so if the rename fails
             ' (folder missing, already renamed, or access denied), NoLockScreen stays set and
             ' execution simply continues. RenameDirectory takes the new name only, not a full
             ' path, so the folder stays in SystemApps.
             My.Computer.FileSystem.RenameDirectory("C:\Windows\SystemApps\Microsoft.LockApp_cw5n1h2txyewy", "Microsoft.LockApp_cw5n1h2txyewy_OLD")
         Else
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", 1).OpenSubKey("Policies", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).CreateSubKey("Personalization").DeleteValue("NoLockScreen", False)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Policies", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).CreateSubKey("Personalization").DeleteValue("NoLockScreen", False)
             ' Reverses the rename above. If the "_OLD" folder doesn't exist, the error is skipped,
             ' and the NoLockScreen value has already been removed.
             My.Computer.FileSystem.RenameDirectory("C:\Windows\SystemApps\Microsoft.LockApp_cw5n1h2txyewy_OLD", "Microsoft.LockApp_cw5n1h2txyewy")
         End If
         If enablefirstsignin.Checked Then
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Policies", 1).OpenSubKey("System", 1).SetValue("EnableFirstLogonAnimation", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("System", True).SetValue("EnableFirstLogonAnimation", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Policies", 1).OpenSubKey("System", 1).SetValue("EnableFirstLogonAnimation", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("System", True).SetValue("EnableFirstLogonAnimation", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         ' This is written on every call, regardless of any checkbox. The control value is
         ' multiplied by 60000, the milliseconds in a minute, so a value of 30 stores 1,800,000.
         ' The result must fit in a DWord.
-        My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).CreateSubKey("Lock Screen").SetValue("SlideshowDuration", slideshowdura.Value * 60000, Microsoft.Win32.RegistryValueKind.DWord)
+        My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Lock Screen").SetValue("SlideshowDuration", slideshowdura.Value * 60000, Microsoft.Win32.RegistryValueKind.DWord)
         If usethosepicswhich.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).CreateSubKey("Lock Screen").SetValue("SlideshowOptimizePhotoSelection", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Lock Screen").SetValue("SlideshowOptimizePhotoSelection", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).CreateSubKey("Lock Screen").DeleteValue("SlideshowOptimizePhotoSelection", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Lock Screen").DeleteValue("SlideshowOptimizePhotoSelection", False)
         End If
         If sevenonbattery.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).CreateSubKey("Lock Screen").SetValue("SlideshowEnabledOnBattery", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Lock Screen").SetValue("SlideshowEnabledOnBattery", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).CreateSubKey("Lock Screen").DeleteValue("SlideshowEnabledOnBattery", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Lock Screen").DeleteValue("SlideshowEnabledOnBattery", False)
         End If
         If enableslideshow.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).CreateSubKey("Lock Screen").SetValue("SlideshowEnabled", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Lock Screen").SetValue("SlideshowEnabled", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).CreateSubKey("Lock Screen").DeleteValue("SlideshowEnabled", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).CreateSubKey("Lock Screen").DeleteValue("SlideshowEnabled", False)
         End If
         If enableuserswitching.Checked Then
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\UserSwitch", 1).SetValue("Enabled", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\UserSwitch", True).SetValue("Enabled", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\UserSwitch", 1).SetValue("Enabled", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\UserSwitch", True).SetValue("Enabled", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         If turnonsmartscreenfilterstore.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion", 1).CreateSubKey("AppHost").SetValue("EnableWebContentEvaluation", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion", True).CreateSubKey("AppHost").SetValue("EnableWebContentEvaluation", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion", 1).CreateSubKey("AppHost").DeleteValue("EnableWebContentEvaluation", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion", True).CreateSubKey("AppHost").DeleteValue("EnableWebContentEvaluation", False)
         End If
         If disablelookfor.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows", 1).CreateSubKey("Explorer").SetValue("NoUseStoreOpenWith", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows", True).CreateSubKey("Explorer").SetValue("NoUseStoreOpenWith", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows", 1).CreateSubKey("Explorer").DeleteValue("NoUseStoreOpenWith", False)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Policies\Microsoft\Windows", True).CreateSubKey("Explorer").DeleteValue("NoUseStoreOpenWith", False)
         End If
         If disableyouhavenew.Checked Then
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows", 1).CreateSubKey("Explorer").SetValue("NoNewAppAlert", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows", True).CreateSubKey("Explorer").SetValue("NoNewAppAlert", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows", 1).CreateSubKey("Explorer").DeleteValue("NoNewAppAlert", False)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows", True).CreateSubKey("Explorer").DeleteValue("NoNewAppAlert", False)
         End If
 
         ' Inverted: checking the box writes ToastEnabled 0. Both CreateSubKey calls create the
         ' path if absent, so this write doesn't depend on those keys existing.
         If disabletoastnotify.Checked Then
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows", 1).CreateSubKey("CurrentVersion").CreateSubKey("PushNotifications").SetValue("ToastEnabled", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows", True).CreateSubKey("CurrentVersion").CreateSubKey("PushNotifications").SetValue("ToastEnabled", 0, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows", 1).CreateSubKey("CurrentVersion").CreateSubKey("PushNotifications").SetValue("ToastEnabled", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows", True).CreateSubKey("CurrentVersion").CreateSubKey("PushNotifications").SetValue("ToastEnabled", 1, Microsoft.Win32.RegistryValueKind.DWord)
         End If
         ' The control value is stored as is, with no unit conversion, unlike the slideshow
         ' duration above.
-        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", 1).OpenSubKey("Accessibility", 1).SetValue("MessageDuration", notificationsdisplay.Value, Microsoft.Win32.RegistryValueKind.DWord)
+        My.Computer.Registry.CurrentUser.OpenSubKey("Control Panel", True).OpenSubKey("Accessibility", True).SetValue("MessageDuration", notificationsdisplay.Value, Microsoft.Win32.RegistryValueKind.DWord)
         If enabletilelock.Checked Then
-            My.Computer.Registry.LocalMachine.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Policies", 1).OpenSubKey("Explorer", 1).SetValue("NoChangeStartMenu", 1, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("Explorer", True).SetValue("NoChangeStartMenu", 1, Microsoft.Win32.RegistryValueKind.DWord)
         Else
-            My.Computer.Registry.LocalMachine.OpenSubKey("Software", 1).OpenSubKey("Microsoft", 1).OpenSubKey("Windows", 1).OpenSubKey("CurrentVersion", 1).OpenSubKey("Policies", 1).OpenSubKey("Explorer", 1).SetValue("NoChangeStartMenu", 0, Microsoft.Win32.RegistryValueKind.DWord)
+            My.Computer.Registry.LocalMachine.OpenSubKey("Software", True).OpenSubKey("Microsoft", True).OpenSubKey("Windows", True).OpenSubKey("CurrentVersion", True).OpenSubKey("Policies", True).OpenSubKey("Explorer", True).SetValue("NoChangeStartMenu", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
     End Sub
 End Class

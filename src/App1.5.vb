@@ -174,6 +174,14 @@ Partial Public Class App1
         thispcapply_Click()
     End Sub
 
+    Public Sub TabUniversalApps()
+        modernclick_Click()
+    End Sub
+
+    Public Sub TabDCM2()
+        contextmenu2apply_Click()
+    End Sub
+
 #End Region
 
 #Region "User Accounts Tab"

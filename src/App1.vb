@@ -20,7 +20,7 @@ Partial Public Class App1
     ''' first child. Passing Nothing for lpsz1 or lpsz2 matches any class or title. The result is
     ''' zero when no window matches.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
+    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, <MarshalAs(UnmanagedType.LPTStr)> ByVal lpsz1 As String, <MarshalAs(UnmanagedType.LPTStr)> ByVal lpsz2 As String) As Integer
     ''' <summary>
     ''' nCmdShow takes the standard Win32 show-command values. The return value reports whether the
     ''' window was visible before the call, not whether the call succeeded. This declaration has no

@@ -17,7 +17,7 @@ Public Class WEIForm
         ' statement, so labels not yet set keep their designer text.
         On Error Resume Next
         ' Directory to search
-        Dim rootDirectory As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows) & "\Performance\WinSAT\DataStore"
+        Dim rootDirectory As String = Environment.ExpandEnvironmentVariables("%windir%\Performance\WinSAT\DataStore")
         Dim di = New DirectoryInfo(rootDirectory)
 
         ' Find newest *Formal*.xml file

@@ -1,0 +1,81 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program, started once for all tests through its own entry point as scripts/start.sh starts
+''' it, in the stand-in host that tests/run.sh sets up. The tests drive its main window on the
+''' program's own UI thread; message boxes it shows are read and closed, and their texts kept.
+''' </summary>
+Public Module TheProgram
+    Private ReadOnly shown As New ManualResetEventSlim()
+    Private uiThread As Thread
+    Private mainForm As App1
+    Private startError As Exception
+    Public ReadOnly Messages As New List(Of String)
+
+    ''' <summary>The main window, once the program has shown it.</summary>
+    Public ReadOnly Property App As App1
+        Get
+            SyncLock shown
+                If uiThread Is Nothing Then
+                    uiThread = New Thread(AddressOf RunProgram) With {.IsBackground = True}
+                    uiThread.SetApartmentState(ApartmentState.STA)
+                    uiThread.Start()
+                End If
+            End SyncLock
+            If Not shown.Wait(120000) Then Throw New TimeoutException("App1 was not shown")
+            If startError IsNot Nothing Then Throw New InvalidOperationException("the program did not start", startError)
+            Return mainForm
+        End Get
+    End Property
+
+    Private Sub RunProgram()
+        AddHandler Application.Idle, AddressOf OnIdle
+        Try
+            GetType(App1).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}})
+        Catch ex As Exception
+            startError = ex
+            shown.Set()
+        End Try
+    End Sub
+
+    ''' <summary>Runs on the UI thread whenever its queue is empty, modal loops included.</summary>
+    Private Sub OnIdle(sender As Object, e As EventArgs)
+        For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If mainForm Is Nothing AndAlso TypeOf form Is App1 AndAlso form.Visible Then
+                mainForm = form
+                shown.Set()
+            ElseIf form.GetType().Name = "MessageBoxForm" AndAlso form.Visible Then
+                Dim text = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                SyncLock Messages
+                    Messages.Add(If(text?.GetValue(form), form.Text))
+                End SyncLock
+                form.DialogResult = DialogResult.OK
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs the action on the program's UI thread and waits for it.</summary>
+    Public Sub Ui(action As Action)
+        Dim form = App
+        form.Invoke(action)
+    End Sub
+
+    Public Function Ui(Of T)(func As Func(Of T)) As T
+        Dim form = App
+        Return CType(form.Invoke(func), T)
+    End Function
+
+    ''' <summary>A user's click on a link label: raises its LinkClicked event.</summary>
+    Public Sub ClickLink(link As LinkLabel)
+        Dim onClicked = GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance)
+        onClicked.Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(If(link.Links.Count > 0, link.Links(0), Nothing))})
+    End Sub
+
+    ''' <summary>What the program asked the stand-in Windows host to start, a line a start.</summary>
+    Public Function HostLog() As String()
+        Return File.ReadAllLines(Environment.GetEnvironmentVariable("UWT_HOST_LOG"))
+    End Function
+End Module
