@@ -294,9 +294,9 @@ Partial Public Class App1
         ' the two must stay in step.
         Dim SelectedDriveDesktopBackgroundShell As String = drivescombo.SelectedItem.ToString.Substring(0, drivescombo.SelectedItem.ToString.IndexOf("\")) + ")"
 
-        ' GetSubKeyNames returns a string array, and Contains compares with the default
-        ' case-sensitive string comparer.
-        If Me.Locations.DesktopBackgroundShell.GetSubKeyNames.Contains(SelectedDriveDesktopBackgroundShell) Then
+        ' GetSubKeyNames returns a string array; registry names are not case-sensitive, so
+        ' neither is Contains here.
+        If Me.Locations.DesktopBackgroundShell.GetSubKeyNames.Contains(SelectedDriveDesktopBackgroundShell, StringComparer.OrdinalIgnoreCase) Then
             NotifyIcon1.ShowBalloonTip(5000, "信息", "它已经固定在那里了。", ToolTipIcon.Info)
         Else
             ' Not yet pinned to the desktop background menu
@@ -318,7 +318,7 @@ Partial Public Class App1
         'Resetting
         Dim SelectedDriveDesktopBackgroundShell As String = drivescombo.SelectedItem.ToString.Substring(0, drivescombo.SelectedItem.ToString.IndexOf("\")) + ")"
 
-        If Not Me.Locations.DesktopBackgroundShell.GetSubKeyNames.Contains(SelectedDriveDesktopBackgroundShell) Then
+        If Not Me.Locations.DesktopBackgroundShell.GetSubKeyNames.Contains(SelectedDriveDesktopBackgroundShell, StringComparer.OrdinalIgnoreCase) Then
             NotifyIcon1.ShowBalloonTip(5000, "信息", "无法删除，该项目不存在。", ToolTipIcon.Warning)
         Else
             Me.Locations.DesktopBackgroundShell.DeleteSubKeyTree(SelectedDriveDesktopBackgroundShell, False)

@@ -401,10 +401,9 @@ Partial Public Class App1
     End Sub
 
     Private Sub detectContextMenuOption(name As String, ByRef checkBox As CheckBox, ByRef comboBox As ComboBox)
-        ' The test is a case-sensitive match on the stored subkey name, although registry names
-        ' are not. The name passed must match the key's stored casing. A missing "Position" value
-        ' reads as "Middle".
-        If Locations.DesktopContextMenu.GetSubKeyNames.Contains(name) Then
+        ' Registry names are not case-sensitive, so neither is the match on the subkey name. A
+        ' missing "Position" value reads as "Middle".
+        If Locations.DesktopContextMenu.GetSubKeyNames.Contains(name, StringComparer.OrdinalIgnoreCase) Then
             checkBox.Checked = True
             comboBox.SelectedItem = Locations.DesktopContextMenu.OpenSubKey(name, True).GetValue("Position", "Middle")
         Else

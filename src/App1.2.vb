@@ -237,11 +237,11 @@ Partial Public Class App1
 
     Private Function IsOldContextMenuRestored() As Boolean
         Dim cfg As RegistryKey = Locations.HKCUCLSID
-        ' Contains here is an exact, case-sensitive string match against the subkey names.
-        If cfg.GetSubKeyNames().Contains("{86ca1aa0-34aa-4e8b-a509-50c905bae2a2}") Then
+        ' Registry names are not case-sensitive, so neither is the match against the subkey names.
+        If cfg.GetSubKeyNames().Contains("{86ca1aa0-34aa-4e8b-a509-50c905bae2a2}", StringComparer.OrdinalIgnoreCase) Then
             ' The classic menu counts as restored only when this CLSID key has an InprocServer32
             ' subkey.
-            If cfg.OpenSubKey("{86ca1aa0-34aa-4e8b-a509-50c905bae2a2}", True).GetSubKeyNames().Contains("InprocServer32") Then
+            If cfg.OpenSubKey("{86ca1aa0-34aa-4e8b-a509-50c905bae2a2}", True).GetSubKeyNames().Contains("InprocServer32", StringComparer.OrdinalIgnoreCase) Then
                 Return True
             Else
                 Return False

@@ -1,15 +1,9 @@
 Imports Microsoft.Win32
 
 ' Empty declarations that let the build compile until the issues that fill them land:
-' "App1's missing designer parts", "Apply tweaks" and "App1's Load and its unhandled events".
+' "Apply tweaks" and "App1's Load and its unhandled events".
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
-
-    Private Sub InitializeComponentPart4()
-    End Sub
-
-    Private Sub InitializeComponentPart5()
-    End Sub
 
     Public Sub TabPerformance()
     End Sub
