@@ -71,6 +71,41 @@ Public Class Locations
         End Get
     End Property
 
+    ''' <summary>This user's desktop settings (Control Panel\Desktop: timeouts, cursor, WindowMetrics).</summary>
+    Public Shared ReadOnly Property HKCUDesktop As RegistryKey
+        Get
+            Return Registry.CurrentUser.CreateSubKey("Control Panel\Desktop")
+        End Get
+    End Property
+
+    ''' <summary>This user's Microsoft policies, one subkey a policy area (Windows\System, MMC, ...).</summary>
+    Public Shared ReadOnly Property HKCUPolicies As RegistryKey
+        Get
+            Return Registry.CurrentUser.CreateSubKey("Software\Policies\Microsoft")
+        End Get
+    End Property
+
+    ''' <summary>The machine's Microsoft policies, one subkey a policy area (Windows\DataCollection, ...).</summary>
+    Public Shared ReadOnly Property HKLMPolicies As RegistryKey
+        Get
+            Return Registry.LocalMachine.CreateSubKey("Software\Policies\Microsoft")
+        End Get
+    End Property
+
+    ''' <summary>The machine's CurrentControlSet\Control (Lsa, FileSystem, PriorityControl, service timeout).</summary>
+    Public Shared ReadOnly Property HKLMControl As RegistryKey
+        Get
+            Return Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Control")
+        End Get
+    End Property
+
+    ''' <summary>The machine's services: a service's own key is only opened, never created.</summary>
+    Public Shared ReadOnly Property HKLMServices As RegistryKey
+        Get
+            Return Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Services")
+        End Get
+    End Property
+
     ''' <summary>The per-user app permissions, one subkey a capability with its "Value".</summary>
     Public Shared ReadOnly Property HKCUConsentStore As RegistryKey
         Get
