@@ -52,7 +52,7 @@ Public Module TheProgram
                 SyncLock Messages
                     Messages.Add(If(text?.GetValue(form), form.Text))
                 End SyncLock
-                form.DialogResult = DialogResult.OK
+                form.DialogResult = MessageBoxAnswer
             End If
         Next
     End Sub
@@ -78,4 +78,7 @@ Public Module TheProgram
     Public Function HostLog() As String()
         Return File.ReadAllLines(Environment.GetEnvironmentVariable("UWT_HOST_LOG"))
     End Function
+
+    ''' <summary>The answer given to every message box: OK, or Yes while a test accepts a question.</summary>
+    Public Property MessageBoxAnswer As DialogResult = DialogResult.OK
 End Module
