@@ -199,11 +199,11 @@ Partial Public Class App1
         Else
             Locations.HKCUPolicies.CreateSubKey("MMC").DeleteValue("RestrictToPermittedSnapins", False)
         End If
-        ' Windows otherwise signs the last user in by itself after a restart it started.
+        ' Winlogon keeps AutoAdminLogon as a string; "0" stops the automatic sign-in at startup.
         If disableautologon.Checked Then
-            HKLMPoliciesSystem.SetValue("DisableAutomaticRestartSignOn", 1)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion", True).CreateSubKey("Winlogon").SetValue("AutoAdminLogon", "0")
         Else
-            HKLMPoliciesSystem.DeleteValue("DisableAutomaticRestartSignOn", False)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion", True).CreateSubKey("Winlogon").DeleteValue("AutoAdminLogon", False)
         End If
         If disablefolderoptionsmenu.Checked Then
             PoliciesExplorer.SetValue("NoFolderOptions", 1)
