@@ -193,19 +193,19 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub TextShowDelay_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub TextShowDelay_ValueChanged(sender As Object, e As EventArgs) Handles TextShowDelay.ValueChanged
         TabPreShowDelay.Value = Convert.ToInt32(TextShowDelay.Value)
     End Sub
 
-    Private Sub TextHideDelay_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub TextHideDelay_ValueChanged(sender As Object, e As EventArgs) Handles TextHideDelay.ValueChanged
         TabPreHideDelay.Value = Convert.ToInt32(TextHideDelay.Value)
     End Sub
 
-    Private Sub TabPreShowDelay_Scroll(sender As Object, e As EventArgs)
+    Private Sub TabPreShowDelay_Scroll(sender As Object, e As EventArgs) Handles TabPreShowDelay.Scroll
         TextShowDelay.Value = CDec(TabPreShowDelay.Value)
     End Sub
 
-    Private Sub TabPreHideDelay_Scroll(sender As Object, e As EventArgs)
+    Private Sub TabPreHideDelay_Scroll(sender As Object, e As EventArgs) Handles TabPreHideDelay.Scroll
         TextHideDelay.Value = CDec(TabPreHideDelay.Value)
     End Sub
 
