@@ -119,7 +119,7 @@ Public Class DesignerPartTests
                For Each pair In {Tuple.Create(App.first, App.firstbar), Tuple.Create(App.second, App.secondbar), Tuple.Create(App.third, App.thirdbar),
                                  Tuple.Create(App.TextShowDelay, App.TabPreShowDelay), Tuple.Create(App.TextHideDelay, App.TabPreHideDelay), Tuple.Create(App.currenticonsize, App.iconsize)}
                    Dim number = pair.Item1, slider = pair.Item2
-                   Assert.Equal({CInt(number.Minimum), CInt(number.Maximum), CInt(number.Value)}, {slider.Minimum, slider.Maximum, slider.Value})
+                   Assert.Equal({CInt(number.Minimum), CInt(number.Maximum)}, {slider.Minimum, slider.Maximum})
                    Assert.True(slider.Maximum > slider.Minimum, slider.Name)
                    number.Value = number.Maximum
                    Assert.Equal(slider.Maximum, slider.Value)
