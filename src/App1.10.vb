@@ -15,7 +15,7 @@ Partial Public Class App1
         On Error Resume Next
         DCM2Settings()
         If wdopen.Checked = True Or wdsettings.Checked = True Or wdupdate.Checked = True Or wdquickscan.Checked = True Or wdfullscan.Checked = True Then
-            My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell\WindowsDefender", True).SetValue("Position", cbdefender.SelectedItem.ToString, RegistryValueKind.String)
+            My.Computer.Registry.ClassesRoot.CreateSubKey("DesktopBackground\Shell\WindowsDefender").SetValue("Position", cbdefender.SelectedItem.ToString, RegistryValueKind.String)
 
         End If
         ' Snapshot of SubCommands taken before any change. The Contains checks below read this
