@@ -133,8 +133,9 @@ Partial Public Class App1
     End Sub
     Private Sub ExportTaskbar()
         ExportFun("RemoveShowHiddenIconsArrowButton=True", "RemoveShowHiddenIconsArrowButton=False", RemoveShowHiddenIconsArrowButton)
-        ' SelectedIndex is -1 when no item is selected, and -1 is written as is.
-        My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "taskbarIconSizeList=" & taskbarIconSizeList.SelectedIndex, False)
+        ' The item is written, as ImportTaskbar selects it by its text. With no item selected the
+        ' value is empty.
+        My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "taskbarIconSizeList=" & taskbarIconSizeList.SelectedItem, False)
         My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "minthumbnail=" & minthumbnail.Value, False)
         My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "maxthumbnail=" & maxthumbnail.Value, False)
         My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "topmargin=" & topmargin.Value, False)

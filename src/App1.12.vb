@@ -112,6 +112,7 @@ Partial Public Class App1
         ExportFun("resmon=True", "resmon=False", resmon)
         ExportFun("restartdesktop=True", "restartdesktop=False", restartdesktop)
         ExportFun("shutdowndesktop=True", "shutdowndesktop=False", shutdowndesktop)
+        ExportFun("sleepdesktop=True", "sleepdesktop=False", sleepdesktop)
         ExportFun("snipping=True", "snipping=False", snipping)
         ExportFun("systemrestore=True", "systemrestore=False", systemrestore)
         ExportFun("taskmgr=True", "taskmgr=False", taskmgr)
@@ -238,14 +239,13 @@ Partial Public Class App1
 
     ''' <summary>
     ''' The whole file at imp.FileName is read again on every call, and it throws if the file cannot
-    ''' be read. Because the search runs over the full text, the order of entries in the file does
+    ''' be read. Because the search runs over every line, the order of entries in the file does
     ''' not matter here.
     ''' </summary>
     Sub ImportFun(ByVal parameter As String, ByVal cntrl As CheckBox)
-        ' Contains matches the text anywhere in the file and is case-sensitive. Only the exact
-        ' text "key=True" ticks the box, so "key=true", "key=False" or a missing key all clear it.
-        ' The key must not also occur inside another entry, or that entry would tick this box too.
-        If My.Computer.FileSystem.ReadAllText(imp.FileName).Contains(parameter) = True Then
+        ' Only a line that is exactly "key=True" ticks the box (case-sensitive), so "key=true",
+        ' "key=False" or a missing key all clear it, and "disableonedrive=True" does not tick onedrive.
+        If System.IO.File.ReadAllLines(imp.FileName).Contains(parameter) = True Then
             cntrl.Checked = True
         Else
             cntrl.Checked = False

@@ -172,6 +172,7 @@ Partial Public Class App1
         ImportFun("resmon=True", resmon)
         ImportFun("restartdesktop=True", restartdesktop)
         ImportFun("shutdowndesktop=True", shutdowndesktop)
+        ImportFun("sleepdesktop=True", sleepdesktop)
         ImportFun("snipping=True", snipping)
         ImportFun("systemrestore=True", systemrestore)
         ImportFun("taskmgr=True", taskmgr)
@@ -632,6 +633,7 @@ Partial Public Class App1
         ImportFun(IncreaseJumpListItems)
         ImportFun(RemoveWindowsSpotlightLearnMore)
         ImportFun(EnableStickers)
+        ImportFun("EnableAccentForTitleBarsAndWindowBorders=True", EnableAccentForTitleBarsAndWindowBorders)
         ImportFun("EnableAccentColorForStartAndTaskbar=True", EnableAccentColorForStartAndTaskbar)
         ImportFun("DisableTransparencyEffects=True", DisableTransparencyEffects)
         ImportFun("EnableClassicAltTabMenu=True", EnableClassicAltTabMenu)
@@ -709,7 +711,15 @@ Partial Public Class App1
         Dim contents() As String = System.IO.File.ReadAllLines(imp.FileName)
         For Each line As String In contents
             addDCMImport(line, "taskbarIconSizeList", taskbarIconSizeList)
-
+            ' The sliders' values go into their number boxes, which TabTaskbar reads and whose
+            ' handlers move the sliders.
+            If line.Contains("minthumbnail=") Then slide1.Value = CDec(line.Split("=")(1))
+            If line.Contains("maxthumbnail=") Then slide11.Value = CDec(line.Split("=")(1))
+            If line.Contains("topmargin=") Then slide2.Value = CDec(line.Split("=")(1))
+            If line.Contains("bottommargin=") Then slide3.Value = CDec(line.Split("=")(1))
+            If line.Contains("leftmargin=") Then slide4.Value = CDec(line.Split("=")(1))
+            If line.Contains("rightmargin=") Then slide5.Value = CDec(line.Split("=")(1))
+            If line.Contains("delaytime=") Then val.Value = CDec(line.Split("=")(1))
         Next
 
         ImportFun("RemoveShowHiddenIconsArrowButton=True", RemoveShowHiddenIconsArrowButton)
