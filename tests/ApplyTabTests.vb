@@ -236,27 +236,4 @@ Public Class ApplyTabTests
         Assert.Equal(1, ValueOf(HKCU, CurrVer & "Policies\Network", "NoEntireNetwork"))
         Assert.Equal("Bottom", ValueOf(Registry.ClassesRoot, "DesktopBackground\Shell\Calculator", "Position"))
     End Sub
-
-    ''' <summary>
-    ''' Presses Import and, while its file dialog is open, types the file's full name into it and
-    ''' presses Open, as a user would.
-    ''' </summary>
-    Private Shared Sub ImportFile(fileName As String)
-        Dim dialog = GetType(App1).GetField("imp", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(App)
-        Dim part = Function(name As String) CType(GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), Control)
-        Dim answer As EventHandler = Sub(sender, e)
-                                         If part("fileNameComboBox").Visible Then
-                                             part("fileNameComboBox").Text = fileName
-                                             CType(part("openSaveButton"), Button).PerformClick()
-                                         End If
-                                     End Sub
-        Ui(Sub()
-               AddHandler Application.Idle, answer
-               Try
-                   App.Import.PerformClick()
-               Finally
-                   RemoveHandler Application.Idle, answer
-               End Try
-           End Sub)
-    End Sub
 End Class

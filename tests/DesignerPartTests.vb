@@ -121,6 +121,8 @@ Public Class DesignerPartTests
                    Dim number = pair.Item1, slider = pair.Item2
                    Assert.Equal({CInt(number.Minimum), CInt(number.Maximum)}, {slider.Minimum, slider.Maximum})
                    Assert.True(slider.Maximum > slider.Minimum, slider.Name)
+                   ' From the other end, so the number changes even if it stood at Maximum beside a slider moved alone.
+                   number.Value = number.Minimum
                    number.Value = number.Maximum
                    Assert.Equal(slider.Maximum, slider.Value)
                    slider.Value = slider.Minimum
