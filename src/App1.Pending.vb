@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 
-' Empty declarations that let the build compile until the issues that fill them land:
-' "Apply tweaks" and "App1's Load and its unhandled events".
+' Empty declarations that let the build compile until the issue that fills them lands:
+' "Apply tweaks".
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
 
@@ -29,13 +29,4 @@ Partial Public Class App1
 
     Private Sub DeleteNewMenu(extension As String)
     End Sub
-End Class
-
-Public Class InfoBar
-    Inherits System.Windows.Forms.Form
-    Friend Description As New System.Windows.Forms.Label()
-End Class
-
-Public Class WhatNew
-    Inherits System.Windows.Forms.Form
 End Class
