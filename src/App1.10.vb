@@ -388,7 +388,7 @@ Partial Public Class App1
     Private Sub CommandLink1_Click(sender As System.Object, e As System.EventArgs) Handles dism.Click
         Utils.RepairWindowsSystemImage(NotifyIcon1)
     End Sub
-    Private Sub LinkLabel7_LinkClicked_1(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel7_LinkClicked_1(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Process.Start("https://profiles.example/in/developer")
 
     End Sub
