@@ -258,18 +258,28 @@ Public Class LoadAndHandlerTests
         Assert.Contains("更改", changes)
     End Sub
 
+    ''' <summary>
+    ''' The check shows its message box from the worker's thread. The UI thread waits meanwhile,
+    ''' so the two threads' message loops never walk the open forms at the same time.
+    ''' </summary>
     <Fact>
     Public Sub CheckForUpdatesRunsInTheBackgroundAndReportsItsOutcome()
         Dim before = Messages.Count
         Ui(Sub()
                ClickLink(App.sideabout)
                ClickLink(App.LinkLabel4)
+               Assert.True(App.BackgroundWorker1.IsBusy)
+               For i = 1 To 300
+                   If Messages.Count > before Then Exit For
+                   Threading.Thread.Sleep(100)
+               Next
+               Threading.Thread.Sleep(500)
            End Sub)
-        For i = 1 To 300
-            If Messages.Count > before Then Exit For
+        Assert.True(Messages.Count > before)
+        For i = 1 To 50
+            If Not Ui(Function() App.BackgroundWorker1.IsBusy) Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Assert.True(Messages.Count > before)
     End Sub
 
     <Fact>
