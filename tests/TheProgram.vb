@@ -43,7 +43,13 @@ Public Module TheProgram
 
     ''' <summary>Runs on the UI thread whenever its queue is empty, modal loops included.</summary>
     Private Sub OnIdle(sender As Object, e As EventArgs)
-        For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
+        Dim forms As List(Of Form)
+        Try
+            forms = Application.OpenForms.Cast(Of Form).ToList()
+        Catch ex As InvalidOperationException
+            Return ' another thread opened or closed a form meanwhile: the next idle round looks again
+        End Try
+        For Each form As Form In forms
             If mainForm Is Nothing AndAlso TypeOf form Is App1 AndAlso form.Visible Then
                 mainForm = form
                 shown.Set()
