@@ -48,6 +48,10 @@ Partial Public Class App1
         detectContextMenuOption("Shut Down", shutdowndesktop, cbshutdown)
         detectContextMenuOption("Restart", restartdesktop, cbrestart)
         detectContextMenuOption("Sleep", sleepdesktop, cbsleep)
+        'The drives that can be pinned to the desktop menu, named as Explorer names them
+        For Each drive As IO.DriveInfo In IO.DriveInfo.GetDrives()
+            If drive.IsReady Then drivescombo.Items.Add(If(drive.VolumeLabel = "", "Local Disk", drive.VolumeLabel) & " (" & drive.Name & ")")
+        Next
         RestoreWindows10StyledCM.Checked = IsOldContextMenuRestored()
         'Privacy: the capability names under ConsentStore
         DisableLocationAccess.Checked = Utils.IsAppAccessToXDisabled("location")

@@ -7,22 +7,8 @@ Public Class DialogTests
         Return Ui(Function() Application.OpenForms.OfType(Of T)().Single())
     End Function
 
-    ''' <summary>
-    ''' App1's Load fills TabList with PrepareList at start-up (issue 5). Until it does, this fills
-    ''' it the same way: PrepareList over all pages, as they stand before the first RemoveTab.
-    ''' </summary>
-    Private Shared Sub TabListAsLoadFillsIt()
-        Ui(Sub()
-               If App.TabList.Count > 0 Then Return
-               App.RemoveTab()
-               App.AddTab()
-               GetType(App1).GetMethod("PrepareList", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App, Nothing)
-           End Sub)
-    End Sub
-
     <Fact>
     Public Sub FavoritesTakeFourPagesSaveThemAndOpenThemFromTheMainList()
-        TabListAsLoadFillsIt()
         Dim fav = Registry.CurrentUser.CreateSubKey(UwtKey & "\fav")
         For Each slot In {"0", "1", "2", "3"}
             fav.SetValue(slot, "")
@@ -54,7 +40,6 @@ Public Class DialogTests
 
     <Fact>
     Public Sub EachPageOfferedAsFavoriteOpensFromTheMainList()
-        TabListAsLoadFillsIt()
         For Each page In Ui(Function() App.TabList.ToList())
             Ui(Sub()
                    ClickLink(App.sidesysinfo)

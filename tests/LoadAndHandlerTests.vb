@@ -52,6 +52,9 @@ Public Class LoadAndHandlerTests
                Assert.Equal("8.1 Windows Experience Index", App.wei.Text)
                Assert.Equal({"System Information"}, App.TabControl1.TabPages.Cast(Of TabPage).Select(Function(p) p.Text))
                Assert.False(App.Button1.Visible)
+               For Each drive In DriveInfo.GetDrives().Where(Function(d) d.IsReady)
+                   Assert.Contains(If(drive.VolumeLabel = "", "Local Disk", drive.VolumeLabel) & " (" & drive.Name & ")", App.drivescombo.Items.Cast(Of String))
+               Next
            End Sub)
     End Sub
 
