@@ -31,7 +31,7 @@ Public Class DesignerPartTests
                        Assert.Equal({"Top", "Middle", "Bottom"}, CType(c, ComboBox).Items.Cast(Of String)().ToArray())
                    End If
                    If name.EndsWith("*") Then
-                       GetType(Control).GetMethod("OnMouseHover", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+                       Raise(c, "OnMouseHover")
                        Assert.False(String.IsNullOrWhiteSpace(App.ToolTip12.GetToolTip(c)), name)
                        Assert.Equal(App.ToolTip12.GetToolTip(c), App.tooltip.Text)
                    End If
@@ -126,22 +126,10 @@ Public Class DesignerPartTests
                    number.Value = number.Maximum
                    Assert.Equal(slider.Maximum, slider.Value)
                    slider.Value = slider.Minimum
-                   GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(slider, {EventArgs.Empty})
+                   Raise(slider, "OnScroll")
                    Assert.Equal(CDec(slider.Minimum), number.Value)
                Next
            End Sub)
     End Sub
 
-    ''' <summary>Shows the page with this caption as a user would, by its sidebar link.</summary>
-    Private Shared Function ShowPage(link As String, caption As String) As TabPage
-        If link = "" Then
-            App.RemoveTab()
-            App.AddTab()
-        Else
-            ClickLink(CType(App.SplitContainer1.Panel1.Controls(link), LinkLabel))
-        End If
-        Dim tab = App.TabControl1.TabPages.Cast(Of TabPage)().Single(Function(t) t.Text = caption)
-        App.TabControl1.SelectedTab = tab
-        Return tab
-    End Function
 End Class

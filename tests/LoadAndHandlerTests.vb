@@ -14,22 +14,9 @@ Public Class LoadAndHandlerTests
     Private Sub Reload()
         Ui(Sub()
                ClickLink(App.sidesysinfo)
-               GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(App, New Object() {EventArgs.Empty})
+               Raise(App, "OnLoad")
            End Sub)
     End Sub
-
-    Private Sub Raise(control As Control, onEvent As String)
-        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>The host log lines recorded after the first <paramref name="since"/>, once the expected one is there (or after 5 s).</summary>
-    Private Function NewHostLines(since As Integer, expected As String) As String()
-        For i = 1 To 50
-            If HostLog().Skip(since).Any(Function(l) l.Trim() = expected) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Return HostLog().Skip(since).Select(Function(l) l.Trim()).ToArray()
-    End Function
 
     <Fact>
     Public Sub LoadFillsTheSystemInformationPage()
@@ -145,12 +132,11 @@ Public Class LoadAndHandlerTests
                                    (App.sideuser, CType(App.Button6, Button), "UserAccountControlSettings"),
                                    (App.sidesysinfo, CType(App.sfcscan, Button), "cmd.exe /k sfc/scannow")})
         For Each c In cases
-            Dim since = HostLog().Length
-            Ui(Sub()
-                   ClickLink(c.Item1)
-                   c.Item2.PerformClick()
-               End Sub)
-            Assert.Contains(c.Item3, NewHostLines(since, c.Item3))
+            Dim started = StartedDuring(1, Sub() Ui(Sub()
+                                                        ClickLink(c.Item1)
+                                                        c.Item2.PerformClick()
+                                                    End Sub))
+            Assert.Contains(c.Item3, started.Select(Function(l) l.Trim()))
         Next
     End Sub
 

@@ -261,27 +261,15 @@ Public Class PageApplyTests
                    App.TabControl1.SelectedTab = App.Additional
                    App.RestartExpAfter.Checked = ticked
                End Sub)
-            Dim before = HostLog().Length
-            Apply("sidecustomiza", "Taskbar", Nothing)
             Dim expected = If(ticked, {"cmd.exe /c taskkill /f /im explorer.exe", "cmd.exe /c start explorer.exe"}, New String() {})
-            Dim deadline = Date.Now.AddSeconds(10)
-            While HostLog().Length < before + expected.Length AndAlso Date.Now < deadline
-                Threading.Thread.Sleep(50)
-            End While
-            Assert.Equal(expected, HostLog().Skip(before).ToArray())
+            Assert.Equal(expected, StartedDuring(expected.Length, Sub() Apply("sidecustomiza", "Taskbar", Nothing)))
         Next
     End Sub
 
     ''' <summary>Shows the page with this caption by its sidebar link (IE has none: AddTab), sets it, applies.</summary>
     Private Shared Sub Apply(link As String, caption As String, setUp As Action)
         Ui(Sub()
-               If link = "" Then
-                   App.RemoveTab()
-                   App.AddTab()
-               Else
-                   ClickLink(CType(App.SplitContainer1.Panel1.Controls(link), LinkLabel))
-               End If
-               App.TabControl1.SelectedTab = App.TabControl1.TabPages.Cast(Of TabPage)().Single(Function(t) t.Text = caption)
+               ShowPage(link, caption)
                setUp?.Invoke()
                App.Button1.PerformClick()
            End Sub)

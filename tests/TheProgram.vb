@@ -80,9 +80,42 @@ Public Module TheProgram
         onClicked.Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(If(link.Links.Count > 0, link.Links(0), Nothing))})
     End Sub
 
+    ''' <summary>Raises a control's event as Windows Forms does, through its protected On... method.</summary>
+    Public Sub Raise(control As Control, onEvent As String)
+        control.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Shows the page with this caption as a user would, by its sidebar link (IE has none: AddTab).</summary>
+    Public Function ShowPage(link As String, caption As String) As TabPage
+        If link = "" Then
+            App.RemoveTab()
+            App.AddTab()
+        Else
+            ClickLink(CType(App.SplitContainer1.Panel1.Controls(link), LinkLabel))
+        End If
+        Dim tab = App.TabControl1.TabPages.Cast(Of TabPage)().Single(Function(t) t.Text = caption)
+        App.TabControl1.SelectedTab = tab
+        Return tab
+    End Function
+
     ''' <summary>What the program asked the stand-in Windows host to start, a line a start.</summary>
     Public Function HostLog() As String()
         Return File.ReadAllLines(Environment.GetEnvironmentVariable("UWT_HOST_LOG"))
+    End Function
+
+    ''' <summary>
+    ''' The lines the host log gained while the action ran; programs started without waiting
+    ''' record their line a moment later, so this waits (at most 10 s) for the expected count.
+    ''' </summary>
+    Public Function StartedDuring(expected As Integer, action As Action) As String()
+        Dim before = HostLog().Length
+        action()
+        Dim wait = Stopwatch.StartNew()
+        While HostLog().Length < before + expected AndAlso wait.ElapsedMilliseconds < 10000
+            Threading.Thread.Sleep(50)
+        End While
+        Threading.Thread.Sleep(100)
+        Return HostLog().Skip(before).ToArray()
     End Function
 
     ''' <summary>The answer given to every message box: OK, or Yes while a test accepts a question.</summary>

@@ -16,21 +16,6 @@ Public Class ToolTests
         End SyncLock
     End Function
 
-    ''' <summary>
-    ''' The lines the host log gained while the action ran; programs started without waiting
-    ''' record their line a moment later, so this waits (at most 10 s) for the expected count.
-    ''' </summary>
-    Private Shared Function StartedDuring(expected As Integer, action As Action) As String()
-        Dim before = HostLog().Length
-        action()
-        Dim wait = Stopwatch.StartNew()
-        While HostLog().Length < before + expected AndAlso wait.ElapsedMilliseconds < 10000
-            Threading.Thread.Sleep(50)
-        End While
-        Threading.Thread.Sleep(100)
-        Return HostLog().Skip(before).ToArray()
-    End Function
-
     ''' <summary>Opens a section from the sidebar and shows one of its pages.</summary>
     Private Shared Sub OpenPage(link As LinkLabel, page As TabPage)
         ClickLink(link)
@@ -168,7 +153,7 @@ Public Class ToolTests
                                           Sub()
                                               ClickLink(App.sideie)
                                               ' The button is not on the page until the Microsoft Edge page's designer part lands.
-                                              GetType(Control).GetMethod("OnClick", Flags).Invoke(App.EdgeDefaultDownloadLocation, {EventArgs.Empty})
+                                              Raise(App.EdgeDefaultDownloadLocation, "OnClick")
                                           End Sub)
         Assert.Equal(folder, Registry.CurrentUser.OpenSubKey(Explorer & "\User Shell Folders").GetValue("{374DE290-123F-4565-9164-39C4925E467B}"))
         Assert.Equal(folder, Ui(Function() App.EdgeDownloadLocation.Text))
@@ -213,10 +198,6 @@ Public Class ToolTests
 
     Private Const Placeholder = "目前没有任何内容可显示。只需将鼠标悬停在支持的调整上即可查看其描述。"
 
-    Private Shared Sub Raise(name As String, control As Control)
-        GetType(Control).GetMethod(name, Flags).Invoke(control, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub EveryDescribedTweakShowsItsDescriptionOnHoverAndThePlaceholderAfter()
         Dim wrong = Ui(Function()
@@ -232,11 +213,11 @@ Public Class ToolTests
                            Dim stuck As New List(Of String)
                            For Each c In all
                                App.tooltip.Text = "-"
-                               Raise("OnMouseHover", c)
+                               Raise(c, "OnMouseHover")
                                If App.tooltip.Text = "-" Then Continue For
                                hovered.Add(c.Name)
                                If App.tooltip.Text <> App.ToolTip12.GetToolTip(c) Then stuck.Add(c.Name & " (hover)")
-                               Raise("OnMouseLeave", c)
+                               Raise(c, "OnMouseLeave")
                                If App.tooltip.Text <> Placeholder Then stuck.Add(c.Name)
                            Next
                            ClickLink(App.sidecustomiza)
@@ -254,9 +235,9 @@ Public Class ToolTests
            End Sub)
         Dim bar = Ui(Function() Application.OpenForms.OfType(Of InfoBar)().Single())
         Try
-            Ui(Sub() Raise("OnMouseHover", App.disableaeroshake))
+            Ui(Sub() Raise(App.disableaeroshake, "OnMouseHover"))
             Assert.Equal(Ui(Function() App.ToolTip12.GetToolTip(App.disableaeroshake)), Ui(Function() bar.Description.Text))
-            Ui(Sub() Raise("OnMouseLeave", App.disableaeroshake))
+            Ui(Sub() Raise(App.disableaeroshake, "OnMouseLeave"))
             Assert.Equal(Placeholder, Ui(Function() bar.Description.Text))
         Finally
             Ui(Sub() bar.Close())
