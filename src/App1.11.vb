@@ -177,9 +177,8 @@ Partial Public Class App1
             selected = "DDmove"
         End If
         My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "DragAndDrop=" & selected, False)
-        ' SelectedItem is Nothing when no item is selected. Calling ToString on it then throws,
-        ' and the export stops with the file holding only the lines written so far.
-        My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "ComboBox3=" & ComboBox3.SelectedItem.ToString, False)
+        ' SelectedItem is Nothing when no item is selected, as at start: the value is then empty.
+        My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "ComboBox3=" & ComboBox3.SelectedItem, False)
         ' "Null" is written when none of the three options is checked. The values written are
         ' lower-case forms of the control names.
         Dim selected2 As String = "Null"
@@ -302,8 +301,8 @@ Partial Public Class App1
         My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "Textbox1=" & TextBox1.Text, False)
         ' Multi-line text in this box spans several file lines in the same way.
         My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "Richtextbox1=" & RichTextBox1.Text, False)
-        ' This throws when nothing is selected, as with ComboBox3, and stops the export partway.
-        My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "ComboBox1=" & ComboBox1.SelectedItem.ToString, False)
+        ' Empty when nothing is selected, as with ComboBox3.
+        My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "ComboBox1=" & ComboBox1.SelectedItem, False)
     End Sub
     Private Sub ExportPerformance()
         ' The key here is the control name. The other entries in this section use explicit keys.

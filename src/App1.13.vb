@@ -64,7 +64,10 @@ Partial Public Class App1
                 TabUniversalApps()
                 TabDCM()
                 TabDCM2()
+                TabOtherContextMenus()
                 TabAdditional()
+                TabEdge()
+                TabOtherCustomization()
                 ' Explorer restarts only when the user chose Yes and this box is checked, and only
                 ' after every section has been written.
                 If RestartExpAfter.Checked = True Then
@@ -419,10 +422,9 @@ Partial Public Class App1
         Dim State As String = ""
         For Each line As String In contents
 
-            ' Only the text between the first and second '=' is kept, so a homepage value "a=b" is
-            ' stored as "a".
+            ' All the text after the first '=' is kept, so a homepage value "a=b" stays "a=b".
             If line.Contains("homepage=") Then
-                State = line.Split("=")(1)
+                State = line.Split("=".ToCharArray(), 2)(1)
 
             End If
         Next

@@ -212,12 +212,16 @@ Public Class ApplyTabTests
         Dim ini = Path.Combine(Path.GetTempPath(), "uwt_import.ini")
         File.WriteAllText(ini, String.Join(Environment.NewLine, {"", "autoendnonrespon=True", "DisableAppAccessCamera=True", "disableregedit=True",
             "hideentire=True", "calculator=True", "cbcalculator=Bottom", "firstbar=" & values(0), "secondbar=" & values(1), "thirdbar=" & values(2),
-            "notificationsdisplay=" & values(3), "TabPreShowDelay=" & values(4), "TabPreHideDelay=" & values(5)}))
+            "notificationsdisplay=" & values(3), "TabPreShowDelay=" & values(4), "TabPreHideDelay=" & values(5),
+            "NewRTF=True", "RemoveBingButtonAndSidebar=True", "UseSharingWizard=True"}))
         HKCU.CreateSubKey("Control Panel\Desktop").SetValue("AutoEndTasks", "0")
         HKCU.CreateSubKey(CurrVer & "CapabilityAccessManager\ConsentStore\webcam").SetValue("Value", "Allow")
         HKCU.CreateSubKey(CurrVer & "Policies\System").DeleteValue("DisableRegistryTools", False)
         HKCU.CreateSubKey(CurrVer & "Policies\Network").DeleteValue("NoEntireNetwork", False)
         Registry.ClassesRoot.CreateSubKey("DesktopBackground\Shell").DeleteSubKeyTree("Calculator", False)
+        Registry.ClassesRoot.CreateSubKey(".rtf").DeleteSubKeyTree("ShellNew", False)
+        HKCU.CreateSubKey("Software\Policies\Microsoft\Edge").SetValue("HubsSidebarEnabled", 1)
+        HKCU.CreateSubKey(CurrVer & "Explorer\Advanced").SetValue("SharingWizardOn", 0)
         Ui(Sub()
                If App.cbcalculator.Items.Count = 0 Then App.cbcalculator.Items.AddRange({"Top", "Middle", "Bottom"})
                ClickLink(App.sideadditional)
@@ -235,5 +239,9 @@ Public Class ApplyTabTests
         Assert.Equal(1, ValueOf(HKCU, CurrVer & "Policies\System", "DisableRegistryTools"))
         Assert.Equal(1, ValueOf(HKCU, CurrVer & "Policies\Network", "NoEntireNetwork"))
         Assert.Equal("Bottom", ValueOf(Registry.ClassesRoot, "DesktopBackground\Shell\Calculator", "Position"))
+        ' Other Context Menus, Microsoft Edge and Other are applied too.
+        Assert.Equal("", ValueOf(Registry.ClassesRoot, ".rtf\ShellNew", "NullFile"))
+        Assert.Equal(0, ValueOf(HKCU, "Software\Policies\Microsoft\Edge", "HubsSidebarEnabled"))
+        Assert.Equal(1, ValueOf(HKCU, CurrVer & "Explorer\Advanced", "SharingWizardOn"))
     End Sub
 End Class

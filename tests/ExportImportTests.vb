@@ -51,6 +51,8 @@ Public Class ExportImportTests
                 c.Text = If(exported, "uwt" & c.Name, "")
             End If
         Next
+        ' The home page the program reads at start holds an "=" of its own.
+        If exported Then App.homepage.Text = "http://go.microsoft.com/fwlink/p/?LinkId=255141"
         ' The Windows 11 page makes the power-menu boxes follow hideall, as a user ticking it sees.
         App.hideall.Checked = Not App.hideall.Checked
         App.hideall.Checked = Not App.hideall.Checked
@@ -86,9 +88,31 @@ Public Class ExportImportTests
            End Sub)
     End Sub
 
+    Private Shared Function NewFolder() As String
+        Return Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), Path.GetRandomFileName())).FullName
+    End Function
+
+    <Fact>
+    Public Sub ExportWithNothingChosenInTheListsAsAtStartWritesEverySection()
+        Dim folder = NewFolder()
+        Ui(Sub()
+               ClickLink(App.sideadditional)
+               App.TabControl1.SelectedTab = App.Additional
+               App.ComboBox3.SelectedIndex = -1
+               App.ComboBox1.SelectedIndex = -1
+           End Sub)
+        Dim shown = ToolTests.MessagesDuring(Sub() ExportTo(folder))
+        Dim ini = Directory.GetFiles(folder, "uwt_*.ini").Single()
+        ' The message comes only once the last section is written.
+        Assert.Equal({"Export successful at " & folder & "\" & Path.GetFileName(ini)}, shown)
+        Dim lines = File.ReadAllLines(ini)
+        Assert.Contains("ComboBox3=", lines)
+        Assert.Contains("ComboBox1=", lines)
+    End Sub
+
     <Fact>
     Public Sub ExportThenImportBringsBackEveryTickPositionSliderAndText()
-        Dim folder = Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), Path.GetRandomFileName())).FullName
+        Dim folder = NewFolder()
         Ui(Sub()
                ClickLink(App.sideadditional)
                App.TabControl1.SelectedTab = App.Additional
