@@ -109,6 +109,9 @@ Partial Public Class App1
     End Sub
 
     Public Sub RemoveTab()
+        ' The focus leaves the pages first: a removed page that holds it would leave the tab control
+        ' pointing at that page.
+        TabControl1.Select()
         TabControl1.TabPages.Remove(SysInfo)
         TabControl1.TabPages.Remove(UserAccounts)
         TabControl1.TabPages.Remove(Taskbar1)

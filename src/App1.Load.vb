@@ -126,7 +126,8 @@ Partial Public Class App1
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
-        BackgroundWorker1.RunWorkerAsync()
+        ' A second click while a check runs starts no second one.
+        If Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
     End Sub
 
     ''' <summary>

@@ -34,7 +34,10 @@ Public Class DialogTests
 
         Assert.Equal(pages.Take(4), {"0", "1", "2", "3"}.Select(Function(slot) CStr(fav.GetValue(slot))))
         Assert.Equal(pages.Take(4), Ui(Function() App.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToList()))
-        Ui(Sub() App.ListView1.Items(2).Selected = True)
+        Ui(Sub()
+               App.ListView1.Focus()
+               App.ListView1.Items(2).Selected = True
+           End Sub)
         Assert.Equal(pages(2), Ui(Function() App.TabControl1.SelectedTab.Text))
     End Sub
 
@@ -44,9 +47,12 @@ Public Class DialogTests
             Ui(Sub()
                    ClickLink(App.sidesysinfo)
                    App.ListView1.Items.Clear()
+                   ' A click in the list gives it the focus, on the page that the favourite replaces.
+                   App.ListView1.Focus()
                    App.ListView1.Items.Add(page.Text).Selected = True
                End Sub)
             Assert.Same(page, Ui(Function() App.TabControl1.SelectedTab))
+            Ui(Sub() App.TabControl1.Refresh())
         Next
     End Sub
 
@@ -69,6 +75,19 @@ Public Class DialogTests
                End Sub)
             Assert.Equal("自定义 ->File Explorer", Ui(Function() search.Label1.Text))
             Assert.Same(App.FileExplorer, Ui(Function() App.TabControl1.SelectedTab))
+
+            ' A click on a box of the Windows 11 page, the last of the section that Go takes away,
+            ' then Go again in the Search window.
+            Ui(Sub()
+                   App.Activate()
+                   App.TabControl1.SelectedTab = App.Windows_10
+                   Assert.True(App.hideall.Focus())
+                   search.Activate()
+                   search.Button9.Focus()
+                   search.Button9.PerformClick()
+                   App.TabControl1.Refresh()
+               End Sub)
+            Assert.Contains(Ui(Function() App.ShowOneDriveInNavPane.Text), Ui(Function() search.ListBox1.Items.Cast(Of String).ToList()))
         Finally
             Ui(Sub() search.Close())
         End Try

@@ -256,6 +256,8 @@ Public Class LoadAndHandlerTests
         Dim before = Messages.Count
         Ui(Sub()
                ClickLink(App.sideabout)
+               ' A double click: the second starts no second check while the first runs.
+               ClickLink(App.LinkLabel4)
                ClickLink(App.LinkLabel4)
                Assert.True(App.BackgroundWorker1.IsBusy)
                For i = 1 To 300
@@ -269,6 +271,7 @@ Public Class LoadAndHandlerTests
             If Not Ui(Function() App.BackgroundWorker1.IsBusy) Then Exit For
             Threading.Thread.Sleep(100)
         Next
+        Assert.Equal(before + 1, Messages.Count)
     End Sub
 
     <Fact>
