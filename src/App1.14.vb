@@ -84,18 +84,18 @@ Partial Public Class App1
         NotifyIcon1.ShowBalloonTip(5000, "成功！", "您已成功完成此操作！", ToolTipIcon.Info)
     End Sub
 
-    Private Sub first_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles first.TextChanged
+    Private Sub first_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles first.ValueChanged
         ' Convert.ToInt32 on a Decimal rounds half to even: 12.5 becomes 12 and 13.5 becomes 14.
         ' The trackbar throws if the result falls outside its Minimum and Maximum, so both
         ' controls need matching ranges.
         firstbar.Value = Convert.ToInt32(first.Value)
     End Sub
 
-    Private Sub second_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles second.TextChanged
+    Private Sub second_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles second.ValueChanged
         secondbar.Value = Convert.ToInt32(second.Value)
     End Sub
 
-    Private Sub third_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles third.TextChanged
+    Private Sub third_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles third.ValueChanged
         thirdbar.Value = Convert.ToInt32(third.Value)
     End Sub
 
@@ -103,31 +103,31 @@ Partial Public Class App1
         WhatNew.Show()
     End Sub
 
-    Private Sub slide1_ValueChanged(sender As Object, e As EventArgs) Handles slide1.ValueChanged, slide1.TextChanged
+    Private Sub slide1_ValueChanged(sender As Object, e As EventArgs) Handles slide1.ValueChanged
         minthumbnail.Value = Convert.ToInt32(slide1.Value)
     End Sub
 
-    Private Sub slide11_ValueChanged(sender As Object, e As EventArgs) Handles slide11.ValueChanged, slide11.TextChanged
+    Private Sub slide11_ValueChanged(sender As Object, e As EventArgs) Handles slide11.ValueChanged
         maxthumbnail.Value = Convert.ToInt32(slide11.Value)
     End Sub
 
-    Private Sub slide2_ValueChanged(sender As Object, e As EventArgs) Handles slide2.ValueChanged, slide2.TextChanged
+    Private Sub slide2_ValueChanged(sender As Object, e As EventArgs) Handles slide2.ValueChanged
         topmargin.Value = Convert.ToInt32(slide2.Value)
     End Sub
 
-    Private Sub slide3_ValueChanged(sender As Object, e As EventArgs) Handles slide3.ValueChanged, slide3.TextChanged
+    Private Sub slide3_ValueChanged(sender As Object, e As EventArgs) Handles slide3.ValueChanged
         bottommargin.Value = Convert.ToInt32(slide3.Value)
     End Sub
 
-    Private Sub slide4_ValueChanged(sender As Object, e As EventArgs) Handles slide4.ValueChanged, slide4.TextChanged
+    Private Sub slide4_ValueChanged(sender As Object, e As EventArgs) Handles slide4.ValueChanged
         leftmargin.Value = Convert.ToInt32(slide4.Value)
     End Sub
 
-    Private Sub slide5_ValueChanged(sender As Object, e As EventArgs) Handles slide5.ValueChanged, slide5.TextChanged
+    Private Sub slide5_ValueChanged(sender As Object, e As EventArgs) Handles slide5.ValueChanged
         rightmargin.Value = Convert.ToInt32(slide5.Value)
     End Sub
 
-    Private Sub val_ValueChanged(sender As Object, e As EventArgs) Handles val.ValueChanged, val.TextChanged
+    Private Sub val_ValueChanged(sender As Object, e As EventArgs) Handles val.ValueChanged
         delaytime.Value = Convert.ToInt32(val.Value)
     End Sub
 
@@ -209,11 +209,11 @@ Partial Public Class App1
         TextHideDelay.Value = CDec(TabPreHideDelay.Value)
     End Sub
 
-    Private Sub setNotifDisplay_ValueChanged(sender As Object, e As EventArgs) Handles setNotifDisplay.TextChanged
+    Private Sub setNotifDisplay_ValueChanged(sender As Object, e As EventArgs) Handles setNotifDisplay.ValueChanged
         notificationsdisplay.Value = Convert.ToInt32(setNotifDisplay.Value)
     End Sub
 
-    Private Sub currenticonsize_ValueChanged(sender As Object, e As EventArgs) Handles currenticonsize.TextChanged
+    Private Sub currenticonsize_ValueChanged(sender As Object, e As EventArgs) Handles currenticonsize.ValueChanged
         iconsize.Value = Convert.ToInt32(currenticonsize.Value)
     End Sub
 
@@ -221,7 +221,7 @@ Partial Public Class App1
     ''' Setting the bar to the value it already holds raises no further change, so the two controls
     ''' settle after one round.
     ''' </summary>
-    Private Sub TextScrollWidth_ValueChanged(sender As Object, e As EventArgs) Handles TextScrollWidth.TextChanged
+    Private Sub TextScrollWidth_ValueChanged(sender As Object, e As EventArgs) Handles TextScrollWidth.ValueChanged
         scrollbarwidth.Value = Convert.ToInt32(TextScrollWidth.Value)
     End Sub
 

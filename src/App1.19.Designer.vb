@@ -49,39 +49,6 @@ Partial Class App1
         Me.ToolTip12.SetToolTip(Me.DisableEdgePreloading, "阻止 Microsoft Edge 在 Windows 启动时和空闲时于后台预先启动。")
         Me.DisableEdgePreloading.UseVisualStyleBackColor = True
         '
-        'third
-        '
-        Me.third.Location = New System.Drawing.Point(640, 101)
-        Me.third.Margin = New System.Windows.Forms.Padding(4)
-        Me.third.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
-        Me.third.Minimum = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.third.Name = "third"
-        Me.third.Size = New System.Drawing.Size(90, 27)
-        Me.third.TabIndex = 5
-        Me.third.Value = New Decimal(New Integer() {5000, 0, 0, 0})
-        '
-        'second
-        '
-        Me.second.Location = New System.Drawing.Point(640, 61)
-        Me.second.Margin = New System.Windows.Forms.Padding(4)
-        Me.second.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
-        Me.second.Minimum = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.second.Name = "second"
-        Me.second.Size = New System.Drawing.Size(90, 27)
-        Me.second.TabIndex = 3
-        Me.second.Value = New Decimal(New Integer() {5000, 0, 0, 0})
-        '
-        'first
-        '
-        Me.first.Location = New System.Drawing.Point(640, 21)
-        Me.first.Margin = New System.Windows.Forms.Padding(4)
-        Me.first.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
-        Me.first.Minimum = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.first.Name = "first"
-        Me.first.Size = New System.Drawing.Size(90, 27)
-        Me.first.TabIndex = 1
-        Me.first.Value = New Decimal(New Integer() {20000, 0, 0, 0})
-        '
         'resmonper
         '
         Me.resmonper.FlatStyle = System.Windows.Forms.FlatStyle.System
@@ -316,6 +283,39 @@ Partial Class App1
         Me.firstbar.TabIndex = 0
         Me.firstbar.TickFrequency = 1000
         Me.firstbar.Value = 20000
+        '
+        'third
+        '
+        Me.third.Location = New System.Drawing.Point(640, 101)
+        Me.third.Margin = New System.Windows.Forms.Padding(4)
+        Me.third.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.third.Minimum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.third.Name = "third"
+        Me.third.Size = New System.Drawing.Size(90, 27)
+        Me.third.TabIndex = 5
+        Me.third.Value = New Decimal(New Integer() {5000, 0, 0, 0})
+        '
+        'second
+        '
+        Me.second.Location = New System.Drawing.Point(640, 61)
+        Me.second.Margin = New System.Windows.Forms.Padding(4)
+        Me.second.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.second.Minimum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.second.Name = "second"
+        Me.second.Size = New System.Drawing.Size(90, 27)
+        Me.second.TabIndex = 3
+        Me.second.Value = New Decimal(New Integer() {5000, 0, 0, 0})
+        '
+        'first
+        '
+        Me.first.Location = New System.Drawing.Point(640, 21)
+        Me.first.Margin = New System.Windows.Forms.Padding(4)
+        Me.first.Maximum = New Decimal(New Integer() {20000, 0, 0, 0})
+        Me.first.Minimum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.first.Name = "first"
+        Me.first.Size = New System.Drawing.Size(90, 27)
+        Me.first.TabIndex = 1
+        Me.first.Value = New Decimal(New Integer() {20000, 0, 0, 0})
         '
         'Label24
         '

@@ -950,17 +950,6 @@ Partial Class App1
         Me.Additional.TabIndex = 12
         Me.Additional.Text = "Additional"
         '
-        'TextScrollWidth
-        '
-        Me.TextScrollWidth.Location = New System.Drawing.Point(741, 116)
-        Me.TextScrollWidth.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextScrollWidth.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.TextScrollWidth.Minimum = New Decimal(New Integer() {100, 0, 0, 0})
-        Me.TextScrollWidth.Name = "TextScrollWidth"
-        Me.TextScrollWidth.Size = New System.Drawing.Size(54, 27)
-        Me.TextScrollWidth.TabIndex = 25
-        Me.TextScrollWidth.Value = New Decimal(New Integer() {100, 0, 0, 0})
-        '
         'Label1
         '
         Me.Label1.AutoSize = True
@@ -1023,6 +1012,17 @@ Partial Class App1
         Me.scrollbarwidth.TabIndex = 21
         Me.scrollbarwidth.TickStyle = System.Windows.Forms.TickStyle.None
         Me.scrollbarwidth.Value = 100
+        '
+        'TextScrollWidth
+        '
+        Me.TextScrollWidth.Location = New System.Drawing.Point(741, 116)
+        Me.TextScrollWidth.Margin = New System.Windows.Forms.Padding(4)
+        Me.TextScrollWidth.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.TextScrollWidth.Minimum = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.TextScrollWidth.Name = "TextScrollWidth"
+        Me.TextScrollWidth.Size = New System.Drawing.Size(54, 27)
+        Me.TextScrollWidth.TabIndex = 25
+        Me.TextScrollWidth.Value = New Decimal(New Integer() {100, 0, 0, 0})
         '
         'GroupBox19
         '

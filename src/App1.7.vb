@@ -71,13 +71,13 @@ Partial Public Class App1
         delaytime.Value = "400"
         ' Setting Value in code does not raise Scroll, so the paired number boxes are set directly
         ' to the same defaults.
-        slide1.Text = "200"
-        slide11.Text = "200"
-        slide2.Text = "16"
-        slide3.Text = "16"
-        slide4.Text = "16"
-        slide5.Text = "16"
-        val.Text = "400"
+        slide1.Value = 200
+        slide11.Value = 200
+        slide2.Value = 16
+        slide3.Value = 16
+        slide4.Value = 16
+        slide5.Value = 16
+        val.Value = 400
         ' Nothing is written to the registry here. The balloon, shown for 7000 ms, asks the user
         ' to press Apply.
         NotifyIcon1.ShowBalloonTip(7000, "只需点击““应用””！", "请点击““应用””按钮以使更改生效。", ToolTipIcon.Info)

@@ -162,6 +162,7 @@ Partial Class App1
         Me.val.Location = New System.Drawing.Point(604, 280)
         Me.val.Margin = New System.Windows.Forms.Padding(4)
         Me.val.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
+        Me.val.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.val.Name = "val"
         Me.val.Size = New System.Drawing.Size(74, 27)
         Me.val.TabIndex = 58

@@ -117,7 +117,10 @@ Public Class DesignerPartTests
     Public Sub EachNumberAndItsSliderFollowEachOtherOverTheirCommonRange()
         Ui(Sub()
                For Each pair In {Tuple.Create(App.first, App.firstbar), Tuple.Create(App.second, App.secondbar), Tuple.Create(App.third, App.thirdbar),
-                                 Tuple.Create(App.TextShowDelay, App.TabPreShowDelay), Tuple.Create(App.TextHideDelay, App.TabPreHideDelay), Tuple.Create(App.currenticonsize, App.iconsize)}
+                                 Tuple.Create(App.TextShowDelay, App.TabPreShowDelay), Tuple.Create(App.TextHideDelay, App.TabPreHideDelay), Tuple.Create(App.currenticonsize, App.iconsize),
+                                 Tuple.Create(App.slide1, App.minthumbnail), Tuple.Create(App.slide11, App.maxthumbnail), Tuple.Create(App.slide2, App.topmargin),
+                                 Tuple.Create(App.slide3, App.bottommargin), Tuple.Create(App.slide4, App.leftmargin), Tuple.Create(App.slide5, App.rightmargin),
+                                 Tuple.Create(App.val, App.delaytime), Tuple.Create(App.setNotifDisplay, App.notificationsdisplay), Tuple.Create(App.TextScrollWidth, App.scrollbarwidth)}
                    Dim number = pair.Item1, slider = pair.Item2
                    Assert.Equal({CInt(number.Minimum), CInt(number.Maximum)}, {slider.Minimum, slider.Maximum})
                    Assert.True(slider.Maximum > slider.Minimum, slider.Name)

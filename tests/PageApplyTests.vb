@@ -266,6 +266,57 @@ Public Class PageApplyTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Each number box paired with a slider, typed into as a user does, then Apply clicked (which
+    ''' takes the focus from the box): the slider shows the number and Apply writes it.
+    ''' </summary>
+    <Fact>
+    Public Sub ANumberTypedIntoABoxMovesItsSliderAndApplyWritesIt()
+        Const Edge = "Software\Classes\Local Settings\Software\Microsoft\Windows\CurrentVersion\AppContainer\Storage\microsoft.microsoftedge_8wekyb3d8bbwe\MicrosoftEdge\TabbedBrowsing"
+        Dim boxes = {
+            ("sidecustomiza", "Taskbar", CType(App.slide1, NumericUpDown), CType(App.minthumbnail, TrackBar), 321, CU, Explorer & "\Taskband", "MinThumbSizePx", CObj(321)),
+            ("sidecustomiza", "Taskbar", App.slide11, App.maxthumbnail, 432, CU, Explorer & "\Taskband", "MaxThumbSizePx", CObj(432)),
+            ("sidecustomiza", "Taskbar", App.slide2, App.topmargin, 21, CU, Explorer & "\Taskband", "TopMarginPx", CObj(21)),
+            ("sidecustomiza", "Taskbar", App.slide3, App.bottommargin, 32, CU, Explorer & "\Taskband", "BottomMarginPx", CObj(32)),
+            ("sidecustomiza", "Taskbar", App.slide4, App.leftmargin, 43, CU, Explorer & "\Taskband", "LeftMarginPx", CObj(43)),
+            ("sidecustomiza", "Taskbar", App.slide5, App.rightmargin, 54, CU, Explorer & "\Taskband", "RightMarginPx", CObj(54)),
+            ("sidecustomiza", "Taskbar", App.val, App.delaytime, 765, CU, Advanced, "ExtendedUIHoverTime", CObj(765)),
+            ("sideperformance", "Performance Tweaks", App.first, App.firstbar, 9000, CU, "Control Panel\Desktop", "WaitToKillAppTimeout", CObj("9000")),
+            ("sideperformance", "Performance Tweaks", App.second, App.secondbar, 8000, CU, "Control Panel\Desktop", "HungAppTimeout", CObj("8000")),
+            ("sideperformance", "Performance Tweaks", App.third, App.thirdbar, 7000, LM, "SYSTEM\CurrentControlSet\Control", "WaitToKillServiceTimeout", CObj("7000")),
+            ("sidecustomiza", "Universal UI", App.setNotifDisplay, App.notificationsdisplay, 42, CU, "Control Panel\Accessibility", "MessageDuration", CObj(42)),
+            ("sideunnamed", "Universal Apps", App.currenticonsize, App.iconsize, 96, CU, "Software\Microsoft\Windows\Shell\Bags\1\Desktop", "IconSize", CObj(96)),
+            ("sideadditional", "Additional", App.TextScrollWidth, App.scrollbarwidth, 255, CU, "Control Panel\Desktop\WindowMetrics", "ScrollWidth", CObj("-255")),
+            ("sideie", "Microsoft Edge", App.TextShowDelay, App.TabPreShowDelay, 1234, CU, Edge, "TabPeekShowDelay", CObj(1234)),
+            ("sideie", "Microsoft Edge", App.TextHideDelay, App.TabPreHideDelay, 2345, CU, Edge, "TabPeekHideDelay", CObj(2345))}
+        For Each b In boxes
+            Ui(Sub()
+                   ShowPage(b.Item1, b.Item2)
+                   TypeInto(b.Item3, CStr(b.Item5))
+                   App.Button1.Focus()
+                   App.Button1.PerformClick()
+                   Assert.Equal(b.Item5, b.Item4.Value)
+               End Sub)
+            Check(b.Item9, b.Item6, b.Item7, b.Item8)
+        Next
+    End Sub
+
+    ''' <summary>Taskbar's "恢复默认设置" puts the thumbnail, margin and delay defaults in the boxes and the sliders.</summary>
+    <Fact>
+    Public Sub TaskbarDefaultsGoIntoTheBoxesAndTheSliders()
+        Dim boxes = {App.slide1, App.slide11, App.slide2, App.slide3, App.slide4, App.slide5, App.val}
+        Ui(Sub()
+               ShowPage("sidecustomiza", "Taskbar")
+               For Each box In boxes
+                   TypeInto(box, "7")
+               Next
+               App.Button2.Focus()
+               App.Button2.PerformClick()
+           End Sub)
+        Assert.Equal({200D, 200, 16, 16, 16, 16, 400}, Ui(Function() boxes.Select(Function(box) box.Value).ToArray()))
+        Assert.Equal({200, 200, 16, 16, 16, 16, 400}, Ui(Function() {App.minthumbnail, App.maxthumbnail, App.topmargin, App.bottommargin, App.leftmargin, App.rightmargin, App.delaytime}.Select(Function(bar) bar.Value).ToArray()))
+    End Sub
+
     ''' <summary>Shows the page with this caption by its sidebar link (IE has none: AddTab), sets it, applies.</summary>
     Private Shared Sub Apply(link As String, caption As String, setUp As Action)
         Ui(Sub()

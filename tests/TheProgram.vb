@@ -80,6 +80,21 @@ Public Module TheProgram
         onClicked.Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(If(link.Links.Count > 0, link.Links(0), Nothing))})
     End Sub
 
+    ''' <summary>
+    ''' A user's typing into a number box: the click gives it the focus and selects its text, then
+    ''' each key reaches its edit field (Mono's txtView) as the character message the keyboard sends.
+    ''' The focus stays in the box until the user moves it.
+    ''' </summary>
+    Public Sub TypeInto(box As UpDownBase, text As String)
+        box.Focus()
+        Dim edit = CType(GetType(UpDownBase).GetField("txtView", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box), TextBoxBase)
+        edit.SelectAll()
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each key In text
+            wndProc.Invoke(edit, {Message.Create(edit.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero)})
+        Next
+    End Sub
+
     ''' <summary>Raises a control's event as Windows Forms does, through its protected On... method.</summary>
     Public Sub Raise(control As Control, onEvent As String)
         control.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {EventArgs.Empty})
