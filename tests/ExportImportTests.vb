@@ -98,6 +98,7 @@ Public Class ExportImportTests
         Ui(Sub()
                ClickLink(App.sideadditional)
                App.TabControl1.SelectedTab = App.Additional
+               ' As at start: nothing chosen in these two lists.
                App.ComboBox3.SelectedIndex = -1
                App.ComboBox1.SelectedIndex = -1
            End Sub)
