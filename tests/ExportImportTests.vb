@@ -96,8 +96,7 @@ Public Class ExportImportTests
     Public Sub ExportWithNothingChosenInTheListsAsAtStartWritesEverySection()
         Dim folder = NewFolder()
         Ui(Sub()
-               ClickLink(App.sideadditional)
-               App.TabControl1.SelectedTab = App.Additional
+               ShowPage("sideadditional", "Additional")
                ' As at start: nothing chosen in these two lists.
                App.ComboBox3.SelectedIndex = -1
                App.ComboBox1.SelectedIndex = -1
@@ -115,8 +114,7 @@ Public Class ExportImportTests
     Public Sub ExportThenImportBringsBackEveryTickPositionSliderAndText()
         Dim folder = NewFolder()
         Ui(Sub()
-               ClickLink(App.sideadditional)
-               App.TabControl1.SelectedTab = App.Additional
+               ShowPage("sideadditional", "Additional")
                SetState(True)
            End Sub)
         Dim exported = Ui(Function() State())
