@@ -109,11 +109,11 @@ Public Class Search
         ' Climbs parents until a TabPage is found. It gives up at the form, leaving the selection
         ' unchanged.
         Do Until TypeOf parent Is TabPage
-            parent = parent.Parent
             If TypeOf parent Is Form Then
                 'Just in case the parent form isn't a tab control
                 Exit Sub
             End If
+            parent = parent.Parent
         Loop
 
         App1.TabControl1.SelectedTab = parent
@@ -306,6 +306,12 @@ Public Class Search
             Case "Other Context Menus"
                 App1.sideunnamed_LinkClicked()
                 App1.TabControl1.SelectTab(3)
+            Case "Microsoft Edge"
+                App1.LinkLabel6_LinkClicked()
+                App1.TabControl1.SelectTab(0)
+            Case "Other"
+                App1.sidecustomiza_LinkClicked()
+                App1.TabControl1.SelectTab(5)
             Case Else
                 App1.LinkLabel2_LinkClicked() 'system info
                 App1.TabControl1.SelectTab(0)

@@ -69,10 +69,11 @@ Public Class DialogTests
             Assert.Contains(Ui(Function() App.ShowOneDriveInNavPane.Text), found)
             Assert.Equal(Color.LightGreen, Ui(Function() App.ShowOneDriveInNavPane.BackColor))
 
-            Ui(Sub()
-                   search.ListBox1.SelectedItem = App.ShowOneDriveInNavPane.Text
-                   GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(search.ListBox1, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
-               End Sub)
+            Dim doubleClick = Sub(item As String)
+                                  search.ListBox1.SelectedItem = item
+                                  GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(search.ListBox1, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+                              End Sub
+            Ui(Sub() doubleClick(App.ShowOneDriveInNavPane.Text))
             Assert.Equal("自定义 ->File Explorer", Ui(Function() search.Label1.Text))
             Assert.Same(App.FileExplorer, Ui(Function() App.TabControl1.SelectedTab))
 
@@ -88,6 +89,14 @@ Public Class DialogTests
                    App.TabControl1.Refresh()
                End Sub)
             Assert.Contains(Ui(Function() App.ShowOneDriveInNavPane.Text), Ui(Function() search.ListBox1.Items.Cast(Of String).ToList()))
+
+            ' A match that sits on the window itself, on no page: the Apply button.
+            Ui(Sub()
+                   search.searchText.Text = App.Button1.Text
+                   search.Button9.PerformClick()
+                   doubleClick(App.Button1.Text)
+               End Sub)
+            Assert.Equal(Color.LightGreen, Ui(Function() App.Button1.BackColor))
         Finally
             Ui(Sub() search.Close())
         End Try
