@@ -21,7 +21,8 @@ Public Class Apply1
                 ' 3072 is the SecurityProtocolType value for TLS 1.2. Assigning it replaces the
                 ' process-wide protocol setting before the HTTPS download.
                 ServicePointManager.SecurityProtocol = CType(3072, SecurityProtocolType)
-                My.Computer.Network.DownloadFile("https://www.downloads.example/uwt5.txt", "C:\uwt4.txt")
+                ' True overwrites a copy left behind by an earlier check that failed before its delete.
+                My.Computer.Network.DownloadFile("https://www.downloads.example/uwt5.txt", "C:\uwt4.txt", "", "", False, 100000, True)
                 Dim text As String = My.Computer.FileSystem.ReadAllText("C:\uwt4.txt")
                 ' Is the latest version? 
                 If text.Equals(My.Application.Info.Version.ToString) Then
