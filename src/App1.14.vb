@@ -264,8 +264,9 @@ Partial Public Class App1
         ' Both gradient ends use the same colour, so the result is a flat fill. The area filled is
         ' the form's client rectangle, not the painted control's bounds.
         Dim Color As Color = System.Drawing.ColorTranslator.FromHtml("#0B274E")
-        Dim LinearGradientBrush As New LinearGradientBrush(ClientRectangle, Color, Color, LinearGradientMode.Horizontal)
-        e.Graphics.FillRectangle(LinearGradientBrush, ClientRectangle)
+        Using LinearGradientBrush As New LinearGradientBrush(ClientRectangle, Color, Color, LinearGradientMode.Horizontal)
+            e.Graphics.FillRectangle(LinearGradientBrush, ClientRectangle)
+        End Using
     End Sub
 
     Private Sub ExecutiveInfoBar_Click(sender As Object, e As EventArgs) Handles ExecutiveInfoBar.Click

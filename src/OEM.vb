@@ -61,7 +61,8 @@ Public Class OEM
     Private Sub OEM_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
         ' Every paint fills the whole client area with a diagonal RoyalBlue to DodgerBlue
         ' gradient.
-        Dim g As New System.Drawing.Drawing2D.LinearGradientBrush(ClientRectangle, Color.RoyalBlue, Color.DodgerBlue, Drawing2D.LinearGradientMode.ForwardDiagonal)
-        e.Graphics.FillRectangle(g, ClientRectangle)
+        Using g As New System.Drawing.Drawing2D.LinearGradientBrush(ClientRectangle, Color.RoyalBlue, Color.DodgerBlue, Drawing2D.LinearGradientMode.ForwardDiagonal)
+            e.Graphics.FillRectangle(g, ClientRectangle)
+        End Using
     End Sub
 End Class

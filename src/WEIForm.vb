@@ -7,9 +7,10 @@ Public Class WEIForm
     End Sub
 
     Private Sub WEIForm_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Dim br As New LinearGradientBrush(Me.ClientRectangle, Color.RoyalBlue, Color.DodgerBlue, LinearGradientMode.ForwardDiagonal)
+        Using br As New LinearGradientBrush(Me.ClientRectangle, Color.RoyalBlue, Color.DodgerBlue, LinearGradientMode.ForwardDiagonal)
 
-        e.Graphics.FillRectangle(br, Me.ClientRectangle)
+            e.Graphics.FillRectangle(br, Me.ClientRectangle)
+        End Using
     End Sub
 
     Function myFunction()
