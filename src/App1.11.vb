@@ -27,33 +27,29 @@ Partial Public Class App1
     End Sub
 
     Private Sub EnableWinPhoto_Click(sender As Object, e As EventArgs) Handles EnableWinPhoto.Click
-        ' Any failure on a line below, such as OpenSubKey returning Nothing because the extension
-        ' key does not exist under the current user, is skipped. The remaining extensions are
-        ' still processed and the success tip is always shown.
+        ' CreateSubKey opens the extension key under the current user, or creates it when it is
+        ' absent there. Any other failure on a line below is skipped and the rest still run.
         On Error Resume Next
         ' An empty value name sets the key's default value, which names the handler class for the
         ' extension.
-        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Classes\.jpg", True).SetValue("", "PhotoViewer.FileAssoc.Tiff")
-        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Classes\.jpeg", True).SetValue("", "PhotoViewer.FileAssoc.Tiff")
-        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Classes\.png", True).SetValue("", "PhotoViewer.FileAssoc.Tiff")
-        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Classes\.gif", True).SetValue("", "PhotoViewer.FileAssoc.Tiff")
-        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Classes\.bmp", True).SetValue("", "PhotoViewer.FileAssoc.Tiff")
-        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Classes\.ico", True).SetValue("", "PhotoViewer.FileAssoc.Tiff")
-        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Classes\.tiff", True).SetValue("", "PhotoViewer.FileAssoc.Tiff")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\Classes\.jpg").SetValue("", "PhotoViewer.FileAssoc.Tiff")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\Classes\.jpeg").SetValue("", "PhotoViewer.FileAssoc.Tiff")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\Classes\.png").SetValue("", "PhotoViewer.FileAssoc.Tiff")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\Classes\.gif").SetValue("", "PhotoViewer.FileAssoc.Tiff")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\Classes\.bmp").SetValue("", "PhotoViewer.FileAssoc.Tiff")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\Classes\.ico").SetValue("", "PhotoViewer.FileAssoc.Tiff")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\Classes\.tiff").SetValue("", "PhotoViewer.FileAssoc.Tiff")
         NotifyIcon1.ShowBalloonTip(5000, "成功！", "You have successfully applied the tweak!", ToolTipIcon.Info)
     End Sub
     Private Sub Export_Click(sender As Object, e As EventArgs) Handles Export.Click
         Dim saveas As New FolderBrowserDialog
         ' The time is read when the button is clicked, not after the folder is chosen. The parts
-        ' are not zero-padded, so different times can give the same name: 1:23:4 and 12:3:4 both
-        ' become uwt_1234.ini.
-        Dim hora As String = Now.Hour
-        Dim minuto As String = Now.Minute
-        Dim segundo As String = Now.Second
+        ' are zero-padded and the hour carries the date, so each second gives its own name.
+        Dim hora As String = Now.ToString("yyyyMMddHH")
+        Dim minuto As String = Now.ToString("mm")
+        Dim segundo As String = Now.ToString("ss")
         If saveas.ShowDialog() = DialogResult.OK Then
             Dim path As String = Nothing
-            ' The file name carries only the time of day, so exports made on different days at the
-            ' same time also share a name.
             path = saveas.SelectedPath & "\uwt_" & hora & minuto & segundo & ".ini"
             ' The Export* helpers below all read and write the file named by this field, so it
             ' must be set before any of them runs.
