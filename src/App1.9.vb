@@ -255,9 +255,11 @@ Partial Public Class App1
             ' in the file.
             Settings.SetValue("Icon", "C:\Windows\System32\shell32.dll,-16826")
         Else
-            ' With no box checked, the whole menu tree goes. False means no error if it was never
-            ' created.
+            ' With no box checked, the whole menu tree goes, its entries with it, so nothing is
+            ' left to do, and Settings now names a deleted key. False means no error if it was
+            ' never created.
             Locations.DesktopBackgroundShell.DeleteSubKeyTree("UWTSettings", False)
+            Exit Sub
         End If
 
         ' The two-digit prefixes give each entry a fixed key name that sorts from 01 through 14,
