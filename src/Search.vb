@@ -222,6 +222,11 @@ Public Class Search
             Case "Other"
                 App1.sidecustomiza_LinkClicked()
                 App1.TabControl1.SelectTab(5)
+            Case "Troubleshooting UWT"
+                App1.LinkLabel2_LinkClicked()
+                App1.TabControl1.SelectTab(1)
+            Case "About"
+                App1.sideabout_LinkClicked()
             Case Else
                 App1.LinkLabel2_LinkClicked() 'system info
                 App1.TabControl1.SelectTab(0)
@@ -312,6 +317,11 @@ Public Class Search
             Case "Other"
                 App1.sidecustomiza_LinkClicked()
                 App1.TabControl1.SelectTab(5)
+            Case "Troubleshooting UWT"
+                App1.LinkLabel2_LinkClicked()
+                App1.TabControl1.SelectTab(1)
+            Case "About"
+                App1.sideabout_LinkClicked()
             Case Else
                 App1.LinkLabel2_LinkClicked() 'system info
                 App1.TabControl1.SelectTab(0)
