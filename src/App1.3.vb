@@ -130,12 +130,12 @@ Partial Public Class App1
         'Set Taskbar icon size
         Dim tbIconSize As String = taskbarIconSizeList.SelectedItem.ToString
         ' If nothing is selected, ToString fails and is skipped, leaving tbIconSize as Nothing.
-        ' That matches neither name, so it falls through to 2, the same as any unknown item.
+        ' That matches no name, so TaskbarSi keeps the size it had.
         If tbIconSize = "Small" Then
             Locations.HKCUExpAdv.SetValue("TaskbarSi", 0)
         ElseIf tbIconSize = "Medium" Then
             Locations.HKCUExpAdv.SetValue("TaskbarSi", 1)
-        Else
+        ElseIf tbIconSize = "Large" Then
             Locations.HKCUExpAdv.SetValue("TaskbarSi", 2)
         End If
         ' The NumericUpDown text is stored as a DWord, so it must convert to an integer; text that

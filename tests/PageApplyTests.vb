@@ -14,15 +14,16 @@ Public Class PageApplyTests
 
     <Fact>
     Public Sub ApplyOnTaskbarWritesTheIconSizeChosenAndTheNumbersTyped()
-        Dim sizes = {"Small", "Medium", "Large"}
-        For i = 0 To 2
+        ' No size chosen, as at start, keeps the size written before.
+        Dim sizes = {"Small", "Medium", Nothing, "Large"}, written = {0, 1, 1, 2}
+        For i = 0 To 3
             Dim n = i
             Apply("sidecustomiza", "Taskbar", Sub()
                                                   App.taskbarIconSizeList.SelectedItem = sizes(n)
                                                   App.slide1.Value = 100 + n
                                                   App.val.Value = 400 + n
                                               End Sub)
-            Check(i, CU, Advanced, "TaskbarSi")
+            Check(written(i), CU, Advanced, "TaskbarSi")
             Check(100 + i, CU, Explorer & "\Taskband", "MinThumbSizePx")
             Check(400 + i, CU, Advanced, "ExtendedUIHoverTime")
         Next
@@ -123,7 +124,7 @@ Public Class PageApplyTests
                                                 App.ShowDriveLetters.Checked = ticked
                                                 App.ShowEncryptedOrCompressedNTFSFilesInColor.Checked = ticked
                                             End Sub)
-            Check(If(ticked, 0, 1), LM, "Software\Microsoft\Windows NT\CurrentVersion\SystemRestore", "SystemRestorePointCreationFrequency")
+            Check(If(ticked, 0, 1440), LM, "Software\Microsoft\Windows NT\CurrentVersion\SystemRestore", "SystemRestorePointCreationFrequency")
             Check(If(ticked, 1, 0), LM, "System\CurrentControlSet\Control\Session Manager\Configuration Manager", "EnablePeriodicBackup")
             Check(If(ticked, 2, 1), CU, Advanced, "Hidden")
             Check(If(ticked, 0, 1), CU, Advanced, "ShowSuperHidden")
