@@ -17,9 +17,10 @@ Partial Public Class App1
         ' Opening HKLM for writing needs administrator rights. Without them this assignment is
         ' skipped and the variable stays Nothing, so the next line fails too and is skipped.
         Dim HKLMCurrentVersionSystemRestore As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion", True)
-        ' The mapping is inverted compared with the other boxes: checked writes 0 and cleared
-        ' writes 1. CreateSubKey opens SystemRestore if it exists or creates it if not.
-        HKLMCurrentVersionSystemRestore.CreateSubKey("SystemRestore").SetValue("SystemRestorePointCreationFrequency", If(IncreaseSystemRestorePointsFrequency.Checked = False, 1, 0))
+        ' The value is the least number of minutes between two restore points: checked writes 0,
+        ' no wait, and cleared writes 1440, the 24 hours Windows waits by default. CreateSubKey
+        ' opens SystemRestore if it exists or creates it if not.
+        HKLMCurrentVersionSystemRestore.CreateSubKey("SystemRestore").SetValue("SystemRestorePointCreationFrequency", If(IncreaseSystemRestorePointsFrequency.Checked = False, 1440, 0))
         Dim HKLMControlSessionManager As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager", True)
         ' Checked writes 1 and cleared writes 0, under Configuration Manager, which is created if
         ' absent.
