@@ -266,66 +266,7 @@ Public Class Search
     Private Sub Search_Closing(sender As Object, e As ComponentModel.CancelEventArgs) Handles Me.Closing
         clearAll()
 
-        Select Case App1.TabControl1.SelectedTab.Text
-            Case "System Information"
-                App1.sidesysinfo_LinkClicked()
-            Case "File Explorer"
-                App1.sidecustomiza_LinkClicked()
-                App1.TabControl1.SelectTab(2)
-            Case "Taskbar"
-                App1.sidecustomiza_LinkClicked()
-                App1.TabControl1.SelectTab(1)
-            Case "Windows 11"
-                App1.sidecustomiza_LinkClicked()
-                App1.TabControl1.SelectTab(0)
-            Case "This PC"
-                App1.sidecustomiza_LinkClicked()
-                App1.TabControl1.SelectTab(4)
-            Case "Universal UI"
-                App1.sidecustomiza_LinkClicked()
-                App1.TabControl1.SelectTab(3)
-            Case "User Accounts"
-                App1.sideuser_LinkClicked()
-                App1.TabControl1.SelectTab(0)
-            Case "Performance Tweaks"
-                App1.sideperformance_LinkClicked()
-                App1.TabControl1.SelectTab(0)
-            Case "Security Settings"
-                App1.sidesecurity_LinkClicked()
-                App1.TabControl1.SelectTab(0)
-            Case "Privacy"
-                App1.sidesecurity_LinkClicked()
-                App1.TabControl1.SelectTab(1)
-            Case "Internet Explorer"
-                App1.LinkLabel6_LinkClicked()
-                App1.TabControl1.SelectTab(0)
-            Case "Universal Apps"
-                App1.sideunnamed_LinkClicked()
-                App1.TabControl1.SelectTab(0)
-            Case "Desktop Context Menu"
-                App1.sideunnamed_LinkClicked()
-                App1.TabControl1.SelectTab(1)
-            Case "Desktop Context Menu 2"
-                App1.sideunnamed_LinkClicked()
-                App1.TabControl1.SelectTab(2)
-            Case "Other Context Menus"
-                App1.sideunnamed_LinkClicked()
-                App1.TabControl1.SelectTab(3)
-            Case "Microsoft Edge"
-                App1.LinkLabel6_LinkClicked()
-                App1.TabControl1.SelectTab(0)
-            Case "Other"
-                App1.sidecustomiza_LinkClicked()
-                App1.TabControl1.SelectTab(5)
-            Case "Troubleshooting UWT"
-                App1.LinkLabel2_LinkClicked()
-                App1.TabControl1.SelectTab(1)
-            Case "About"
-                App1.sideabout_LinkClicked()
-            Case Else
-                App1.LinkLabel2_LinkClicked() 'system info
-                App1.TabControl1.SelectTab(0)
-        End Select
+        showApproTab(Nothing, App1.TabControl1.SelectedTab.Text)
     End Sub
 
     Private Sub searchText_TextChanged(sender As Object, e As EventArgs) Handles searchText.TextChanged
