@@ -2,7 +2,6 @@ Imports System.Drawing.Drawing2D
 Imports System.Dynamic
 Imports System.Security.Permissions
 Imports System.Drawing.Text
-Imports Ultimate_Windows_Tweaker_5.NativeConstants
 Imports System.Security.Cryptography
 Imports System.IO.Compression
 Partial Public Class App1

@@ -19,11 +19,11 @@ Partial Public Class App1
 
         End If
         ' Snapshot of SubCommands taken before any change. The Contains checks below read this
-        ' snapshot, not the live value that Random91 updates. CreateSubKey makes sure the
+        ' snapshot, not the live value that defenderKey updates. CreateSubKey makes sure the
         ' WindowsDefender key exists, so GetValue can fall back to "". This also creates the key
         ' when every box is cleared; the delete near the end removes it again.
-        Dim Random90 As String = (Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").GetValue("SubCommands", ""))
-        Dim Random91 As RegistryKey = Me.Locations.DesktopBackgroundShell.OpenSubKey("WindowsDefender", True)
+        Dim defenderSubCommands As String = Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").GetValue("SubCommands", "")
+        Dim defenderKey As RegistryKey = Me.Locations.DesktopBackgroundShell.OpenSubKey("WindowsDefender", True)
         'Windows Defender
         If wdopen.Checked = True Then
 
@@ -45,15 +45,15 @@ Partial Public Class App1
             ' Contains is a substring test. It works as a membership check only while no command
             ' name is part of another. That holds for the five WD- names, and any new name must
             ' keep it.
-            If Random90.Contains("WD-Open") Then
+            If defenderSubCommands.Contains("WD-Open") Then
             Else
                 ' SubCommands is a semicolon-separated list of CommandStore verb names, and it
                 ' sets the order of the cascade items. An empty list gets the bare name; otherwise
                 ' ";name" is appended: "" → "WD-Open" → "WD-Open;WD-Settings".
-                If Random91.GetValue("SubCommands") = "" Then
-                    Random91.SetValue("SubCommands", "WD-Open", RegistryValueKind.String)
+                If defenderKey.GetValue("SubCommands") = "" Then
+                    defenderKey.SetValue("SubCommands", "WD-Open", RegistryValueKind.String)
                 Else
-                    Random91.SetValue("SubCommands", Random91.GetValue("SubCommands") & ";WD-Open", RegistryValueKind.String)
+                    defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands") & ";WD-Open", RegistryValueKind.String)
                 End If
             End If
         Else
@@ -61,8 +61,8 @@ Partial Public Class App1
             ' loses its separator. The bare form is then removed for an entry at the start of the
             ' list. Example: "WD-Settings;WD-Open" becomes "WD-Settings" on the first pass;
             ' "WD-Open" alone becomes "" on the second.
-            Random91.SetValue("SubCommands", Random91.GetValue("SubCommands").ToString.Replace(";WD-Open", ""), RegistryValueKind.String)
-            Random91.SetValue("SubCommands", Random91.GetValue("SubCommands").ToString.Replace("WD-Open", ""), RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace(";WD-Open", ""), RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace("WD-Open", ""), RegistryValueKind.String)
 
         End If
 
@@ -80,17 +80,17 @@ Partial Public Class App1
             Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
             Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
 
-            If Random90.Contains("WD-Settings") Then
+            If defenderSubCommands.Contains("WD-Settings") Then
             Else
-                If Random91.GetValue("SubCommands") = "" Then
-                    Random91.SetValue("SubCommands", "WD-Settings", RegistryValueKind.String)
+                If defenderKey.GetValue("SubCommands") = "" Then
+                    defenderKey.SetValue("SubCommands", "WD-Settings", RegistryValueKind.String)
                 Else
-                    Random91.SetValue("SubCommands", Random91.GetValue("SubCommands") & ";WD-Settings", RegistryValueKind.String)
+                    defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands") & ";WD-Settings", RegistryValueKind.String)
                 End If
             End If
         Else
-            Random91.SetValue("SubCommands", Random91.GetValue("SubCommands").ToString.Replace(";WD-Settings", ""), RegistryValueKind.String)
-            Random91.SetValue("SubCommands", Random91.GetValue("SubCommands").ToString.Replace("WD-Settings", ""), RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace(";WD-Settings", ""), RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace("WD-Settings", ""), RegistryValueKind.String)
 
         End If
 
@@ -106,17 +106,17 @@ Partial Public Class App1
             Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
             Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
             Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
-            If Random90.Contains("WD-Update") Then
+            If defenderSubCommands.Contains("WD-Update") Then
             Else
-                If Random91.GetValue("SubCommands") = "" Then
-                    Random91.SetValue("SubCommands", "WD-Update", RegistryValueKind.String)
+                If defenderKey.GetValue("SubCommands") = "" Then
+                    defenderKey.SetValue("SubCommands", "WD-Update", RegistryValueKind.String)
                 Else
-                    Random91.SetValue("SubCommands", Random91.GetValue("SubCommands") & ";WD-Update", RegistryValueKind.String)
+                    defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands") & ";WD-Update", RegistryValueKind.String)
                 End If
             End If
         Else
-            Random91.SetValue("SubCommands", Random91.GetValue("SubCommands").ToString.Replace(";WD-Update", ""), RegistryValueKind.String)
-            Random91.SetValue("SubCommands", Random91.GetValue("SubCommands").ToString.Replace("WD-Update", ""), RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace(";WD-Update", ""), RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace("WD-Update", ""), RegistryValueKind.String)
 
         End If
 
@@ -130,17 +130,17 @@ Partial Public Class App1
             Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
             Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
 
-            If Random90.Contains("WD-QuickScan") Then
+            If defenderSubCommands.Contains("WD-QuickScan") Then
             Else
-                If Random91.GetValue("SubCommands") = "" Then
-                    Random91.SetValue("SubCommands", "WD-QuickScan", RegistryValueKind.String)
+                If defenderKey.GetValue("SubCommands") = "" Then
+                    defenderKey.SetValue("SubCommands", "WD-QuickScan", RegistryValueKind.String)
                 Else
-                    Random91.SetValue("SubCommands", Random91.GetValue("SubCommands") & ";WD-QuickScan", RegistryValueKind.String)
+                    defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands") & ";WD-QuickScan", RegistryValueKind.String)
                 End If
             End If
         Else
-            Random91.SetValue("SubCommands", Random91.GetValue("SubCommands").ToString.Replace(";WD-QuickScan", ""), RegistryValueKind.String)
-            Random91.SetValue("SubCommands", Random91.GetValue("SubCommands").ToString.Replace("WD-QuickScan", ""), RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace(";WD-QuickScan", ""), RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace("WD-QuickScan", ""), RegistryValueKind.String)
 
         End If
 
@@ -154,17 +154,17 @@ Partial Public Class App1
             Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
             Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
 
-            If Random90.Contains("WD-FullScan") Then
+            If defenderSubCommands.Contains("WD-FullScan") Then
             Else
-                If Random91.GetValue("SubCommands") = "" Then
-                    Random91.SetValue("SubCommands", "WD-FullScan", RegistryValueKind.String)
+                If defenderKey.GetValue("SubCommands") = "" Then
+                    defenderKey.SetValue("SubCommands", "WD-FullScan", RegistryValueKind.String)
                 Else
-                    Random91.SetValue("SubCommands", Random91.GetValue("SubCommands") & ";WD-FullScan", RegistryValueKind.String)
+                    defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands") & ";WD-FullScan", RegistryValueKind.String)
                 End If
             End If
         Else
-            Random91.SetValue("SubCommands", Random91.GetValue("SubCommands").ToString.Replace(";WD-FullScan", ""), RegistryValueKind.String)
-            Random91.SetValue("SubCommands", Random91.GetValue("SubCommands").ToString.Replace("WD-FullScan", ""), RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace(";WD-FullScan", ""), RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", defenderKey.GetValue("SubCommands").ToString.Replace("WD-FullScan", ""), RegistryValueKind.String)
 
         End If
 
@@ -173,27 +173,27 @@ Partial Public Class App1
         ' Open cleared becomes ";WD-Update" after the two Replace calls and is reset here to
         ' "WD-Update". With two or more boxes checked, the list built above is kept as it is.
         If wdopen.Checked = True And wdsettings.Checked = False And wdupdate.Checked = False And wdquickscan.Checked = False And wdfullscan.Checked = False Then
-            Random91.SetValue("SubCommands", "WD-Open", RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", "WD-Open", RegistryValueKind.String)
 
         End If
 
         If wdopen.Checked = False And wdsettings.Checked = False And wdupdate.Checked = True And wdquickscan.Checked = False And wdfullscan.Checked = False Then
-            Random91.SetValue("SubCommands", "WD-Update", RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", "WD-Update", RegistryValueKind.String)
 
         End If
 
         If wdopen.Checked = False And wdsettings.Checked = True And wdupdate.Checked = False And wdquickscan.Checked = False And wdfullscan.Checked = False Then
-            Random91.SetValue("SubCommands", "WD-Settings", RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", "WD-Settings", RegistryValueKind.String)
 
         End If
 
         If wdopen.Checked = False And wdsettings.Checked = False And wdupdate.Checked = False And wdquickscan.Checked = True And wdfullscan.Checked = False Then
-            Random91.SetValue("SubCommands", "WD-QuickScan", RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", "WD-QuickScan", RegistryValueKind.String)
 
         End If
 
         If wdopen.Checked = False And wdsettings.Checked = False And wdupdate.Checked = False And wdquickscan.Checked = False And wdfullscan.Checked = True Then
-            Random91.SetValue("SubCommands", "WD-FullScan", RegistryValueKind.String)
+            defenderKey.SetValue("SubCommands", "WD-FullScan", RegistryValueKind.String)
 
         End If
 
@@ -366,17 +366,17 @@ Partial Public Class App1
 
         End If
     End Sub
-    Private Sub volume_MouseHover(sender As System.Object, e As System.EventArgs) Handles Button1.MouseHover, CheckBox4.MouseHover, CheckBox2.MouseHover, CheckBox1.MouseHover, disablesysrestore.MouseHover, autoendnonrespon.MouseHover, restartshellauto.MouseHover, disableautomaticfolderviewdis.MouseHover, disableupdatinggroup.MouseHover, showwindowsversion.MouseHover, enableautocolorization.MouseHover, disablefolderoptionsmenu.MouseHover, turnoffsearchindexer.MouseHover, disablewintime.MouseHover, disabletabletinout.MouseHover, disablewinsecuritycenterservice.MouseHover, disableadminshares.MouseHover, disablesnapins.MouseHover, disableautologon.MouseHover, disableencryptingfile.MouseHover, disableprefetchser.MouseHover, dontshowlowdisk.MouseHover, increasepriorityof.MouseHover, disableinfotipfor.MouseHover, EnabletheNetworkAdapterOnboardProcessor.MouseHover, Restrictaccessoveranonymousconnections.MouseHover, HidecomputerfromtheBrowserlist.MouseHover, DisablerecentsharesinNetworkPlaces.MouseHover, Preventnetworkautodiscovery.MouseHover, turnoffuser.MouseHover, turnoffautomatictermination.MouseHover, hidepreviewpane.MouseHover, disablesmooth.MouseHover, disableaeroshake.MouseHover, lastactivewindow.MouseHover, launchfoldersina.MouseHover, disableaerosnap.MouseHover, disableswitching.MouseHover, enablevirtualization.MouseHover, enableadminapproval.MouseHover, enabledetectionof.MouseHover, enableverbose.MouseHover, disablescriptingofjava.MouseHover, disableactivescripting.MouseHover, enablethirdparty.MouseHover, disablescriptdebug.MouseHover, showhttpserror.MouseHover, usesoftwarerendering.MouseHover, enabledom.MouseHover, enablesmartscreen.MouseHover, disableyouhavenew.MouseHover, enabletilelock.MouseHover, enableuserswitching.MouseHover, enablefirstsignin.MouseHover, dontreplacecmd.MouseHover, disablechanginglockscreenim.MouseHover, disablelockscr.MouseHover, usethosepicswhich.MouseHover, sevenonbattery.MouseHover, enableslideshow.MouseHover, disabletoastnotify.MouseHover, disablelookfor.MouseHover, showstatusbar.MouseHover, turnonsmartscreenfilterstore.MouseHover, disableaeropeek.MouseHover, disablecad.MouseHover, enablentlm2.MouseHover, setglobalnetworkoff.MouseHover, disabledefaultadminand.MouseHover, hideentire.MouseHover, restorelastopened.MouseHover, enablecheckbox.MouseHover, disablesuperfe.MouseHover, disableprinterspool.MouseHover, disablewinupdate.MouseHover, delpagefile.MouseHover, enableaccesstocamera.MouseHover, disableapptelemetry.MouseHover, disablepasswordreveal.MouseHover, disablewindowsfeedback.MouseHover, Disablewebsearch.MouseHover, disablehanddatasharing.MouseHover, disableandresetadid.MouseHover, disablebiometrics.MouseHover, Disablestepsrecorder.MouseHover, disableinventorycollector.MouseHover, disableonedrive.MouseHover, disablewindowsdefender.MouseHover, ShowRecentFiles.MouseHover, ShowFreqFolders.MouseHover, DisableWinUpdateSharing.MouseHover, disableapplicationtel.MouseHover, DisableWiFiSense.MouseHover, DisableSyncSettings.MouseHover, useIncreasedTaskbarTransparency.MouseHover, inactivecolor.MouseHover, Label6.MouseHover, DisableQuickAction.MouseHover, DisableLocationAccess.MouseHover, DisableAppAccessCalender.MouseHover, DisableAppAccessCamera.MouseHover, DisableAppAccessMicrophone.MouseHover, DisableAppAccessMessages.MouseHover, DisableAppAccessUserAccount.MouseHover, EnableSharePage.MouseHover, DisableInkWorkspace.MouseHover, EnableAutoComplete.MouseHover, DisableTaskbarAndStartJumplists.MouseHover, CheckByDefaultDoForAllCurrent.MouseHover, GroupBox29.MouseHover, HideWinDefenderIcon.MouseHover, DisableLiveTiles.MouseHover, RemoveDuplicateDrive.MouseHover, ShowLibrariesBeforeThisPC.MouseHover, ShowOneDriveInNavPane.MouseHover, DisableTimeline.MouseHover, RemoveDoubleBlueArrows.MouseHover, DisableLoginScreenBlur.MouseHover, DisableEdgeTabPreloading.MouseHover, DisableEdgePreloading.MouseHover, ResetLiveTileCache.MouseHover, RestoreWindows10StyledCM.MouseHover, RemoveShowHiddenIconsArrowButton.MouseHover, HideFolderMergeConflicts.MouseHover, AlwaysShowIconsNeverThumbnails.MouseHover, DisplayFileIconOnThumbnails.MouseHover, DisplayFileTypeInformationOnFolderTips.MouseHover, HideProtectedOSFiles.MouseHover, ShowDriveLetters.MouseHover, ShowPopupDescriptionForFolderAndDesktopItems.MouseHover, ShowEncryptedOrCompressedNTFSFilesInColor.MouseHover, UseSharingWizard.MouseHover, IncreaseJumpListItems.MouseHover, DisableAllBackgroundApps.MouseHover, EnableStickers.MouseHover, RemoveWindowsSpotlightLearnMore.MouseHover, DisableWindowsStartupSound.MouseHover, EnableAutomaticRegistryBackups.MouseHover, IncreaseSystemRestorePointsFrequency.MouseHover
+    Private Sub Tweak_MouseHover(sender As System.Object, e As System.EventArgs) Handles Button1.MouseHover, CheckBox4.MouseHover, CheckBox2.MouseHover, CheckBox1.MouseHover, disablesysrestore.MouseHover, autoendnonrespon.MouseHover, restartshellauto.MouseHover, disableautomaticfolderviewdis.MouseHover, disableupdatinggroup.MouseHover, showwindowsversion.MouseHover, enableautocolorization.MouseHover, disablefolderoptionsmenu.MouseHover, turnoffsearchindexer.MouseHover, disablewintime.MouseHover, disabletabletinout.MouseHover, disablewinsecuritycenterservice.MouseHover, disableadminshares.MouseHover, disablesnapins.MouseHover, disableautologon.MouseHover, disableencryptingfile.MouseHover, disableprefetchser.MouseHover, dontshowlowdisk.MouseHover, increasepriorityof.MouseHover, disableinfotipfor.MouseHover, EnabletheNetworkAdapterOnboardProcessor.MouseHover, Restrictaccessoveranonymousconnections.MouseHover, HidecomputerfromtheBrowserlist.MouseHover, DisablerecentsharesinNetworkPlaces.MouseHover, Preventnetworkautodiscovery.MouseHover, turnoffuser.MouseHover, turnoffautomatictermination.MouseHover, hidepreviewpane.MouseHover, disablesmooth.MouseHover, disableaeroshake.MouseHover, lastactivewindow.MouseHover, launchfoldersina.MouseHover, disableaerosnap.MouseHover, disableswitching.MouseHover, enablevirtualization.MouseHover, enableadminapproval.MouseHover, enabledetectionof.MouseHover, enableverbose.MouseHover, disablescriptingofjava.MouseHover, disableactivescripting.MouseHover, enablethirdparty.MouseHover, disablescriptdebug.MouseHover, showhttpserror.MouseHover, usesoftwarerendering.MouseHover, enabledom.MouseHover, enablesmartscreen.MouseHover, disableyouhavenew.MouseHover, enabletilelock.MouseHover, enableuserswitching.MouseHover, enablefirstsignin.MouseHover, dontreplacecmd.MouseHover, disablechanginglockscreenim.MouseHover, disablelockscr.MouseHover, usethosepicswhich.MouseHover, sevenonbattery.MouseHover, enableslideshow.MouseHover, disabletoastnotify.MouseHover, disablelookfor.MouseHover, showstatusbar.MouseHover, turnonsmartscreenfilterstore.MouseHover, disableaeropeek.MouseHover, disablecad.MouseHover, enablentlm2.MouseHover, setglobalnetworkoff.MouseHover, disabledefaultadminand.MouseHover, hideentire.MouseHover, restorelastopened.MouseHover, enablecheckbox.MouseHover, disablesuperfe.MouseHover, disableprinterspool.MouseHover, disablewinupdate.MouseHover, delpagefile.MouseHover, enableaccesstocamera.MouseHover, disableapptelemetry.MouseHover, disablepasswordreveal.MouseHover, disablewindowsfeedback.MouseHover, Disablewebsearch.MouseHover, disablehanddatasharing.MouseHover, disableandresetadid.MouseHover, disablebiometrics.MouseHover, Disablestepsrecorder.MouseHover, disableinventorycollector.MouseHover, disableonedrive.MouseHover, disablewindowsdefender.MouseHover, ShowRecentFiles.MouseHover, ShowFreqFolders.MouseHover, DisableWinUpdateSharing.MouseHover, disableapplicationtel.MouseHover, DisableWiFiSense.MouseHover, DisableSyncSettings.MouseHover, useIncreasedTaskbarTransparency.MouseHover, inactivecolor.MouseHover, Label6.MouseHover, DisableQuickAction.MouseHover, DisableLocationAccess.MouseHover, DisableAppAccessCalender.MouseHover, DisableAppAccessCamera.MouseHover, DisableAppAccessMicrophone.MouseHover, DisableAppAccessMessages.MouseHover, DisableAppAccessUserAccount.MouseHover, EnableSharePage.MouseHover, DisableInkWorkspace.MouseHover, EnableAutoComplete.MouseHover, DisableTaskbarAndStartJumplists.MouseHover, CheckByDefaultDoForAllCurrent.MouseHover, GroupBox29.MouseHover, HideWinDefenderIcon.MouseHover, DisableLiveTiles.MouseHover, RemoveDuplicateDrive.MouseHover, ShowLibrariesBeforeThisPC.MouseHover, ShowOneDriveInNavPane.MouseHover, DisableTimeline.MouseHover, RemoveDoubleBlueArrows.MouseHover, DisableLoginScreenBlur.MouseHover, DisableEdgeTabPreloading.MouseHover, DisableEdgePreloading.MouseHover, ResetLiveTileCache.MouseHover, RestoreWindows10StyledCM.MouseHover, RemoveShowHiddenIconsArrowButton.MouseHover, HideFolderMergeConflicts.MouseHover, AlwaysShowIconsNeverThumbnails.MouseHover, DisplayFileIconOnThumbnails.MouseHover, DisplayFileTypeInformationOnFolderTips.MouseHover, HideProtectedOSFiles.MouseHover, ShowDriveLetters.MouseHover, ShowPopupDescriptionForFolderAndDesktopItems.MouseHover, ShowEncryptedOrCompressedNTFSFilesInColor.MouseHover, UseSharingWizard.MouseHover, IncreaseJumpListItems.MouseHover, DisableAllBackgroundApps.MouseHover, EnableStickers.MouseHover, RemoveWindowsSpotlightLearnMore.MouseHover, DisableWindowsStartupSound.MouseHover, EnableAutomaticRegistryBackups.MouseHover, IncreaseSystemRestorePointsFrequency.MouseHover
         ' The hover text is the control's ToolTip12 entry, and a control without one yields an
         ' empty string. InfoBar is updated only while it is visible. The controls listed here pair
-        ' with those in notifyarea_MouseLeave, which puts the placeholder back.
+        ' with those in Tweak_MouseLeave, which puts the placeholder back.
         tooltip.Text = ToolTip12.GetToolTip(sender)
         If InfoBar.Visible Then
             InfoBar.Description.Text = ToolTip12.GetToolTip(sender)
 
         End If
     End Sub
-    Private Sub notifyarea_MouseLeave(sender As Object, e As System.EventArgs) Handles Button1.MouseLeave, CheckBox4.MouseLeave, CheckBox2.MouseLeave, CheckBox1.MouseLeave, disablesysrestore.MouseLeave, autoendnonrespon.MouseLeave, restartshellauto.MouseLeave, disableautomaticfolderviewdis.MouseLeave, disableupdatinggroup.MouseLeave, showwindowsversion.MouseLeave, enableautocolorization.MouseLeave, disablefolderoptionsmenu.MouseLeave, turnoffsearchindexer.MouseLeave, disablewintime.MouseLeave, disabletabletinout.MouseLeave, disablewinsecuritycenterservice.MouseLeave, disableadminshares.MouseLeave, disablesnapins.MouseLeave, disableautologon.MouseLeave, disableencryptingfile.MouseLeave, disableprefetchser.MouseLeave, dontshowlowdisk.MouseLeave, increasepriorityof.MouseLeave, disableinfotipfor.MouseLeave, EnabletheNetworkAdapterOnboardProcessor.MouseLeave, Restrictaccessoveranonymousconnections.MouseLeave, HidecomputerfromtheBrowserlist.MouseLeave, DisablerecentsharesinNetworkPlaces.MouseLeave, Preventnetworkautodiscovery.MouseLeave, turnoffuser.MouseLeave, turnoffautomatictermination.MouseLeave, hidepreviewpane.MouseLeave, disablesmooth.MouseLeave, disableaeroshake.MouseLeave, lastactivewindow.MouseLeave, launchfoldersina.MouseLeave, disableaerosnap.MouseLeave, disableswitching.MouseLeave, enablevirtualization.MouseLeave, enableadminapproval.MouseLeave, enabledetectionof.MouseLeave, enableverbose.MouseLeave, disablescriptingofjava.MouseLeave, disableactivescripting.MouseLeave, enablethirdparty.MouseLeave, disablescriptdebug.MouseLeave, showhttpserror.MouseLeave, usesoftwarerendering.MouseLeave, enabledom.MouseLeave, enablesmartscreen.MouseLeave, disableyouhavenew.MouseLeave, enabletilelock.MouseLeave, enableuserswitching.MouseLeave, enablefirstsignin.MouseLeave, dontreplacecmd.MouseLeave, disablechanginglockscreenim.MouseLeave, disablelockscr.MouseLeave, usethosepicswhich.MouseLeave, sevenonbattery.MouseLeave, enableslideshow.MouseLeave, disabletoastnotify.MouseLeave, disablelookfor.MouseLeave, showstatusbar.MouseLeave, turnonsmartscreenfilterstore.MouseLeave, disableaeropeek.MouseLeave, disablecad.MouseLeave, enablentlm2.MouseLeave, setglobalnetworkoff.MouseLeave, disabledefaultadminand.MouseLeave, hideentire.MouseLeave, restorelastopened.MouseLeave, enablecheckbox.MouseLeave, disablesuperfe.MouseLeave, disableprinterspool.MouseLeave, disablewinupdate.MouseLeave, delpagefile.MouseLeave, enableaccesstocamera.MouseLeave, disableapptelemetry.MouseLeave, disablepasswordreveal.MouseLeave, disablewindowsfeedback.MouseLeave, Disablewebsearch.MouseLeave, disablehanddatasharing.MouseLeave, disableandresetadid.MouseLeave, disablebiometrics.MouseLeave, Disablestepsrecorder.MouseLeave, disableinventorycollector.MouseLeave, disableonedrive.MouseLeave, disablewindowsdefender.MouseLeave, ShowRecentFiles.MouseLeave, ShowFreqFolders.MouseLeave, DisableWinUpdateSharing.MouseLeave, disableapplicationtel.MouseLeave, DisableWiFiSense.MouseLeave, DisableSyncSettings.MouseLeave, useIncreasedTaskbarTransparency.MouseLeave, inactivecolor.MouseLeave, Label6.MouseLeave, DisableQuickAction.MouseLeave, DisableLocationAccess.MouseLeave, DisableAppAccessCalender.MouseLeave, DisableAppAccessCamera.MouseLeave, DisableAppAccessMicrophone.MouseLeave, DisableAppAccessMessages.MouseLeave, DisableAppAccessUserAccount.MouseLeave, EnableSharePage.MouseLeave, DisableInkWorkspace.MouseLeave, EnableAutoComplete.MouseLeave, DisableTaskbarAndStartJumplists.MouseLeave, CheckByDefaultDoForAllCurrent.MouseLeave, GroupBox29.MouseLeave, HideWinDefenderIcon.MouseLeave, DisableLiveTiles.MouseLeave, RemoveDuplicateDrive.MouseLeave, ShowLibrariesBeforeThisPC.MouseLeave, ShowOneDriveInNavPane.MouseLeave, DisableTimeline.MouseLeave, RemoveDoubleBlueArrows.MouseLeave, DisableLoginScreenBlur.MouseLeave, DisableEdgeTabPreloading.MouseLeave, DisableEdgePreloading.MouseLeave, ResetLiveTileCache.MouseLeave, RestoreWindows10StyledCM.MouseLeave, RemoveShowHiddenIconsArrowButton.MouseLeave, HideFolderMergeConflicts.MouseLeave, AlwaysShowIconsNeverThumbnails.MouseLeave, DisplayFileIconOnThumbnails.MouseLeave, DisplayFileTypeInformationOnFolderTips.MouseLeave, HideProtectedOSFiles.MouseLeave, ShowDriveLetters.MouseLeave, ShowPopupDescriptionForFolderAndDesktopItems.MouseLeave, ShowEncryptedOrCompressedNTFSFilesInColor.MouseLeave, UseSharingWizard.MouseLeave, IncreaseJumpListItems.MouseLeave, DisableAllBackgroundApps.MouseLeave, EnableStickers.MouseLeave, RemoveWindowsSpotlightLearnMore.MouseLeave, DisableWindowsStartupSound.MouseLeave, EnableAutomaticRegistryBackups.MouseLeave, IncreaseSystemRestorePointsFrequency.MouseLeave
+    Private Sub Tweak_MouseLeave(sender As Object, e As System.EventArgs) Handles Button1.MouseLeave, CheckBox4.MouseLeave, CheckBox2.MouseLeave, CheckBox1.MouseLeave, disablesysrestore.MouseLeave, autoendnonrespon.MouseLeave, restartshellauto.MouseLeave, disableautomaticfolderviewdis.MouseLeave, disableupdatinggroup.MouseLeave, showwindowsversion.MouseLeave, enableautocolorization.MouseLeave, disablefolderoptionsmenu.MouseLeave, turnoffsearchindexer.MouseLeave, disablewintime.MouseLeave, disabletabletinout.MouseLeave, disablewinsecuritycenterservice.MouseLeave, disableadminshares.MouseLeave, disablesnapins.MouseLeave, disableautologon.MouseLeave, disableencryptingfile.MouseLeave, disableprefetchser.MouseLeave, dontshowlowdisk.MouseLeave, increasepriorityof.MouseLeave, disableinfotipfor.MouseLeave, EnabletheNetworkAdapterOnboardProcessor.MouseLeave, Restrictaccessoveranonymousconnections.MouseLeave, HidecomputerfromtheBrowserlist.MouseLeave, DisablerecentsharesinNetworkPlaces.MouseLeave, Preventnetworkautodiscovery.MouseLeave, turnoffuser.MouseLeave, turnoffautomatictermination.MouseLeave, hidepreviewpane.MouseLeave, disablesmooth.MouseLeave, disableaeroshake.MouseLeave, lastactivewindow.MouseLeave, launchfoldersina.MouseLeave, disableaerosnap.MouseLeave, disableswitching.MouseLeave, enablevirtualization.MouseLeave, enableadminapproval.MouseLeave, enabledetectionof.MouseLeave, enableverbose.MouseLeave, disablescriptingofjava.MouseLeave, disableactivescripting.MouseLeave, enablethirdparty.MouseLeave, disablescriptdebug.MouseLeave, showhttpserror.MouseLeave, usesoftwarerendering.MouseLeave, enabledom.MouseLeave, enablesmartscreen.MouseLeave, disableyouhavenew.MouseLeave, enabletilelock.MouseLeave, enableuserswitching.MouseLeave, enablefirstsignin.MouseLeave, dontreplacecmd.MouseLeave, disablechanginglockscreenim.MouseLeave, disablelockscr.MouseLeave, usethosepicswhich.MouseLeave, sevenonbattery.MouseLeave, enableslideshow.MouseLeave, disabletoastnotify.MouseLeave, disablelookfor.MouseLeave, showstatusbar.MouseLeave, turnonsmartscreenfilterstore.MouseLeave, disableaeropeek.MouseLeave, disablecad.MouseLeave, enablentlm2.MouseLeave, setglobalnetworkoff.MouseLeave, disabledefaultadminand.MouseLeave, hideentire.MouseLeave, restorelastopened.MouseLeave, enablecheckbox.MouseLeave, disablesuperfe.MouseLeave, disableprinterspool.MouseLeave, disablewinupdate.MouseLeave, delpagefile.MouseLeave, enableaccesstocamera.MouseLeave, disableapptelemetry.MouseLeave, disablepasswordreveal.MouseLeave, disablewindowsfeedback.MouseLeave, Disablewebsearch.MouseLeave, disablehanddatasharing.MouseLeave, disableandresetadid.MouseLeave, disablebiometrics.MouseLeave, Disablestepsrecorder.MouseLeave, disableinventorycollector.MouseLeave, disableonedrive.MouseLeave, disablewindowsdefender.MouseLeave, ShowRecentFiles.MouseLeave, ShowFreqFolders.MouseLeave, DisableWinUpdateSharing.MouseLeave, disableapplicationtel.MouseLeave, DisableWiFiSense.MouseLeave, DisableSyncSettings.MouseLeave, useIncreasedTaskbarTransparency.MouseLeave, inactivecolor.MouseLeave, Label6.MouseLeave, DisableQuickAction.MouseLeave, DisableLocationAccess.MouseLeave, DisableAppAccessCalender.MouseLeave, DisableAppAccessCamera.MouseLeave, DisableAppAccessMicrophone.MouseLeave, DisableAppAccessMessages.MouseLeave, DisableAppAccessUserAccount.MouseLeave, EnableSharePage.MouseLeave, DisableInkWorkspace.MouseLeave, EnableAutoComplete.MouseLeave, DisableTaskbarAndStartJumplists.MouseLeave, CheckByDefaultDoForAllCurrent.MouseLeave, GroupBox29.MouseLeave, HideWinDefenderIcon.MouseLeave, DisableLiveTiles.MouseLeave, RemoveDuplicateDrive.MouseLeave, ShowLibrariesBeforeThisPC.MouseLeave, ShowOneDriveInNavPane.MouseLeave, DisableTimeline.MouseLeave, RemoveDoubleBlueArrows.MouseLeave, DisableLoginScreenBlur.MouseLeave, DisableEdgeTabPreloading.MouseLeave, DisableEdgePreloading.MouseLeave, ResetLiveTileCache.MouseLeave, RestoreWindows10StyledCM.MouseLeave, RemoveShowHiddenIconsArrowButton.MouseLeave, HideFolderMergeConflicts.MouseLeave, AlwaysShowIconsNeverThumbnails.MouseLeave, DisplayFileIconOnThumbnails.MouseLeave, DisplayFileTypeInformationOnFolderTips.MouseLeave, HideProtectedOSFiles.MouseLeave, ShowDriveLetters.MouseLeave, ShowPopupDescriptionForFolderAndDesktopItems.MouseLeave, ShowEncryptedOrCompressedNTFSFilesInColor.MouseLeave, UseSharingWizard.MouseLeave, IncreaseJumpListItems.MouseLeave, DisableAllBackgroundApps.MouseLeave, EnableStickers.MouseLeave, RemoveWindowsSpotlightLearnMore.MouseLeave, DisableWindowsStartupSound.MouseLeave, EnableAutomaticRegistryBackups.MouseLeave, IncreaseSystemRestorePointsFrequency.MouseLeave
         ' Placeholder shown while no supported tweak is under the pointer; InfoBar copies the same
         ' text.
         tooltip.Text = "目前没有任何内容可显示。只需将鼠标悬停在支持的调整上即可查看其描述。"
@@ -385,10 +385,10 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub CommandLink1_Click(sender As System.Object, e As System.EventArgs) Handles dism.Click
+    Private Sub dism_Click(sender As System.Object, e As System.EventArgs) Handles dism.Click
         Utils.RepairWindowsSystemImage(NotifyIcon1)
     End Sub
-    Private Sub LinkLabel7_LinkClicked_1(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+    Private Sub LinkLabel2_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Process.Start("https://profiles.example/in/developer")
 
     End Sub
@@ -397,17 +397,17 @@ Partial Public Class App1
         ' Only Online passes; Offline and Unknown both lead to the message.
         If SystemInformation.PowerStatus.PowerLineStatus = PowerLineStatus.Online Then
 
-            ' Wait is True, so the UI thread blocks until winsat exits, and WEI1 runs only after
+            ' Wait is True, so the UI thread blocks until winsat exits, and ShowWEIScore runs only after
             ' the assessment has finished.
             Shell("cmd.exe /c winsat formal -restart", AppWinStyle.NormalFocus, True)
-            WEI1()
+            ShowWEIScore()
 
         Else
             MsgBox("请插入系统并重试。只有在设备插入电源时才能计算 WEI。", MsgBoxStyle.Exclamation, "UWT 4")
         End If
     End Sub
 
-    Private Sub Button9_Click(sender As System.Object, e As System.EventArgs) Handles removesuffix.Click
+    Private Sub removesuffix_Click(sender As System.Object, e As System.EventArgs) Handles removesuffix.Click
 
         On Error Resume Next
         Dim str As String = "00000000"

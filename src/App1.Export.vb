@@ -3,21 +3,21 @@ Partial Public Class App1
     Inherits Form
 
     Private Sub showsuffix_Click(sender As Object, e As EventArgs) Handles showsuffix.Click
-        Dim untr As String = "19000000"
-        Dim sheit As Byte() = New Byte(untr.Length \ 2 - 1) {}
+        Dim linkHex As String = "19000000"
+        Dim linkBytes As Byte() = New Byte(linkHex.Length \ 2 - 1) {}
         ' Each pair of hex digits is parsed into one byte at index i \ 2.
-        For i As Integer = 0 To untr.Length - 3 Step 2
-            Dim spe As Byte = Byte.Parse(untr.Substring(i, 2), System.Globalization.NumberStyles.AllowHexSpecifier)
-            sheit(i \ 2) = spe
+        For i As Integer = 0 To linkHex.Length - 3 Step 2
+            Dim linkByte As Byte = Byte.Parse(linkHex.Substring(i, 2), System.Globalization.NumberStyles.AllowHexSpecifier)
+            linkBytes(i \ 2) = linkByte
         Next
         ' Eight hex characters give a four-byte array (8 \ 2 - 1 = 3 is the upper bound). The loop
         ' stops at Length - 3, so it visits i = 0, 2 and 4 only, and the fourth byte keeps its
         ' default of zero.
-        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).SetValue("Link", sheit, Microsoft.Win32.RegistryValueKind.Binary)
+        My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).SetValue("Link", linkBytes, Microsoft.Win32.RegistryValueKind.Binary)
         ' Opening a LocalMachine key for writing throws if the process lacks write access there.
         ' In that case the current-user value above is already written and no balloon tip is
         ' shown.
-        My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).SetValue("Link", sheit, Microsoft.Win32.RegistryValueKind.Binary)
+        My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer", True).SetValue("Link", linkBytes, Microsoft.Win32.RegistryValueKind.Binary)
         ' The restart is skipped unless the option is ticked, so the new value may not be visible
         ' until Explorer or the system restarts.
         If RestartExpAfter.Checked = True Then
@@ -43,14 +43,11 @@ Partial Public Class App1
     End Sub
     Private Sub Export_Click(sender As Object, e As EventArgs) Handles Export.Click
         Dim saveas As New FolderBrowserDialog
-        ' The time is read when the button is clicked, not after the folder is chosen. The parts
-        ' are zero-padded and the hour carries the date, so each second gives its own name.
-        Dim hora As String = Now.ToString("yyyyMMddHH")
-        Dim minuto As String = Now.ToString("mm")
-        Dim segundo As String = Now.ToString("ss")
+        ' The time is read when the button is clicked, not after the folder is chosen. It is
+        ' zero-padded and carries the date, so each second gives its own name.
+        Dim stamp As String = Now.ToString("yyyyMMddHHmmss")
         If saveas.ShowDialog() = DialogResult.OK Then
-            Dim path As String = Nothing
-            path = saveas.SelectedPath & "\uwt_" & hora & minuto & segundo & ".ini"
+            Dim path As String = saveas.SelectedPath & "\uwt_" & stamp & ".ini"
             ' The Export* helpers below all read and write the file named by this field, so it
             ' must be set before any of them runs.
             exportname = path

@@ -84,18 +84,18 @@ Partial Public Class App1
         NotifyIcon1.ShowBalloonTip(5000, "成功！", "您已成功完成此操作！", ToolTipIcon.Info)
     End Sub
 
-    Private Sub first_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles first.ValueChanged
+    Private Sub first_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles first.ValueChanged
         ' Convert.ToInt32 on a Decimal rounds half to even: 12.5 becomes 12 and 13.5 becomes 14.
         ' The trackbar throws if the result falls outside its Minimum and Maximum, so both
         ' controls need matching ranges.
         firstbar.Value = Convert.ToInt32(first.Value)
     End Sub
 
-    Private Sub second_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles second.ValueChanged
+    Private Sub second_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles second.ValueChanged
         secondbar.Value = Convert.ToInt32(second.Value)
     End Sub
 
-    Private Sub third_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles third.ValueChanged
+    Private Sub third_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles third.ValueChanged
         thirdbar.Value = Convert.ToInt32(third.Value)
     End Sub
 
@@ -166,8 +166,8 @@ Partial Public Class App1
                 Dim TempColor As Color = ColorDialog.Color
                 ' Bytes are packed blue, green, red, so the DWORD is 0x00BBGGRR. Pure red (R=255,
                 ' G=0, B=0) gives "0000FF", which is 255.
-                Dim Preffix As String = String.Format("{0:X2}{1:X2}{2:X2}", TempColor.B, TempColor.G, TempColor.R)
-                My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\DWM", True).SetValue("AccentColorInactive", Convert.ToInt32(Preffix, 16), RegistryValueKind.DWord)
+                Dim bgrHex As String = String.Format("{0:X2}{1:X2}{2:X2}", TempColor.B, TempColor.G, TempColor.R)
+                My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\DWM", True).SetValue("AccentColorInactive", Convert.ToInt32(bgrHex, 16), RegistryValueKind.DWord)
 
                 ' The box is checked first, so ColorPrevalence is written as 1 here and the
                 ' inactive colour becomes visible.
@@ -260,7 +260,7 @@ Partial Public Class App1
         Utils.ViewWindowsExperienceIndex()
     End Sub
 
-    Private Sub Panel1_Paint(sender As Object, e As PaintEventArgs) Handles SplitContainer1.Paint
+    Private Sub SplitContainer1_Paint(sender As Object, e As PaintEventArgs) Handles SplitContainer1.Paint
         ' Both gradient ends use the same colour, so the result is a flat fill. The area filled is
         ' the form's client rectangle, not the painted control's bounds.
         Dim Color As Color = System.Drawing.ColorTranslator.FromHtml("#0B274E")
@@ -367,7 +367,7 @@ Partial Public Class App1
                 sidesecurity_LinkClicked()
                 TabControl1.SelectTab(1)
             Case "Microsoft Edge"
-                LinkLabel6_LinkClicked()
+                sideie_LinkClicked()
                 TabControl1.SelectTab(0)
             Case "Universal Apps"
                 sideunnamed_LinkClicked()

@@ -13,7 +13,7 @@ Partial Public Class App1
         systype.Text = If(Environment.Is64BitOperatingSystem, "64 位操作系统", "32 位操作系统")
         ram.Text = Math.Round(My.Computer.Info.TotalPhysicalMemory / 1073741824, 1) & " GB 内存 (RAM)"
         username.Text = Environment.UserName
-        WEI1()
+        ShowWEIScore()
         'Favorites
         PrepareList()
         LoadFav()
@@ -132,7 +132,7 @@ Partial Public Class App1
 
     ''' <summary>
     ''' Home Page, bug reports and support all go to the program's page, which the update check
-    ''' also opens. (sideie already owns a Sub named LinkLabel6_LinkClicked.)
+    ''' also opens.
     ''' </summary>
     Private Sub LinkLabel5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked, LinkLabel6.LinkClicked, LinkLabel10.LinkClicked
         Process.Start("http://www.downloads.example/ultimate-windows-tweaker-4-windows-10")

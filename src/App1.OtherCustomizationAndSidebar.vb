@@ -87,25 +87,25 @@ Partial Public Class App1
     ''' Scroll fires only when the user moves the slider, so this keeps the box in step while
     ''' dragging.
     ''' </summary>
-    Private Sub TrackBar11_Scroll(sender As Object, e As EventArgs) Handles minthumbnail.Scroll
+    Private Sub minthumbnail_Scroll(sender As Object, e As EventArgs) Handles minthumbnail.Scroll
         slide1.Text = CStr(minthumbnail.Value)
     End Sub
-    Private Sub TrackBar2_Scroll(sender As Object, e As EventArgs) Handles topmargin.Scroll
+    Private Sub topmargin_Scroll(sender As Object, e As EventArgs) Handles topmargin.Scroll
         slide2.Text = CStr(topmargin.Value)
     End Sub
-    Private Sub TrackBar3_Scroll(sender As Object, e As EventArgs) Handles bottommargin.Scroll
+    Private Sub bottommargin_Scroll(sender As Object, e As EventArgs) Handles bottommargin.Scroll
         slide3.Text = CStr(bottommargin.Value)
     End Sub
-    Private Sub TrackBar4_Scroll(sender As Object, e As EventArgs) Handles leftmargin.Scroll
+    Private Sub leftmargin_Scroll(sender As Object, e As EventArgs) Handles leftmargin.Scroll
         slide4.Text = CStr(leftmargin.Value)
     End Sub
-    Private Sub TrackBar5_Scroll(sender As Object, e As EventArgs) Handles rightmargin.Scroll
+    Private Sub rightmargin_Scroll(sender As Object, e As EventArgs) Handles rightmargin.Scroll
         slide5.Text = CStr(rightmargin.Value)
     End Sub
-    Private Sub TrackBar7_Scroll(sender As Object, e As EventArgs) Handles maxthumbnail.Scroll
+    Private Sub maxthumbnail_Scroll(sender As Object, e As EventArgs) Handles maxthumbnail.Scroll
         slide11.Text = CStr(maxthumbnail.Value)
     End Sub
-    Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles delaytime.Scroll
+    Private Sub delaytime_Scroll(sender As Object, e As EventArgs) Handles delaytime.Scroll
         val.Text = CStr(delaytime.Value)
     End Sub
     ''' <summary>
@@ -234,7 +234,7 @@ Partial Public Class App1
         TabControl1.TabPages.Add(Security)
         TabControl1.TabPages.Add(Privacy)
     End Sub
-    Sub LinkLabel2_LinkClicked() Handles sideadditional.LinkClicked
+    Sub sideadditional_LinkClicked() Handles sideadditional.LinkClicked
         Button5.Visible = True
         Button3.Visible = True
         Button1.Visible = True
@@ -268,7 +268,7 @@ Partial Public Class App1
             slideshowdura.Enabled = False
         End If
     End Sub
-    Sub LinkLabel6_LinkClicked() Handles sideie.LinkClicked
+    Sub sideie_LinkClicked() Handles sideie.LinkClicked
         Button5.Visible = True
         Button3.Visible = True
         Button1.Visible = True

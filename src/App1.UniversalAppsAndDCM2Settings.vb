@@ -128,18 +128,18 @@ Partial Public Class App1
     End Sub
 
     Private Sub disableAnimations_Click(sender As Object, e As EventArgs) Handles disableAnimations.Click
-        Binaria()
+        ClearAnimationsBit()
         ' A balloon tip appears only while its NotifyIcon is visible, so the icon is shown first.
         NotifyIcon1.Visible = True
         NotifyIcon1.ShowBalloonTip(10000, "成功！", "要查看更改，您需要退出帐户然后登录。", ToolTipIcon.Info)
     End Sub
 
     ''' <summary>
-    ''' This mirrors disableAnimations_Click, calling Binaria1 instead of Binaria. The user still
+    ''' This mirrors disableAnimations_Click, calling SetAnimationsBit instead of ClearAnimationsBit. The user still
     ''' has to sign out and back in to see the change.
     ''' </summary>
     Private Sub enableAnimations_Click(sender As Object, e As EventArgs) Handles enableAnimations.Click
-        Binaria1()
+        SetAnimationsBit()
         NotifyIcon1.Visible = True
         NotifyIcon1.ShowBalloonTip(10000, "成功！", "要查看更改，您需要退出帐户然后登录。", ToolTipIcon.Info)
     End Sub
@@ -156,15 +156,14 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles OEMInfo.Click
+    Private Sub OEMInfo_Click(sender As Object, e As EventArgs) Handles OEMInfo.Click
         OEM.Show()
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         ' DoWork runs on a thread-pool thread, so nothing reached from CheckForUpdates may touch
         ' form controls directly.
-        Dim apply As New Apply1
-        apply.CheckForUpdates()
+        Call New Maintenance().CheckForUpdates()
     End Sub
 
     ''' <summary>
@@ -224,7 +223,7 @@ Partial Public Class App1
 
 
 
-    Private Sub sidesysinfo_Paint(sender As Object, e As PaintEventArgs) Handles os.Paint
+    Private Sub os_Paint(sender As Object, e As PaintEventArgs) Handles os.Paint
         ControlPaint.Dark(Color.Black, 50)
     End Sub
 

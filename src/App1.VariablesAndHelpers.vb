@@ -13,8 +13,6 @@ Partial Public Class App1
 
 #Region "Variables"
 
-    Dim WM_PAINT As Integer = &HF
-
     Dim shelltraywnd As Integer = FindWindowEx(0, 0, "shell_traywnd", Nothing)
     Dim traynotifywnd As Integer = FindWindowEx(shelltraywnd, 0, "traynotifywnd", Nothing)
     Dim trayclockwclass As Integer = FindWindowEx(traynotifywnd, 0, "trayclockwclass", Nothing)
@@ -57,7 +55,7 @@ Partial Public Class App1
     End Sub
 
     'below module handles WEI in windows 10
-    Private Sub WEI1()
+    Private Sub ShowWEIScore()
         Dim counter As Integer = 0
         Dim R_file As String
 
@@ -89,7 +87,7 @@ Partial Public Class App1
         End Try
     End Sub
 
-    Private Sub Binaria()
+    Private Sub ClearAnimationsBit()
         Dim strPath As String = "HKEY_CURRENT_USER\Control Panel\Desktop"
         Dim strValue As String = "UserPreferencesMask"
         Dim arrBytes As Byte() = CType(My.Computer.Registry.GetValue(strPath, strValue, Nothing), Byte())
@@ -98,11 +96,11 @@ Partial Public Class App1
         arrBytes(4) = arrBytes(4) And Not 2
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", arrBytes)
     End Sub
-    Private Sub Binaria1()
+    Private Sub SetAnimationsBit()
         Dim strPath As String = "HKEY_CURRENT_USER\Control Panel\Desktop"
         Dim strValue As String = "UserPreferencesMask"
         Dim arrBytes As Byte() = CType(My.Computer.Registry.GetValue(strPath, strValue, Nothing), Byte())
-        ' Sets the same &H2 bit that Binaria clears, e.g. &H10 becomes &H12. It has the same
+        ' Sets the same &H2 bit that ClearAnimationsBit clears, e.g. &H10 becomes &H12. It has the same
         ' length and null preconditions.
         arrBytes(4) = arrBytes(4) Or 2
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", arrBytes)

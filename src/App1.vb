@@ -38,19 +38,6 @@ Partial Public Class App1
     Private Shared Function BrandingFormatString(ByVal format As String) As String
     End Function
 
-    ''' <summary>
-    ''' Each Process keeps a native handle once it has been queried. Dispose every element when
-    ''' finished with it. Properties such as MainModule throw for processes that have already exited
-    ''' or that cannot be accessed.
-    ''' </summary>
-    Dim myProcesses() As Process
-    Dim myProcess As Process
-    ' Windows Messages
-
-    ' Container handles
-
-    Dim bca As String
-
     Dim exportname As String
     ''' <summary>
     ''' This container holds the form's non-visual components. It stays Nothing until it is created,

@@ -5,7 +5,7 @@ Imports Microsoft.Win32
 ''' on Apply.
 ''' </summary>
 Public Class OEM
-    Private Sub close_Click(sender As Object, e As EventArgs) Handles close1.Click
+    Private Sub close1_Click(sender As Object, e As EventArgs) Handles close1.Click
         Close()
     End Sub 'Close Form
     ''' <summary>

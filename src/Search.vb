@@ -54,8 +54,7 @@ Public Class Search
     End Sub
 
     Private Sub SearchForWord(ByVal word As String)
-        Dim first As Boolean = True
-        Dim first2 As Boolean = True
+        Dim slotNeeded As Boolean = True
         Dim myCtrl As Control
         myCtrl = App1.GetNextControl(App1, True)
         While Not myCtrl Is Nothing
@@ -71,21 +70,17 @@ Public Class Search
                 ' empty.
                 If ctrlText.ToLower.Contains(word.ToLower) Or tooltip.ToLower.Contains(word.ToLower) Then
 
-                    If first Then
-                        first = False
-                    End If
-
-                    ' Stores the caption in the first free slot. first2 stops after one insert and
+                    ' Stores the caption in the first free slot. slotNeeded stops after one insert and
                     ' is reset for the next control. Duplicate captions are listed once per
                     ' control.
                     For i As Integer = 0 To 100
-                        If first2 Then
+                        If slotNeeded Then
                             ' In VB, comparing a String to Nothing is also true for "", so a slot
                             ' holding an empty caption counts as free.
                             If foundItems(i) = Nothing Then
                                 foundItems(i) = ctrlText
                                 ListBox1.Items.Add(foundItems(i))
-                                first2 = False
+                                slotNeeded = False
                             End If
                         End If
                     Next
@@ -95,7 +90,7 @@ Public Class Search
                 End If
             End If
 
-            first2 = True
+            slotNeeded = True
             myCtrl = App1.GetNextControl(myCtrl, True)
         End While
 
@@ -202,7 +197,7 @@ Public Class Search
                 App1.sidesecurity_LinkClicked()
                 App1.TabControl1.SelectTab(1)
             Case "Internet Explorer"
-                App1.LinkLabel6_LinkClicked()
+                App1.sideie_LinkClicked()
                 App1.TabControl1.SelectTab(0)
             Case "Universal Apps"
                 App1.sideunnamed_LinkClicked()
@@ -217,18 +212,18 @@ Public Class Search
                 App1.sideunnamed_LinkClicked()
                 App1.TabControl1.SelectTab(3)
             Case "Microsoft Edge"
-                App1.LinkLabel6_LinkClicked()
+                App1.sideie_LinkClicked()
                 App1.TabControl1.SelectTab(0)
             Case "Other"
                 App1.sidecustomiza_LinkClicked()
                 App1.TabControl1.SelectTab(5)
             Case "Troubleshooting UWT"
-                App1.LinkLabel2_LinkClicked()
+                App1.sideadditional_LinkClicked()
                 App1.TabControl1.SelectTab(1)
             Case "About"
                 App1.sideabout_LinkClicked()
             Case Else
-                App1.LinkLabel2_LinkClicked() 'system info
+                App1.sideadditional_LinkClicked() 'system info
                 App1.TabControl1.SelectTab(0)
         End Select
 

@@ -39,7 +39,7 @@ Public Class Utils
     ''' 创建系统还原点
     ''' </summary>
     Public Shared Sub CreateSystemRestorePoint()
-        Apply1.CreateSystemRestorePoint()
+        Maintenance.CreateSystemRestorePoint()
     End Sub
 
     ''' <summary>

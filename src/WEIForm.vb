@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Drawing.Drawing2D
 
 Public Class WEIForm
-    Private Sub WEI_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub WEIForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         myFunction()
     End Sub
 

@@ -194,7 +194,7 @@ Public Class LoadAndHandlerTests
     <Fact>
     Public Sub WebLinksOpenTheirPagesThroughProcessStart()
         Dim cases As (Action, String)() = {
-            (Sub() ClickLink(App.LinkLabel1), "LinkLabel1_LinkClicked"), (Sub() ClickLink(App.LinkLabel2), "LinkLabel7_LinkClicked_1"),
+            (Sub() ClickLink(App.LinkLabel1), "LinkLabel1_LinkClicked"), (Sub() ClickLink(App.LinkLabel2), "LinkLabel2_LinkClicked"),
             (Sub() ClickLink(App.LinkLabel5), "LinkLabel5_LinkClicked"), (Sub() ClickLink(App.LinkLabel6), "LinkLabel5_LinkClicked"),
             (Sub() ClickLink(App.LinkLabel10), "LinkLabel5_LinkClicked"), (Sub() Raise(App.Label21, "OnClick"), "Label21_Click"),
             (Sub() Raise(App.PictureBox3, "OnClick"), "Label21_Click")}

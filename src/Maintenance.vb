@@ -1,11 +1,6 @@
 Imports System.Net
 
-Partial Public Class App1
-    Inherits Form
-
-End Class
-
-Public Class Apply1
+Public Class Maintenance
 
     ''' <summary>
     ''' Opens the System Properties protection page; no restore point is created here.
@@ -18,9 +13,8 @@ Public Class Apply1
         Try
             If My.Computer.Network.IsAvailable Then
                 App1.NotifyIcon1.ShowBalloonTip(6000, "请稍候...", "在我们检查更新之前，您可以继续使用 UWT。", ToolTipIcon.Info)
-                ' 3072 is the SecurityProtocolType value for TLS 1.2. Assigning it replaces the
-                ' process-wide protocol setting before the HTTPS download.
-                ServicePointManager.SecurityProtocol = CType(3072, SecurityProtocolType)
+                ' TLS 1.2 replaces the process-wide protocol setting before the HTTPS download.
+                ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
                 ' True overwrites a copy left behind by an earlier check that failed before its delete.
                 My.Computer.Network.DownloadFile("https://www.downloads.example/uwt5.txt", "C:\uwt4.txt", "", "", False, 100000, True)
                 Dim text As String = My.Computer.FileSystem.ReadAllText("C:\uwt4.txt")
