@@ -115,9 +115,8 @@ Public Class Search
     End Sub
 
     Private Sub Search_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim c As Control = searchText
         Dim txt As String = "在此处输入..."
-        SendMessage(c.Handle, &H1501, 0, txt)
+        SendMessage(searchText.Handle, &H1501, 0, txt)
 
         Me.ActiveControl = Label1
 

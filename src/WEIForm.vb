@@ -3,7 +3,7 @@ Imports System.Drawing.Drawing2D
 
 Public Class WEIForm
     Private Sub WEIForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        myFunction()
+        LoadScores()
     End Sub
 
     Private Sub WEIForm_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
@@ -13,7 +13,7 @@ Public Class WEIForm
         End Using
     End Sub
 
-    Function myFunction()
+    Sub LoadScores()
         ' Any failure here (missing folder, missing element, unparsable number) skips to the next
         ' statement, so labels not yet set keep their designer text.
         On Error Resume Next
@@ -28,7 +28,7 @@ Public Class WEIForm
         Dim orderedFiles = files.OrderByDescending(Function(f) f.LastWriteTime)
         ' With no formal assessment file, every label keeps its designer default.
         If orderedFiles.Count = 0 Then
-            Return Nothing
+            Return
         End If
 
         Dim newestFile = orderedFiles.First()
@@ -37,7 +37,6 @@ Public Class WEIForm
 
         Dim xmlDoc As XDocument = XDocument.Load(newestFile.FullName)
 
-        Dim SystemScore As XElement = xmlDoc.Descendants("SystemScore").First
         Dim MemoryScore As XElement = xmlDoc.Descendants("MemoryScore").First
         Memory.Text = MemoryScore.Value
         Dim ProcessorScore As XElement = xmlDoc.Descendants("CpuScore").First
@@ -70,29 +69,28 @@ Public Class WEIForm
         ' After sorting, item 0 is the lowest subscore. On a tie, the first matching row wins, in
         ' the order processor, memory, graphics, disk, gaming.
         If SubScores.Item(0) = ProcessorValue Then 'Sets base score to where the lowest subscore is
-            ' Adding the width's text to numbers gives a numeric sum, not a joined string. With
-            ' Processor at X 230 and width 55, the label moves to X 290 (230 + 55 + 5) on the
+            ' With Processor at X 230 and width 55, the label moves to X 290 (230 + 55 + 5) on the
             ' processor row.
-            Me.baseScore.Location = New Point(Math.Round(Me.Processor.Location.X + Me.Processor.Size.Width.ToString + 5), Me.Processor.Location.Y)
+            Me.baseScore.Location = New Point(Me.Processor.Location.X + Me.Processor.Size.Width + 5, Me.Processor.Location.Y)
         ElseIf SubScores.Item(0) = MemoryValue Then
-            Me.baseScore.Location = New Point(Math.Round(Me.Memory.Location.X + Me.Memory.Size.Width.ToString + 5), Me.Memory.Location.Y)
+            Me.baseScore.Location = New Point(Me.Memory.Location.X + Me.Memory.Size.Width + 5, Me.Memory.Location.Y)
         ElseIf SubScores.Item(0) = GraphicsValue Then
-            Me.baseScore.Location = New Point(Math.Round(Me.Graphics.Location.X + Me.Graphics.Size.Width.ToString + 5), Me.Graphics.Location.Y)
+            Me.baseScore.Location = New Point(Me.Graphics.Location.X + Me.Graphics.Size.Width + 5, Me.Graphics.Location.Y)
         ElseIf SubScores.Item(0) = PrimaryHardDriveValue Then
-            Me.baseScore.Location = New Point(Math.Round(Me.PrimaryHardDrive.Location.X + Me.PrimaryHardDrive.Size.Width.ToString + 5), Me.PrimaryHardDrive.Location.Y)
+            Me.baseScore.Location = New Point(Me.PrimaryHardDrive.Location.X + Me.PrimaryHardDrive.Size.Width + 5, Me.PrimaryHardDrive.Location.Y)
         ElseIf SubScores.Item(0) = DesktopGraphicsValue Then
-            Me.baseScore.Location = New Point(Math.Round(Me.DesktopGraphics.Location.X + Me.DesktopGraphics.Size.Width.ToString + 5), Me.DesktopGraphics.Location.Y)
+            Me.baseScore.Location = New Point(Me.DesktopGraphics.Location.X + Me.DesktopGraphics.Size.Width + 5, Me.DesktopGraphics.Location.Y)
         End If
         Me.baseScore.Text = "Base Score"
 
-    End Function
+    End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The assessment is only started on mains power.
         If SystemInformation.PowerStatus.PowerLineStatus = System.Windows.Forms.PowerLineStatus.Online Then
             ' Waits for winsat to exit before reloading, so the form does not respond meanwhile.
             Shell("cmd.exe /c winsat formal -restart", AppWinStyle.NormalFocus, True)
-            myFunction()
+            LoadScores()
         Else
             MsgBox("请插入系统并重试。只有在设备插入电源时才能计算 WEI。", vbExclamation, "UWT 4")
         End If
