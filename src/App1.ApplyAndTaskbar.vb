@@ -11,7 +11,7 @@ Partial Public Class App1
     ''' so reading also leaves empty keys behind. There is no error handler, so a missing parent key
     ''' that OpenSubKey returns as Nothing throws out of this method.
     ''' </summary>
-    Public Sub SIETab()
+    Public Sub LoadIESettings()
         ' When Start Page is absent, the box shows the literal text "Error".
         homepage.Text = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\Main", True).GetValue("Start Page", "Error")
         If My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer", True).CreateSubKey("CaretBrowsing").GetValue("EnableOnStartup", 0) = 1 Then enablecaret.Checked = True

@@ -4,10 +4,6 @@ Imports System.Threading.Thread
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
 
-#Region "Declarations"
-
-#End Region
-
 #Region "Tabs"
 
 #Region "Windows 10 Save Feature"
@@ -73,9 +69,8 @@ Partial Public Class App1
         If RestoreWindows10StyledCM.Checked Then
             ' CreateSubKey builds both the CLSID key and InprocServer32 in one call when they are
             ' absent.
-            Dim InstallLocation As RegistryKey = Locations.HKCUCLSID.CreateSubKey("{86ca1aa0-34aa-4e8b-a509-50c905bae2a2}\InprocServer32")
             ' An empty name addresses the key's default value, which is set to an empty string.
-            InstallLocation.SetValue("", "")
+            Locations.HKCUCLSID.CreateSubKey("{86ca1aa0-34aa-4e8b-a509-50c905bae2a2}\InprocServer32").SetValue("", "")
         Else
             ' Removes the whole CLSID key, InprocServer32 included. The False argument keeps a
             ' missing key from raising an error.
@@ -168,18 +163,18 @@ Partial Public Class App1
 
 #End Region
 
-#Region "ThisPC Tab"
+#Region "ThisPC, Universal Apps and Desktop Context Menu 2 Tabs"
 
     Public Sub TabThisPC()
-        thispcapply_Click()
+        ApplyThisPC()
     End Sub
 
     Public Sub TabUniversalApps()
-        modernclick_Click()
+        ApplyUniversalApps()
     End Sub
 
     Public Sub TabDCM2()
-        contextmenu2apply_Click()
+        ApplyDesktopContextMenu2()
     End Sub
 
 #End Region

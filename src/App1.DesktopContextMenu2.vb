@@ -8,7 +8,7 @@ Imports System.Runtime.CompilerServices
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
 
-    Private Sub contextmenu2apply_Click()
+    Private Sub ApplyDesktopContextMenu2()
         ' A statement that throws is skipped and the rest still runs, for example SetValue on a
         ' key OpenSubKey could not open, or a write without administrator rights. The balloon at
         ' the end is shown either way.
@@ -22,8 +22,8 @@ Partial Public Class App1
         ' snapshot, not the live value that defenderKey updates. CreateSubKey makes sure the
         ' WindowsDefender key exists, so GetValue can fall back to "". This also creates the key
         ' when every box is cleared; the delete near the end removes it again.
-        Dim defenderSubCommands As String = Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").GetValue("SubCommands", "")
-        Dim defenderKey As RegistryKey = Me.Locations.DesktopBackgroundShell.OpenSubKey("WindowsDefender", True)
+        Dim defenderSubCommands As String = Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").GetValue("SubCommands", "")
+        Dim defenderKey As RegistryKey = Locations.DesktopBackgroundShell.OpenSubKey("WindowsDefender", True)
         'Windows Defender
         If wdopen.Checked = True Then
 
@@ -38,9 +38,9 @@ Partial Public Class App1
             ' Every checked command rewrites the parent cascade key with the same Icon and
             ' MUIVerb. CreateSubKey opens the key when it already exists, so repeating it changes
             ' nothing. MUIVerb is the label of the cascading entry.
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
 
             ' Contains is a substring test. It works as a membership check only while no command
             ' name is part of another. That holds for the five WD- names, and any new name must
@@ -76,9 +76,9 @@ Partial Public Class App1
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Settings").CreateSubKey("command").SetValue("", "explorer.exe ms-settings:windowsdefender", RegistryValueKind.String)
 
 
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
 
             If defenderSubCommands.Contains("WD-Settings") Then
             Else
@@ -100,12 +100,12 @@ Partial Public Class App1
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Update").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
             ' The executable path is quoted because it contains a space; the switch after it
             ' selects the action.
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Update").CreateSubKey("command").SetValue("", Chr(34) & "C:\Program Files\Windows Defender\MSASCui.exe" & Chr(34) & " -Update", RegistryValueKind.String)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-Update").CreateSubKey("command").SetValue("", ControlChars.Quote & "C:\Program Files\Windows Defender\MSASCui.exe" & ControlChars.Quote & " -Update", RegistryValueKind.String)
 
 
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
             If defenderSubCommands.Contains("WD-Update") Then
             Else
                 If defenderKey.GetValue("SubCommands") = "" Then
@@ -123,12 +123,12 @@ Partial Public Class App1
         If wdquickscan.Checked = True Then
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-QuickScan").SetValue("", "Quick Scan", RegistryValueKind.String)
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-QuickScan").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-QuickScan").CreateSubKey("command").SetValue("", Chr(34) & "C:\Program Files\Windows Defender\MSASCui.exe" & Chr(34) & " -QuickScan", RegistryValueKind.String)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-QuickScan").CreateSubKey("command").SetValue("", ControlChars.Quote & "C:\Program Files\Windows Defender\MSASCui.exe" & ControlChars.Quote & " -QuickScan", RegistryValueKind.String)
 
 
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
 
             If defenderSubCommands.Contains("WD-QuickScan") Then
             Else
@@ -148,11 +148,11 @@ Partial Public Class App1
 
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-FullScan").SetValue("", "Full Scan", RegistryValueKind.String)
             My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-FullScan").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
-            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-FullScan").CreateSubKey("command").SetValue("", Chr(34) & "C:\Program Files\Windows Defender\MSASCui.exe" & Chr(34) & " -FullScan", RegistryValueKind.String)
+            My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\CommandStore\Shell", True).CreateSubKey("WD-FullScan").CreateSubKey("command").SetValue("", ControlChars.Quote & "C:\Program Files\Windows Defender\MSASCui.exe" & ControlChars.Quote & " -FullScan", RegistryValueKind.String)
 
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
-            Me.Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender")
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("Icon", "%ProgramFiles%\Windows Defender\EppManifest.dll", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey("WindowsDefender").SetValue("MUIVerb", "Windows Defender", RegistryValueKind.String)
 
             If defenderSubCommands.Contains("WD-FullScan") Then
             Else
@@ -200,7 +200,7 @@ Partial Public Class App1
         If wdopen.Checked = False And wdsettings.Checked = False And wdupdate.Checked = False And wdquickscan.Checked = False And wdfullscan.Checked = False Then
             ' With nothing checked, the whole desktop cascade is removed; False means a missing
             ' key raises no error. The WD- verbs under CommandStore are left in place.
-            Me.Locations.DesktopBackgroundShell.DeleteSubKeyTree("WindowsDefender", False)
+            Locations.DesktopBackgroundShell.DeleteSubKeyTree("WindowsDefender", False)
         End If
 
         ' A shell verb with an "Extended" value is shown only on Shift+right-click. Deleting the
@@ -239,7 +239,7 @@ Partial Public Class App1
         ' %1 is quoted so that paths with spaces reach takeown and icacls whole. With "&&", icacls
         ' runs only when takeown succeeds, and it then grants the Administrators group full
         ' control.
-        Dim TakeOwnCom As String = "cmd.exe /c takeown /f " & Chr(34) & "%1" & Chr(34) & " && icacls " & Chr(34) & "%1" & Chr(34) & " /grant administrators:F"
+        Dim TakeOwnCom As String = "cmd.exe /c takeown /f " & ControlChars.Quote & "%1" & ControlChars.Quote & " && icacls " & ControlChars.Quote & "%1" & ControlChars.Quote & " /grant administrators:F"
 
         If addtakeownership.Checked = True Then
             ' The verb key is named RunAs so the shell starts the command elevated, which takeown
@@ -296,15 +296,15 @@ Partial Public Class App1
 
         ' GetSubKeyNames returns a string array; registry names are not case-sensitive, so
         ' neither is Contains here.
-        If Me.Locations.DesktopBackgroundShell.GetSubKeyNames.Contains(SelectedDriveDesktopBackgroundShell, StringComparer.OrdinalIgnoreCase) Then
+        If Locations.DesktopBackgroundShell.GetSubKeyNames.Contains(SelectedDriveDesktopBackgroundShell, StringComparer.OrdinalIgnoreCase) Then
             NotifyIcon1.ShowBalloonTip(5000, "信息", "它已经固定在那里了。", ToolTipIcon.Info)
         Else
             ' Not yet pinned to the desktop background menu
-            Me.Locations.DesktopBackgroundShell.CreateSubKey(SelectedDriveDesktopBackgroundShell).CreateSubKey("Command").SetValue("", "explorer.exe " + Chr(34) & SelectedDriveDesktop & Chr(34))
+            Locations.DesktopBackgroundShell.CreateSubKey(SelectedDriveDesktopBackgroundShell).CreateSubKey("Command").SetValue("", "explorer.exe " + ControlChars.Quote & SelectedDriveDesktop & ControlChars.Quote)
             ' No default value is set, so the key name itself is the menu text. The number after
             ' the comma in Icon is an index into the icons of Shell32.dll.
-            Me.Locations.DesktopBackgroundShell.CreateSubKey(SelectedDriveDesktopBackgroundShell).SetValue("Icon", systemdrive & "Windows\System32\Shell32.dll,8", RegistryValueKind.String)
-            Me.Locations.DesktopBackgroundShell.CreateSubKey(SelectedDriveDesktopBackgroundShell).SetValue("Position", positioncombo.SelectedItem, RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey(SelectedDriveDesktopBackgroundShell).SetValue("Icon", systemdrive & "Windows\System32\Shell32.dll,8", RegistryValueKind.String)
+            Locations.DesktopBackgroundShell.CreateSubKey(SelectedDriveDesktopBackgroundShell).SetValue("Position", positioncombo.SelectedItem, RegistryValueKind.String)
             NotifyIcon1.ShowBalloonTip(5000, "Success", "已成功固定该项目！", ToolTipIcon.Info)
         End If
 
@@ -318,10 +318,10 @@ Partial Public Class App1
         'Resetting
         Dim SelectedDriveDesktopBackgroundShell As String = drivescombo.SelectedItem.ToString.Substring(0, drivescombo.SelectedItem.ToString.IndexOf("\")) + ")"
 
-        If Not Me.Locations.DesktopBackgroundShell.GetSubKeyNames.Contains(SelectedDriveDesktopBackgroundShell, StringComparer.OrdinalIgnoreCase) Then
+        If Not Locations.DesktopBackgroundShell.GetSubKeyNames.Contains(SelectedDriveDesktopBackgroundShell, StringComparer.OrdinalIgnoreCase) Then
             NotifyIcon1.ShowBalloonTip(5000, "信息", "无法删除，该项目不存在。", ToolTipIcon.Warning)
         Else
-            Me.Locations.DesktopBackgroundShell.DeleteSubKeyTree(SelectedDriveDesktopBackgroundShell, False)
+            Locations.DesktopBackgroundShell.DeleteSubKeyTree(SelectedDriveDesktopBackgroundShell, False)
             NotifyIcon1.ShowBalloonTip(5000, "Success", "已成功移除该项目！", ToolTipIcon.Info)
         End If
 

@@ -159,30 +159,30 @@ Partial Public Class App1
         ExportFun("RemoveDuplicateDrive=True", "RemoveDuplicateDrive=False", RemoveDuplicateDrive)
         ' "Null" is written when none of the four options is checked. Otherwise the first checked
         ' one in this order wins.
-        Dim selected As String = "Null"
+        Dim dragAndDrop As String = "Null"
         If DDdef.Checked Then
-            selected = "DDdef"
+            dragAndDrop = "DDdef"
         ElseIf DDcreateshort.Checked Then
-            selected = "DDcreateshort"
+            dragAndDrop = "DDcreateshort"
         ElseIf DDcopy.Checked Then
-            selected = "DDcopy"
+            dragAndDrop = "DDcopy"
         ElseIf DDmove.Checked Then
-            selected = "DDmove"
+            dragAndDrop = "DDmove"
         End If
-        My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "DragAndDrop=" & selected, False)
+        My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "DragAndDrop=" & dragAndDrop, False)
         ' SelectedItem is Nothing when no item is selected, as at start: the value is then empty.
         My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "ComboBox3=" & ComboBox3.SelectedItem, False)
         ' "Null" is written when none of the three options is checked. The values written are
         ' lower-case forms of the control names.
-        Dim selected2 As String = "Null"
+        Dim duplicateDrive As String = "Null"
         If ThisPCFE.Checked Then
-            selected2 = "thispcfe"
+            duplicateDrive = "thispcfe"
         ElseIf QuickAccessFE.Checked Then
-            selected2 = "quickaccessfe"
+            duplicateDrive = "quickaccessfe"
         ElseIf DownloadsFE.Checked Then
-            selected2 = "downloadsfe"
+            duplicateDrive = "downloadsfe"
         End If
-        My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "DuplicateDrive=" & selected2, False)
+        My.Computer.FileSystem.WriteAllText(exportname, My.Computer.FileSystem.ReadAllText(exportname) & Environment.NewLine & "DuplicateDrive=" & duplicateDrive, False)
         ExportFun("ShowLibrariesBeforeThisPC=True", "ShowLibrariesBeforeThisPC=False", ShowLibrariesBeforeThisPC)
         ExportFun("ShowOneDriveInNavPane=True", "ShowOneDriveInNavPane=False", ShowOneDriveInNavPane)
         ExportFun("RemoveDoubleBlueArrows=True", "RemoveDoubleBlueArrows=False", RemoveDoubleBlueArrows)

@@ -39,21 +39,21 @@ Partial Public Class App1
 
         ' Only the first match wins, in the order listed. The test is case-sensitive, so the
         ' export must use these exact spellings, e.g. lowercase "thispcfe".
-        Dim ImportTempFile As String = My.Computer.FileSystem.ReadAllText(imp.FileName)
-        If ImportTempFile.Contains("DDdef") Then
+        Dim importText As String = My.Computer.FileSystem.ReadAllText(imp.FileName)
+        If importText.Contains("DDdef") Then
             DDdef.Checked = True
-        ElseIf ImportTempFile.Contains("DDcreateshort") Then
+        ElseIf importText.Contains("DDcreateshort") Then
             DDcreateshort.Checked = True
-        ElseIf ImportTempFile.Contains("DDcopy") Then
+        ElseIf importText.Contains("DDcopy") Then
             DDcopy.Checked = True
-        ElseIf ImportTempFile.Contains("DDmove") Then
+        ElseIf importText.Contains("DDmove") Then
             DDmove.Checked = True
         End If
-        If ImportTempFile.Contains("thispcfe") Then
+        If importText.Contains("thispcfe") Then
             ThisPCFE.Checked = True
-        ElseIf ImportTempFile.Contains("quickaccessfe") Then
+        ElseIf importText.Contains("quickaccessfe") Then
             QuickAccessFE.Checked = True
-        ElseIf ImportTempFile.Contains("downloadsfe") Then
+        ElseIf importText.Contains("downloadsfe") Then
             DownloadsFE.Checked = True
         End If
     End Sub
@@ -61,7 +61,7 @@ Partial Public Class App1
     Private Sub scrollbarwidth_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles scrollbarwidth.Scroll
         ' Scroll fires only on user moves. When the number box writes back to the bar, that change
         ' does not loop here again.
-        TextScrollWidth.Value = CDec(scrollbarwidth.Value)
+        TextScrollWidth.Value = scrollbarwidth.Value
     End Sub
 
     Private Sub resmonper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles resmonper.Click
@@ -202,11 +202,11 @@ Partial Public Class App1
     End Sub
 
     Private Sub TabPreShowDelay_Scroll(sender As Object, e As EventArgs) Handles TabPreShowDelay.Scroll
-        TextShowDelay.Value = CDec(TabPreShowDelay.Value)
+        TextShowDelay.Value = TabPreShowDelay.Value
     End Sub
 
     Private Sub TabPreHideDelay_Scroll(sender As Object, e As EventArgs) Handles TabPreHideDelay.Scroll
-        TextHideDelay.Value = CDec(TabPreHideDelay.Value)
+        TextHideDelay.Value = TabPreHideDelay.Value
     End Sub
 
     Private Sub setNotifDisplay_ValueChanged(sender As Object, e As EventArgs) Handles setNotifDisplay.ValueChanged

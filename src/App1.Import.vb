@@ -502,20 +502,20 @@ Partial Public Class App1
         ' Each bar keeps the value from the last matching line in the file.
         Dim contents() As String = System.IO.File.ReadAllLines(imp.FileName)
 
-        Dim State As String = ""
-        Dim State2 As String = ""
-        Dim State3 As String = ""
+        Dim firstbarValue As String = ""
+        Dim secondbarValue As String = ""
+        Dim thirdbarValue As String = ""
         For Each line As String In contents
             If line.Contains("firstbar=") Then
-                State = line.Split("=")(1)
+                firstbarValue = line.Split("=")(1)
 
             End If
             If line.Contains("secondbar=") Then
-                State2 = line.Split("=")(1)
+                secondbarValue = line.Split("=")(1)
 
             End If
             If line.Contains("thirdbar=") Then
-                State3 = line.Split("=")(1)
+                thirdbarValue = line.Split("=")(1)
 
             End If
         Next
@@ -523,9 +523,9 @@ Partial Public Class App1
         ' therefore stops the whole import here: the sections filled earlier keep their new
         ' values, and the later sections and the apply prompt never run. CInt rounds half to even,
         ' so "2.5" gives 2 and "3.5" gives 4. The decimal separator follows the current culture.
-        firstbar.Value = CInt(State)
-        secondbar.Value = CInt(State2)
-        thirdbar.Value = CInt(State3)
+        firstbar.Value = CInt(firstbarValue)
+        secondbar.Value = CInt(secondbarValue)
+        thirdbar.Value = CInt(thirdbarValue)
     End Sub
     Private Sub ImportUserAccounts()
         ImportFun("CheckBox1=True", CheckBox1)
@@ -540,45 +540,45 @@ Partial Public Class App1
         ImportFun("disablecad=True", disablecad)
 
         Dim contents() As String = System.IO.File.ReadAllLines(imp.FileName)
-        Dim State() As String
-        Dim State1 As String = ""
-        Dim State2 As String = ""
-        Dim State3 As String = ""
+        Dim parts() As String
+        Dim textBox1Value As String = ""
+        Dim richTextBox1Value As String = ""
+        Dim notificationsValue As String = ""
         For Each line As String In contents
 
             ' Keys are case-sensitive and differ from the control names (Textbox1 fills TextBox1).
             ' A value is taken only when the line splits into exactly two parts. A value
             ' containing '=' is skipped and the earlier value stays.
             If line.Contains("Textbox1=") Then
-                State = line.Split("=")
-                If State.Length = 2 Then
-                    State1 = State(1)
+                parts = line.Split("=")
+                If parts.Length = 2 Then
+                    textBox1Value = parts(1)
                 End If
             End If
 
             If line.Contains("Richtextbox1=") Then
-                State = line.Split("=")
-                If State.Length = 2 Then
-                    State2 = State(1)
+                parts = line.Split("=")
+                If parts.Length = 2 Then
+                    richTextBox1Value = parts(1)
                 End If
             End If
 
             If line.Contains("notificationsdisplay=") Then
-                State = line.Split("=")
+                parts = line.Split("=")
 
                 ' There is no length check here. Extra '=' segments are dropped, and only the
                 ' first part of the value is kept.
-                State3 = State(1)
+                notificationsValue = parts(1)
 
             End If
         Next
 
         ' When a key is absent, the box is set to an empty string rather than left unchanged.
-        TextBox1.Text = State1
-        RichTextBox1.Text = State2
+        TextBox1.Text = textBox1Value
+        RichTextBox1.Text = richTextBox1Value
         ' As with the performance bars, a missing notificationsdisplay line makes CInt("") throw
         ' and ends the import.
-        notificationsdisplay.Value = CInt(State3)
+        notificationsdisplay.Value = CInt(notificationsValue)
 
         ' The phrase is searched across the whole file, not under a key, so it selects BSOD even
         ' if it appears inside another key's value. Every other file selects "Automatically
@@ -663,29 +663,27 @@ Partial Public Class App1
         ImportFun("DoYouWantToCloseAllTabs=True", DoYouWantToCloseAllTabs)
         Dim contents() As String = System.IO.File.ReadAllLines(imp.FileName)
 
-        Dim State As String = ""
-        Dim State2 As String = ""
+        Dim hideDelay As String = ""
+        Dim showDelay As String = ""
         For Each line As String In contents
             If line.Contains("TabPreHideDelay=") Then
                 ' Each delay keeps the value from the last matching line. When a key is absent,
                 ' its string stays empty.
-                State = line.Split("=")(1)
+                hideDelay = line.Split("=")(1)
 
             End If
             If line.Contains("TabPreShowDelay=") Then
-                State2 = line.Split("=")(1)
+                showDelay = line.Split("=")(1)
 
             End If
         Next
         ' Each delay string feeds two controls. CInt rounds for the integer control, while CDec
         ' keeps the fraction for the text control: "1.5" gives 2 and 1.5. A missing key makes
         ' CInt("") throw before either control changes.
-        TabPreShowDelay.Value = CInt(State2)
-        ' TextShowDelay is filled from the same TabPreShowDelay string (State2), and TextHideDelay
-        ' from TabPreHideDelay (State).
-        TextShowDelay.Value = CDec(State2)
-        TabPreHideDelay.Value = CInt(State)
-        TextHideDelay.Value = CDec(State)
+        TabPreShowDelay.Value = CInt(showDelay)
+        TextShowDelay.Value = CDec(showDelay)
+        TabPreHideDelay.Value = CInt(hideDelay)
+        TextHideDelay.Value = CDec(hideDelay)
     End Sub
     Public Sub ImportUniversalUI()
         ImportFun("DisableLoginScreenBlur=True", DisableLoginScreenBlur)

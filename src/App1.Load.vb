@@ -19,7 +19,7 @@ Partial Public Class App1
         LoadFav()
         RestrictFeaturesUnsupportedByOS()
         resizeContextMenuSettings()
-        SIETab()
+        LoadIESettings()
         'Desktop Context Menu: the key names TabDCM writes
         detectContextMenuOption("Calculator", calculator, cbcalculator)
         detectContextMenuOption("Command Prompt", cmd1, cbcmd)
@@ -139,7 +139,7 @@ Partial Public Class App1
     End Sub
 
     Private Sub notificationsdisplay_ValueChanged(sender As Object, e As EventArgs) Handles notificationsdisplay.ValueChanged
-        setNotifDisplay.Value = CDec(notificationsdisplay.Value)
+        setNotifDisplay.Value = notificationsdisplay.Value
     End Sub
 
     'Desktop Context Menu: each position combo is enabled while its entry is ticked

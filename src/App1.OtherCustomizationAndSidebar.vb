@@ -16,11 +16,11 @@ Partial Public Class App1
         On Error Resume Next
         ' Opening HKLM for writing needs administrator rights. Without them this assignment is
         ' skipped and the variable stays Nothing, so the next line fails too and is skipped.
-        Dim HKLMCurrentVersionSystemRestore As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion", True)
+        Dim HKLMWindowsNTCurrentVersion As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion", True)
         ' The value is the least number of minutes between two restore points: checked writes 0,
         ' no wait, and cleared writes 1440, the 24 hours Windows waits by default. CreateSubKey
         ' opens SystemRestore if it exists or creates it if not.
-        HKLMCurrentVersionSystemRestore.CreateSubKey("SystemRestore").SetValue("SystemRestorePointCreationFrequency", If(IncreaseSystemRestorePointsFrequency.Checked = False, 1440, 0))
+        HKLMWindowsNTCurrentVersion.CreateSubKey("SystemRestore").SetValue("SystemRestorePointCreationFrequency", If(IncreaseSystemRestorePointsFrequency.Checked = False, 1440, 0))
         Dim HKLMControlSessionManager As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Session Manager", True)
         ' Checked writes 1 and cleared writes 0, under Configuration Manager, which is created if
         ' absent.
@@ -58,18 +58,18 @@ Partial Public Class App1
         Locations.HKCUExpAdv.SetValue("SharingWizardOn", If(UseSharingWizard.Checked = True, 1, 0))
     End Sub
     ''' <summary>
-    ''' Restores the thumbnail, margin and delay sliders to 200, 200, 16, 16, 16, 16 and 400. The
-    ''' strings are converted to Integer on assignment. Each value must lie within its slider's
-    ''' Minimum and Maximum, or the assignment throws, and this handler does not trap errors.
+    ''' Restores the thumbnail, margin and delay sliders to 200, 200, 16, 16, 16, 16 and 400. Each
+    ''' value must lie within its slider's Minimum and Maximum, or the assignment throws, and this
+    ''' handler does not trap errors.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        minthumbnail.Value = "200"
-        maxthumbnail.Value = "200"
-        topmargin.Value = "16"
-        bottommargin.Value = "16"
-        leftmargin.Value = "16"
-        rightmargin.Value = "16"
-        delaytime.Value = "400"
+        minthumbnail.Value = 200
+        maxthumbnail.Value = 200
+        topmargin.Value = 16
+        bottommargin.Value = 16
+        leftmargin.Value = 16
+        rightmargin.Value = 16
+        delaytime.Value = 400
         ' Setting Value in code does not raise Scroll, so the paired number boxes are set directly
         ' to the same defaults.
         slide1.Value = 200

@@ -337,13 +337,13 @@ Partial Public Class App1
         Locations.UWTRegistry.SetValue("ShowClosingPopup", If(DisableUWTClosingPopup.Checked, 0, 1))
         If integratetodesktop.Checked Then
             Locations.DesktopBackgroundShell.CreateSubKey("Ultimate Windows Tweaker").SetValue("Icon", Application.ExecutablePath)
-            Locations.DesktopBackgroundShell.CreateSubKey("Ultimate Windows Tweaker\Command").SetValue("", Chr(34) & Application.ExecutablePath & Chr(34))
+            Locations.DesktopBackgroundShell.CreateSubKey("Ultimate Windows Tweaker\Command").SetValue("", ControlChars.Quote & Application.ExecutablePath & ControlChars.Quote)
         Else
             Locations.DesktopBackgroundShell.DeleteSubKeyTree("Ultimate Windows Tweaker", False)
         End If
         ' The user's own Run key, beside the program's settings in HKCU.
         If runonstartup.Checked Then
-            Locations.HKCUCurrVersion.CreateSubKey("Run").SetValue("Ultimate Windows Tweaker", Chr(34) & Application.ExecutablePath & Chr(34))
+            Locations.HKCUCurrVersion.CreateSubKey("Run").SetValue("Ultimate Windows Tweaker", ControlChars.Quote & Application.ExecutablePath & ControlChars.Quote)
         Else
             Locations.HKCUCurrVersion.CreateSubKey("Run").DeleteValue("Ultimate Windows Tweaker", False)
         End If
@@ -359,7 +359,7 @@ Partial Public Class App1
         addToDesktopContextMenu("Calculator", calculator, cbcalculator, "calc.exe", "calc.exe")
         addToDesktopContextMenu("Command Prompt", cmd1, cbcmd, "cmd.exe", "cmd.exe")
         addToDesktopContextMenu("Command Prompt (Admin)", CMDAdmin, cbCmdAdmin, "cmd.exe", "powershell.exe -WindowStyle Hidden -Command ""Start-Process cmd.exe -Verb RunAs""")
-        addToDesktopContextMenu("Internet Explorer", iecontext, cbie, "iexplore.exe", Chr(34) & systemdrive & "Program Files\Internet Explorer\iexplore.exe" & Chr(34))
+        addToDesktopContextMenu("Internet Explorer", iecontext, cbie, "iexplore.exe", ControlChars.Quote & systemdrive & "Program Files\Internet Explorer\iexplore.exe" & ControlChars.Quote)
         addToDesktopContextMenu("Magnifier", magnifier, cbmagnifier, "magnify.exe", "magnify.exe")
         addToDesktopContextMenu("Narrator", narrator, cbnarrator, "narrator.exe", "narrator.exe")
         addToDesktopContextMenu("Notepad", notepad, cbnotepad, "notepad.exe", "notepad.exe")
@@ -371,7 +371,7 @@ Partial Public Class App1
         addToDesktopContextMenu("Resource Monitor", resmon, cbresmon, "resmon.exe", "resmon.exe")
         addToDesktopContextMenu("Snipping Tool", snipping, cbsnipping, "SnippingTool.exe", "SnippingTool.exe")
         addToDesktopContextMenu("Task Manager", taskmgr, cbtaskmgr, "taskmgr.exe", "taskmgr.exe")
-        addToDesktopContextMenu("Windows Media Player", wmp, cbwmp, "wmplayer.exe", Chr(34) & systemdrive & "Program Files\Windows Media Player\wmplayer.exe" & Chr(34))
+        addToDesktopContextMenu("Windows Media Player", wmp, cbwmp, "wmplayer.exe", ControlChars.Quote & systemdrive & "Program Files\Windows Media Player\wmplayer.exe" & ControlChars.Quote)
         addToDesktopContextMenu("System Restore", systemrestore, cbsystemrestore, "rstrui.exe", "rstrui.exe")
         ' Like Utils.CreateSystemRestorePoint, this opens the protection page to create one.
         addToDesktopContextMenu("Create Restore Point", createrestorecontext, cbcreatecontext, "rstrui.exe", "SystemPropertiesProtection.exe")

@@ -16,7 +16,7 @@ Partial Public Class App1
     End Sub
 
     '此电脑命名空间
-    Private Sub thispcapply_Click()
+    Private Sub ApplyThisPC()
         ' Errors are suppressed for the whole method, so any write that fails only skips that one
         ' statement. For example, without write access to HKEY_LOCAL_MACHINE, OpenSubKey returns
         ' Nothing and the chained call throws. The remaining entries are still processed and the
@@ -217,7 +217,7 @@ Partial Public Class App1
 
 
     'Metro UI
-    Private Sub modernclick_Click()
+    Private Sub ApplyUniversalApps()
         On Error Resume Next
         ' LogicalViewMode is written as 2 when the tiles box is ticked and 3 otherwise. It is
         ' written twice: once through the created path and once through a fresh open.

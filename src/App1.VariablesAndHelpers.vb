@@ -57,29 +57,28 @@ Partial Public Class App1
     'below module handles WEI in windows 10
     Private Sub ShowWEIScore()
         Dim counter As Integer = 0
-        Dim R_file As String
+        Dim recentFile As String
 
         Try
-            For Each R_file In Directory.GetFiles(systemdrive & "Windows\Performance\WinSAT\DataStore", "*Formal.Assessment (Recent).WinSAT.xml", SearchOption.TopDirectoryOnly)
+            For Each recentFile In Directory.GetFiles(systemdrive & "Windows\Performance\WinSAT\DataStore", "*Formal.Assessment (Recent).WinSAT.xml", SearchOption.TopDirectoryOnly)
                 counter += 1
-                Dim showWEI As String = XDocument.Load(R_file, LoadOptions.SetBaseUri) _
+                Dim recentScore As String = XDocument.Load(recentFile, LoadOptions.SetBaseUri) _
                 .Descendants(XName.Get("WinSPR", "")) _
                 .Select(Function(xml) xml.Descendants("SystemScore").SingleOrDefault.Value) _
                 .FirstOrDefault()
 
-                wei.Text = showWEI & " " & "Windows Experience Index"
+                wei.Text = recentScore & " " & "Windows Experience Index"
             Next
 
             ' The Initial assessment is read only when no Recent one exists. Within either loop,
             ' the last file found sets the label.
             If counter = 0 Then
-                For Each R_file2 As String In Directory.GetFiles(systemdrive & "Windows\Performance\WinSAT\DataStore", "*Formal.Assessment (Initial).WinSAT.xml", SearchOption.TopDirectoryOnly)
-                    counter = 0
-                    Dim showWEI2 As String = XDocument.Load(R_file2, LoadOptions.SetBaseUri) _
+                For Each initialFile As String In Directory.GetFiles(systemdrive & "Windows\Performance\WinSAT\DataStore", "*Formal.Assessment (Initial).WinSAT.xml", SearchOption.TopDirectoryOnly)
+                    Dim initialScore As String = XDocument.Load(initialFile, LoadOptions.SetBaseUri) _
                     .Descendants(XName.Get("WinSPR", "")) _
                     .Select(Function(xml2) xml2.Descendants("SystemScore").SingleOrDefault.Value) _
                     .FirstOrDefault()
-                    wei.Text = showWEI2 & " " & "Windows Experience Index"
+                    wei.Text = initialScore & " " & "Windows Experience Index"
                 Next
             End If
         Catch ex As Exception
@@ -88,20 +87,16 @@ Partial Public Class App1
     End Sub
 
     Private Sub ClearAnimationsBit()
-        Dim strPath As String = "HKEY_CURRENT_USER\Control Panel\Desktop"
-        Dim strValue As String = "UserPreferencesMask"
-        Dim arrBytes As Byte() = CType(My.Computer.Registry.GetValue(strPath, strValue, Nothing), Byte())
+        Dim arrBytes As Byte() = CType(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", Nothing), Byte())
         ' Clears only the &H2 bit of the fifth byte and keeps the others, e.g. &H12 becomes &H10.
         ' A missing value or one shorter than five bytes throws here.
         arrBytes(4) = arrBytes(4) And Not 2
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", arrBytes)
     End Sub
     Private Sub SetAnimationsBit()
-        Dim strPath As String = "HKEY_CURRENT_USER\Control Panel\Desktop"
-        Dim strValue As String = "UserPreferencesMask"
-        Dim arrBytes As Byte() = CType(My.Computer.Registry.GetValue(strPath, strValue, Nothing), Byte())
-        ' Sets the same &H2 bit that ClearAnimationsBit clears, e.g. &H10 becomes &H12. It has the same
-        ' length and null preconditions.
+        Dim arrBytes As Byte() = CType(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", Nothing), Byte())
+        ' Sets the same &H2 bit that ClearAnimationsBit clears, e.g. &H10 becomes &H12. It has the
+        ' same length and null preconditions.
         arrBytes(4) = arrBytes(4) Or 2
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Control Panel\Desktop", "UserPreferencesMask", arrBytes)
     End Sub
@@ -177,16 +172,16 @@ Partial Public Class App1
     ''' TabList. Entries are added at most once per call, even if several pages share that text.
     ''' </summary>
     Public Sub AddToListBox(ByVal item As String)
-        Dim flag = False
+        Dim found = False
 
         For Each Tab As TabPage In TabList
             If reqKey.GetValue(item, "").Equals(Tab.Text) Then
-                flag = True
+                found = True
             End If
         Next
 
 
-        If flag Then
+        If found Then
             ListView1.Items.Add(reqKey.GetValue(item, ""))
         End If
 
@@ -196,14 +191,14 @@ Partial Public Class App1
         Try
             ' A ReleaseId that is not numeric throws, and the group box keeps its designer size.
             If Convert.ToInt32(osv) <= 1703 Then
-                GroupBox17.Size = New Point(635, 105)
+                GroupBox17.Size = New Size(635, 105)
             End If
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub removeItems(name As TabPage)
-        TabList.Remove(name)
+    Private Sub removeItems(page As TabPage)
+        TabList.Remove(page)
     End Sub
     ''' <summary>
     ''' TabList is filled from the pages currently on TabControl1, so this must run before

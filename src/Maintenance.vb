@@ -21,7 +21,7 @@ Public Class Maintenance
                 ' Is the latest version? 
                 If text.Equals(My.Application.Info.Version.ToString) Then
                     MsgBox("您已使用最新版本！", MsgBoxStyle.Information)
-                ElseIf MsgBox("Ultimate Windows Tweaker " & My.Computer.FileSystem.ReadAllText("C:\uwt4.txt") & " 可供下载！" & Environment.NewLine & Environment.NewLine & "要更新吗？", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                ElseIf MsgBox("Ultimate Windows Tweaker " & text & " 可供下载！" & Environment.NewLine & Environment.NewLine & "要更新吗？", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     Process.Start("http://www.downloads.example/ultimate-windows-tweaker-4-windows-10")
                 End If
                 ' This is reached after either answer. Any earlier exception skips it.
