@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>
 ''' Apply (Button1) on the Performance, Privacy, Security, Additional, Desktop Context Menu and Other

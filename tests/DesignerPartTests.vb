@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>
 ''' The seven pages that InitializeComponentPart4 and Part5 lay out: each is shown by its sidebar
@@ -49,15 +48,15 @@ Public Class DesignerPartTests
     End Sub
 
     ''' <summary>
-    ''' Until the issue "Apply tweaks" lands, these pages' Tab routines are empty: Apply runs on the
-    ''' page, which stays shown under the caption its dispatch compares.
+    ''' Apply on these pages is dispatched by the tab caption: the page stays selected and "Applied"
+    ''' is set to 1.
     ''' </summary>
     <Theory>
     <InlineData("sideperformance", "Performance Tweaks")>
     <InlineData("sidesecurity", "Privacy")>
     <InlineData("sidesecurity", "Security Settings")>
     <InlineData("sideunnamed", "Desktop Context Menu")>
-    Public Sub ApplyOnAPageWhoseRoutineIsPendingIsDispatchedByItsCaption(link As String, caption As String)
+    Public Sub ApplyOnAPageIsDispatchedByItsCaptionAndMarksApplied(link As String, caption As String)
         Dim ourKey = "Software\Ultimate Windows Tweaker"
         Registry.CurrentUser.CreateSubKey(ourKey).SetValue("Applied", 0)
         Ui(Sub()

@@ -233,15 +233,15 @@ Public Class DialogTests
 
     Private Shared Function PluggedInDriver(real As Type) As Type
         If pluggedIn IsNot Nothing Then Return pluggedIn
-        Dim type = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName("PluggedIn"), Emit.AssemblyBuilderAccess.Run).DefineDynamicModule("PluggedIn").DefineType("PluggedInDriver", TypeAttributes.Public, real)
-        Dim status = type.DefineField("Status", GetType(PowerStatus), FieldAttributes.Public Or FieldAttributes.Static)
+        Dim driver = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName("PluggedIn"), Emit.AssemblyBuilderAccess.Run).DefineDynamicModule("PluggedIn").DefineType("PluggedInDriver", TypeAttributes.Public, real)
+        Dim status = driver.DefineField("Status", GetType(PowerStatus), FieldAttributes.Public Or FieldAttributes.Static)
         Dim baseGet = real.GetProperty("PowerStatus", BindingFlags.NonPublic Or BindingFlags.Instance).GetGetMethod(True)
-        Dim getter = type.DefineMethod(baseGet.Name, baseGet.Attributes, GetType(PowerStatus), Type.EmptyTypes)
+        Dim getter = driver.DefineMethod(baseGet.Name, baseGet.Attributes, GetType(PowerStatus), Type.EmptyTypes)
         Dim il = getter.GetILGenerator()
         il.Emit(Emit.OpCodes.Ldsfld, status)
         il.Emit(Emit.OpCodes.Ret)
-        type.DefineMethodOverride(getter, baseGet)
-        pluggedIn = type.CreateType()
+        driver.DefineMethodOverride(getter, baseGet)
+        pluggedIn = driver.CreateType()
         Dim online = GetType(PowerStatus).GetConstructors(BindingFlags.NonPublic Or BindingFlags.Instance).Single().Invoke({BatteryChargeStatus.NoSystemBattery, -1, 1.0F, -1, PowerLineStatus.Online})
         pluggedIn.GetField("Status").SetValue(Nothing, online)
         Return pluggedIn

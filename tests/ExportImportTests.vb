@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>
 ''' Export (every section to uwt_*.ini in the folder chosen) and Import (that file back into the

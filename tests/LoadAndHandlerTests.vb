@@ -1,5 +1,5 @@
 ''' <summary>
-''' App1's Load (what it reads from the stand-in registry and drive) and the handlers of issue 5.
+''' App1's Load (what it reads from the stand-in registry and drive) and the handlers beside it in App1.Load.vb.
 ''' Load runs once when the program starts; a test that changes what Load reads raises it again.
 ''' </summary>
 Public Class LoadAndHandlerTests

@@ -275,7 +275,7 @@ Public Class PageApplyTests
     Public Sub ANumberTypedIntoABoxMovesItsSliderAndApplyWritesIt()
         Const Edge = "Software\Classes\Local Settings\Software\Microsoft\Windows\CurrentVersion\AppContainer\Storage\microsoft.microsoftedge_8wekyb3d8bbwe\MicrosoftEdge\TabbedBrowsing"
         Dim boxes = {
-            ("sidecustomiza", "Taskbar", CType(App.slide1, NumericUpDown), CType(App.minthumbnail, TrackBar), 321, CU, Explorer & "\Taskband", "MinThumbSizePx", CObj(321)),
+            ("sidecustomiza", "Taskbar", App.slide1, App.minthumbnail, 321, CU, Explorer & "\Taskband", "MinThumbSizePx", CObj(321)),
             ("sidecustomiza", "Taskbar", App.slide11, App.maxthumbnail, 432, CU, Explorer & "\Taskband", "MaxThumbSizePx", CObj(432)),
             ("sidecustomiza", "Taskbar", App.slide2, App.topmargin, 21, CU, Explorer & "\Taskband", "TopMarginPx", CObj(21)),
             ("sidecustomiza", "Taskbar", App.slide3, App.bottommargin, 32, CU, Explorer & "\Taskband", "BottomMarginPx", CObj(32)),
@@ -327,7 +327,7 @@ Public Class PageApplyTests
            End Sub)
     End Sub
 
-    ''' <summary>The value as stored (Nothing when it or its key is absent).</summary>
+    ''' <summary>Asserts that the stored value equals expected (Nothing: the value or its key is absent).</summary>
     Private Shared Sub Check(expected As Object, hive As RegistryKey, path As String, name As String)
         Using key = hive.OpenSubKey(path)
             Dim actual = key?.GetValue(name, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames)

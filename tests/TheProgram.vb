@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -65,13 +64,11 @@ Public Module TheProgram
 
     ''' <summary>Runs the action on the program's UI thread and waits for it.</summary>
     Public Sub Ui(action As Action)
-        Dim form = App
-        form.Invoke(action)
+        App.Invoke(action)
     End Sub
 
     Public Function Ui(Of T)(func As Func(Of T)) As T
-        Dim form = App
-        Return CType(form.Invoke(func), T)
+        Return CType(App.Invoke(func), T)
     End Function
 
     ''' <summary>A user's click on a link label: raises its LinkClicked event.</summary>

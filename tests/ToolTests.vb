@@ -25,7 +25,7 @@ Public Class ToolTests
     <Fact>
     Public Sub EachSystemToolHandsItsCommandToWindows()
         Dim tools = {
-            (App.sidesysinfo, App.SysInfo, CType(App.dism, Button), "cmd.exe /k Dism /Online /Cleanup-Image /RestoreHealth"),
+            (App.sidesysinfo, App.SysInfo, App.dism, "cmd.exe /k Dism /Online /Cleanup-Image /RestoreHealth"),
             (App.sidesysinfo, App.SysInfo, App.systemrestorecommandlink, "SystemPropertiesProtection "),
             (App.sideperformance, App.Performance, App.resmonper, "resmon "),
             (App.sideperformance, App.Performance, App.CommandLink2, "cmd.exe /c services.msc"),
@@ -152,7 +152,6 @@ Public Class ToolTests
         Answering(Of FolderBrowserDialog)(Sub(dialog) dialog.SelectedPath = folder,
                                           Sub()
                                               ClickLink(App.sideie)
-                                              ' The button is not on the page until the Microsoft Edge page's designer part lands.
                                               Raise(App.EdgeDefaultDownloadLocation, "OnClick")
                                           End Sub)
         Assert.Equal(folder, Registry.CurrentUser.OpenSubKey(Explorer & "\User Shell Folders").GetValue("{374DE290-123F-4565-9164-39C4925E467B}"))
@@ -165,7 +164,7 @@ Public Class ToolTests
         Dim press = Sub(button As Button, position As String)
                         Ui(Sub()
                                OpenPage(App.sideunnamed, App.DesktopContextMenu2)
-                               ' App1's Load fills the drives (issue 5); this is the one the code's comments name.
+                               ' Load lists this machine's mount points, not Windows drive names; this is the name the code's comments use.
                                If Not App.drivescombo.Items.Contains("Local Disk (C:\)") Then App.drivescombo.Items.Add("Local Disk (C:\)")
                                App.drivescombo.SelectedItem = "Local Disk (C:\)"
                                App.positioncombo.SelectedItem = position
@@ -297,7 +296,7 @@ Public Class ToolTests
     End Sub
 
     ''' <summary>
-    ''' What LinkLabel4 starts once App1's Load joins it (issue 5): BackgroundWorker1 checks for updates.
+    ''' What LinkLabel4 starts: BackgroundWorker1 checks for updates.
     ''' No request leaves the machine: VersionFile answers for the server. Mono resolves the
     ''' program's C:\uwt4.txt to a folder "C:" in the current directory, so the test makes that folder.
     ''' </summary>

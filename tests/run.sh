@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Builds the program and its tests, then runs the tests under Mono against the running program
 # in a fresh stand-in Windows host (stubs/host-env.sh) in run/test; in Xvfb when there is no
-# display. Arguments go to dotnet test (e.g. --filter Name~Favorites).
+# display. Arguments go to dotnet test (e.g. --filter FullyQualifiedName~Favorites).
 set -e
 top=$(cd "$(dirname "$0")/.." && pwd)
 dotnet build "$top"/tests/UltimateWindowsTweaker5.Tests.vbproj -v q -nologo
