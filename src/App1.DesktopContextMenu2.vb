@@ -397,8 +397,8 @@ Partial Public Class App1
         ' Only Online passes; Offline and Unknown both lead to the message.
         If SystemInformation.PowerStatus.PowerLineStatus = PowerLineStatus.Online Then
 
-            ' Wait is True, so the UI thread blocks until winsat exits, and ShowWEIScore runs only after
-            ' the assessment has finished.
+            ' Wait is True, so the UI thread blocks until winsat exits, and ShowWEIScore runs only
+            ' after the assessment has finished.
             Shell("cmd.exe /c winsat formal -restart", AppWinStyle.NormalFocus, True)
             ShowWEIScore()
 

@@ -135,8 +135,8 @@ Partial Public Class App1
     End Sub
 
     ''' <summary>
-    ''' This mirrors disableAnimations_Click, calling SetAnimationsBit instead of ClearAnimationsBit. The user still
-    ''' has to sign out and back in to see the change.
+    ''' This mirrors disableAnimations_Click, calling SetAnimationsBit instead of
+    ''' ClearAnimationsBit. The user still has to sign out and back in to see the change.
     ''' </summary>
     Private Sub enableAnimations_Click(sender As Object, e As EventArgs) Handles enableAnimations.Click
         SetAnimationsBit()

@@ -70,8 +70,8 @@ Public Class Search
                 ' empty.
                 If ctrlText.ToLower.Contains(word.ToLower) Or tooltip.ToLower.Contains(word.ToLower) Then
 
-                    ' Stores the caption in the first free slot. slotNeeded stops after one insert and
-                    ' is reset for the next control. Duplicate captions are listed once per
+                    ' Stores the caption in the first free slot. slotNeeded stops after one insert
+                    ' and is reset for the next control. Duplicate captions are listed once per
                     ' control.
                     For i As Integer = 0 To 100
                         If slotNeeded Then
